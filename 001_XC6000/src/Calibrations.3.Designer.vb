@@ -1,0 +1,59 @@
+Partial Class Calibrations
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_Mass_B_ADC_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_sccm_0 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_sccm_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_0 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_0 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_MF_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_MF_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_MF_4 As System.Windows.Forms.Label
+    Friend WithEvents Label_MF_5 As System.Windows.Forms.Label
+    Friend WithEvents Label_MF_0 As System.Windows.Forms.Label
+    Friend WithEvents Button_Monitor_Scr As System.Windows.Forms.Button
+    Friend WithEvents Label_Warning1 As System.Windows.Forms.Label
+    Friend WithEvents Button_Second_Screen As System.Windows.Forms.Button
+    Friend WithEvents Label_MF_6 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Mass_A_sccm_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_ADC_6 As System.Windows.Forms.TextBox
+    Friend WithEvents Button97 As System.Windows.Forms.Button
+    Friend WithEvents Button98 As System.Windows.Forms.Button
+    Friend WithEvents Label_MF_7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Mass_A_sccm_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_ADC_7 As System.Windows.Forms.TextBox
+    Friend WithEvents Button99 As System.Windows.Forms.Button
+    Friend WithEvents Button103 As System.Windows.Forms.Button
+    Friend WithEvents Label_MF_8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Mass_A_sccm_8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_ADC_8 As System.Windows.Forms.TextBox
+    Friend WithEvents Button112 As System.Windows.Forms.Button
+    Friend WithEvents Button113 As System.Windows.Forms.Button
+    Friend WithEvents TextBox_Mass_A_sccm_9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_ADC_9 As System.Windows.Forms.TextBox
+    Friend WithEvents Button114 As System.Windows.Forms.Button
+    Friend WithEvents Button115 As System.Windows.Forms.Button
+    Friend WithEvents Label_MF_9 As System.Windows.Forms.Label
+    Friend WithEvents Label_MF_10 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Mass_A_sccm_10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_sccm_10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_B_ADC_10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Mass_A_ADC_10 As System.Windows.Forms.TextBox
+    Friend WithEvents Button116 As System.Windows.Forms.Button
+    Friend WithEvents Button117 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_Reset_Exit As System.Windows.Forms.CheckBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_Val_A As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Val_B As System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class Mem_Slots
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label_Size_Slot6 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot7 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot8 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot9 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot10 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot11 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot12 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot13 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot14 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot15 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot16 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot17 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot18 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot19 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size_Slot20 As System.Windows.Forms.Label
+    Friend WithEvents Label_Size As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_Interlace_Events As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Exp11 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Exp_Group As System.Windows.Forms.Button
+    Friend WithEvents Label_Exp_Count As System.Windows.Forms.Label
+    Friend WithEvents Button_Sel_All As System.Windows.Forms.Button
+    Friend WithEvents Button_Sel_None As System.Windows.Forms.Button
+    Friend WithEvents Label_Count As System.Windows.Forms.Label
+    Friend WithEvents Button_Help As System.Windows.Forms.Button
+    Friend WithEvents Label_Enable_Raw As System.Windows.Forms.Label
+    Friend WithEvents Timer_Progress As System.Windows.Forms.Timer
+End Class

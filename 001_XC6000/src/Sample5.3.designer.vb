@@ -1,0 +1,4 @@
+Partial Class Sample5
+    Inherits System.Windows.Forms.Form
+
+End Class
