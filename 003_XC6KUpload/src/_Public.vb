@@ -9,7 +9,7 @@ Module _Public
     Public sNEWLINE As String = Chr(13) & Chr(10)
     Public Gl_100ms_Counter As Long = 0
 
-    Public Gs_XC6000_CFG_NAME As String = "c:\Apex\xc6000_config.txt"
+    Public Gs_XC6000_CFG_NAME As String = "c:\Contoso\xc6000_config.txt"
     Public Gs_XC6000_DL_DEFAULT As String = "c:\Apex\xc6000_UL.txt"
     Public Gs_Hex_File As String = "c:\Apex\ApexMAIN\ApexMAIN.hex"
 
