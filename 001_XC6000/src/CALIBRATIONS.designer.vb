@@ -81,4 +81,5 @@ Partial Class Calibrations
     Friend WithEvents Button_Pump_A_Up As System.Windows.Forms.Button
     Friend WithEvents Button_Pump_B_Down As System.Windows.Forms.Button
     Friend WithEvents Button_Por_A_Down As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

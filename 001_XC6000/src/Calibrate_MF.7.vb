@@ -12,14 +12,6 @@ Partial Public Class Calibrate_MF
   ' Variables to support "FLOW" tab.
 
   ' Measure RFD.
-  Const M_START_PUMP As Int32 = 20
-  Const M_START_PUMP_WAIT As Int32 = 25
-  Const M_GET_TO_FLOW_TARGET_1ST As Int32 = 30
-  Const M_GET_TO_FLOW_TARGET_2ND As Int32 = 40
-  Const M_MF_STABL_2ND As Int32 = 45
-  Const M_MF_DELAY_SAMP As Int32 = 55
-  Const M_MF_SAMPLING As Int32 = 60
-  Const M_MF_DONE_STAGE As Int32 = 65
 
 
   Sub Measuring_RFD()

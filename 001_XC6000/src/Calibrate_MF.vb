@@ -122,11 +122,6 @@ Partial Public Class Calibrate_MF
     Private i_Sum_Count As Integer
 
     ''' <summary>
-    ''' This is the offset from Celsius to Kelvin, so for example 20 °C is 293.15 K.
-    ''' </summary>
-    Private Const dKelvin As Double = 273.15
-    Private Const dK3 As Double = 0.3858
-    ''' <summary>
     ''' These fields are Doubles despite the f prefix, so the full precision is kept.
     ''' </summary>
     Private f_Baro As Double

@@ -533,11 +533,11 @@ Public Class Service_XC6000
         Try
             Dim dtCurrent As Date
             Try
-                dtCurrent = CDate(Gs_RTC_)
+                dtCurrent = CDate(Gs_RTC)
             Catch ex As Exception
                 dtCurrent = Now
             End Try
-            ' Elapsed seconds run from Gdt_Start_DT to the console clock in Gs_RTC_, or to local
+            ' Elapsed seconds run from Gdt_Start_DT to the console clock in Gs_RTC, or to local
             ' time when that does not parse. Any other failure gives 0.
             iElapse = DateDiff(DateInterval.Second, Gdt_Start_DT, dtCurrent)
         Catch ex As Exception

@@ -37,10 +37,7 @@ Partial Module _Public
     Public Const Gi_MASS_A_ADC_6 As Integer = 140
     Public Const Gi_MASS_A_ADC_10 As Integer = 144
     Public Const Gi_MASS_B_ADC_10 As Integer = 154
-    Public Const Gi_MASS_B_SCCM_6 As Integer = 155
     Public Const Gi_MASS_B_SCCM_10 As Integer = 159
-    Public Const Gi_MASS_A_SCCM_6 As Integer = 145
-    Public Const Gi_MASS_B_ADC_6 As Integer = 150
     Public Const Gi_MASS_A_SCCM_10 As Integer = 149
     Public Const Gi_MASS_A_SCCM_7 As Integer = 146
 

@@ -36,7 +36,6 @@ Partial Module _Public
     ''' Both limits are compared against differences of Gi64_ms_Free_Running.
     ''' </summary>
     Const i_TIMEOUT As Integer = 4000
-    Const i_TIMEOUT_2 As Integer = 2000
 
 
     '*****************************************************************************************

@@ -9,8 +9,6 @@ Partial Module _Public
     ''' <summary>
     ''' Also used as the label width in Get_Internal_Logs.
     ''' </summary>
-    Public Const PRO_TARGET_FLOW As Integer = 79
-    Public Const PRO_HEATER_TEMPERATURE As Integer = 80
     Public Gi_Start_Date_YY As Integer
     Public Gi_Start_Date_MM As Integer
     Public Gi_Start_Date_DD As Integer
@@ -18,7 +16,6 @@ Partial Module _Public
     Public Gi_Start_Time_MM As Integer
     Public Gi_Start_Time_SS As Integer
     Public Const Gs_XC6000_INTERNAL_STAT As String = "c:\Contoso\XC6000_Internal_Stat.txt"
-    Public Const sNEWLINE As String = ChrW(13) & ChrW(10)
     Public Const Gi_DELTAP_HI_ADC As Integer = 123
 
     Public Const Gi_RTC_ROM_0 As Integer = 180

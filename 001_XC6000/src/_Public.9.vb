@@ -20,8 +20,6 @@ Partial Module _Public
     Public Gb_DGM_Backup_Saved As Boolean
     '********************************************************************************
 
-    Public Const Gi_BARO_INHG_100 As Integer = &H7E                                '// "~"
-    Public Const Gi_TC_CAL_TEMP_8 As Integer = &HAA
 
 
     Public Gi_Slot_Number As Integer

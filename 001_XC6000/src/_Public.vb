@@ -26,7 +26,6 @@ Partial Module _Public
     Public Const PRO_MAC_LO_TRANSL As Int32 = 86
     Public Const PRO_MAC_INPUT_HI As Int32 = 87
     Public Const PRO_MAC_INPUT_HI_TRANSL As Int32 = 88
-    Private Const i_TIMEOUT_2 As Int32 = 2000
 
     Public Gs_SoftwareVer As String = "0320N"
     Public Gi_Manditory_Firmware_Ver As Int32 = 101
@@ -39,6 +38,8 @@ Partial Module _Public
     Public Gb_Process_Button_Run_Pause As Boolean = False
 
     Public Gl_Freq As Int64 = 0
+    Public Declare Function QueryPerformanceCounter Lib "kernel32" (ByRef lpPerformanceCount As Int64) As Int32
+    Public Declare Function QueryPerformanceFrequency Lib "kernel32" (ByRef lpFrequency As Int64) As Int32
     Public Gb_AP_Auto_Pause_Enabled As Boolean = False
     Public Gb_AP_Pause_Each_Sample_Point As Boolean = True
     Public Gi_AP_Sample_Time_4_Each_Point As Int32 = 0
@@ -199,6 +200,74 @@ Partial Module _Public
     Public Gs_Help_File As String = "c:\Contoso\XC6000_Help.txt"
     Public Gs_Default_Profile As String = "c:\Contoso\XC6000_Default_Profile.pro"
     Public Gs_Location_4_Manual As String = "C:\Contoso\XC6000_Manual.pdf"
+    Public Const Gs_MANUAL_LOCATION As String = "C:\Contoso\XC6000_Manual.pdf"
+    Public Const Gd_DEFAULT_USB_DELAY As Double = 0.0015
+
+    ' Calibration-slot indexes beside Gi_DELTAP_HI_ADC (123) and Gi_BARO_INHG_100 (126).
+    Public Const Gi_DELTAP_LO_ADC As Int32 = 121
+    Public Const Gi_DELTAP_HI_INH2O As Int32 = 124
+    Public Const Gi_BARO_ADC As Int32 = 125
+    ' Offsets in the calibration large block (Send_Cal_Values): 134 words, then the serial
+    ' numbers, gammas and name; word 140 starts at character 417.
+    Public Const Gi_DGM_A_SN As Int32 = 133
+    Public Const Gi_DGM_B_SN As Int32 = 139
+    Public Const Gi_CONSOLE_SR_START As Int32 = 268
+    Public Const Gi_CONSOLE_SR_END As Int32 = 283
+    Public Const Gi_DGM_SR_START_A As Int32 = 284
+    Public Const Gi_DGM_SR_END_A As Int32 = 299
+    Public Const Gi_DGM_SR_END_B As Int32 = 315
+    Public Const Gi_DGM_GAMMA_START_A As Int32 = 316
+    Public Const Gi_DGM_GAMMA_START_B As Int32 = 324
+    Public Const Gi_DGM_GAMMA_END_B As Int32 = 331
+    Public Const Gi_USE_ASSIGNED_CONSOLE_NAME_START As Int32 = 332
+    Public Const Gi_USE_ASSIGNED_CONSOLE_NAME_END As Int32 = 381
+    ''' <summary>
+    ''' This is the offset from Celsius to Kelvin, so for example 20 °C is 293.15 K.
+    ''' </summary>
+    Public Const dKelvin As Double = 273.15
+    Public Const dK3 As Double = 0.3858
+
+    Public Enum Pause
+        Manaual = 1
+        Auto
+        Modbus
+        Alarm
+        Ext
+        Power_Failed
+        Stack_TC_Failed
+        AUTO_START
+    End Enum
+
+    ' Run states of streaming word 27.
+    Public Enum TS_ServerToClientTsIndex
+        mcstAmient = 0
+        mcstManual_PAC_Valves = 1
+        mcstHoldOrAuto_Pause = 2
+        mcstManual_Ads = 3
+    End Enum
+
+    Public Gi_TCP_Inbound_Len, Gi_Debug_Last_Inbound_Len, Gi_Elapse_Start, Gi_Inbound_Block_Type, Gi_Pause_Flags_, Gi_Reply_Time As Int32
+    Public Gi_Timer1_100ms, Gi_Timer1_Delay, Gi_XC6000_Locator_Count_Down As Int32
+    Public Gi_Heat_Set_Temp_, Gi_Heat_Bias_Temp_, Gi_Heat_Target_Temp_, Gi_Flow_Target_Adj_, Gi_Initial_Flow_Rate_, Gi_1_Status_, Gi_Multi_Status As Int32
+    Public Gi_External_Flow_Input_ADC, Gi_External_Flow_Input_V_mA, Gi_External_MAC_Input_ADC, Gi_External_MAC_Input_V_mA As Int32
+    Public Gi_External_MAC_Input_Unit, Gi_External_MAC_Input_Unit_, Gi_External_MAC_Input_Unit_S As Int32
+    Public Gi_Stack_Vel, Gi_Baseline, Gi_Moving_Target_Mass_Flow, Gi_U_Vac_A_S_debug, Gi_SD_MEM_Slot_State, Gi_Selected_Exp_Count As Int32
+    Public Gl_Test_Actual, Gl_Test_Elapse As Int64
+    Public Gf_External_Flow_Input_Unit, Gf_External_Flow_Input_Unit_, Gf_External_Flow_Input_Unit_S As Double
+    Public Gd_DGM_A_Gamma, Gd_DGM_B_Gamma, Gd_DGM_A_Start_, Gd_DGM_B_Start_, Gd_Export_Gamma_A, Gd_Export_Gamma_B, Gd_DGM_Index_Multiplier_Temp As Double
+    Public Gf_Baro_inHg100_, Gf_DeltaP_Lo_inH2O_, Gf_DeltaP_Hi_inH2O_ As Single
+    ' Calibration values copied for the calibration screens.
+    Public Gi_Baro_ADC_, Gi_DeltaP_Lo_ADC_, Gi_DeltaP_Hi_ADC_ As Int32
+    Public Gi_Ext_Flow_0V_, Gi_Ext_Flow_10V_, Gi_Ext_Flow_4mA_, Gi_Ext_Flow_20mA_ As Int32
+    Public Gi_Ext_Mac_0V_, Gi_Ext_Mac_10V_, Gi_Ext_Mac_4mA_, Gi_Ext_Mac_20mA_ As Int32
+    Public Gb_Auto_Pause_ONLY_Flag, Gb_Got_Good_Block, Gb_Heater_Enabled, Gb_Ext_MAC_Relay_Energized, Gb_Ext_Flow_Relay_Energized As Boolean
+    Public Gb_Heaters_Control_Enabled, Gb_External_Flow_Input_Linear, Gb_Using_External_MAC, Gb_First_Sample_Completed As Boolean
+    Public Gb_PM_Flag, Gb_Single_Heater_, Gb_Update_Mass_Flow_Values As Boolean
+    Public Gs_Block_Type_1020_Status, Gs_InboundBlock, Gs_Test_Actual, Gs_Test_Elapse, Gs_RTC, Gs_FirmwareVer, Gs_FirmwareVer_Config As String
+    Public Gs_Msg_Screen_Text, Gs_Message_Progress, Gs_Porportional_Control_Type, Gs_Test_Run_Calibration_Values As String
+    Public Gs_Pre_Leak_Test_Results, Gs_Post_Leak_Test_Results, Gs_Export_Console_Name, Gs_Export_Console_Sr, Gs_Export_DGM_Sr_A, Gs_Export_DGM_Sr_B As String
+    Public Gs_Hr, Gs_Min, Gs_Sec, Gs_ddmmyy As String
+    Public Gs_Verify_Cartridges As String = "0"
     Public Gi_Gi_COMM_TEST_THRESHOLD As Int32 = 5
     Public Gi_Gi_COMM_TEST_TRIES As Int32 = 2
 
@@ -639,6 +708,23 @@ Partial Module _Public
     ''' Sets the barometer scale before the profile member defaults. At this scale 1000 counts come
     ''' to about 2.29 inches.
     ''' </summary>
+    ''' <summary>
+    ''' Waits, pumping messages, until no queue row is pending and the queue may send, or about 5
+    ''' seconds pass.
+    ''' </summary>
+    Public Sub Queue_Wait2Send()
+        Dim dtEnd As Date = Now.AddSeconds(5)
+        Dim i As Int32
+        Do
+            Application.DoEvents()
+            If Gb_End Then End
+            For i = 0 To Gi_MESSAGE_QUEUE_MAX
+                If Gs_Message_Queue(i, 2) <> "" Then Exit For
+            Next
+            If i > Gi_MESSAGE_QUEUE_MAX And Gb_Message_Queue_CTS Then Exit Do
+        Loop While Now < dtEnd
+    End Sub
+
     Public Sub Init_Values()
         '=====================================================================
         Gd_Baro_Inches_Per_Count = 0.0022909152525
