@@ -542,7 +542,7 @@ Partial Module _Public
         ' <control_name>.<separator>index
         ' where separator is an optional separator character or string
         ' (default is no separator).
-        Public Shared Function getControlArray(ByVal frm As Form, _
+        Public Shared Function getControlArray(ByVal frm As Control, _
             ByVal controlName As String, Optional ByVal separator As String = "") _
             As Array
 
