@@ -593,7 +593,7 @@ Partial Module _Public
             Return cntrlArray.ToArray(ctrl_type)
         End Function
 
-        Private Shared Function getControlFromName(ByRef frm As Form, _
+        Private Shared Function getControlFromName(ByRef frm As Control, _
           ByVal controlName As String, ByVal index As Short, ByVal separator As String) _
         As Control
 
