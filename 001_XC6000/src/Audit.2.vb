@@ -12,7 +12,7 @@ Partial Public Class Audit
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
 #End Region
 
-    Private Sub Audit_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Audit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If (Gi_Console_Type = 1) Then
             Text = "XC6000: Audit"
         Else
@@ -63,6 +63,18 @@ Partial Public Class Audit
     ''Print Button
     Private WithEvents m_PrintDocument As System.Drawing.Printing.PrintDocument
     Private m_PrintBitmap As System.Drawing.Bitmap
+    Const SRCCOPY As Int32 = 13369376
+    Private Declare Auto Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, _
+                                ByVal nXDest As Integer, _
+                                ByVal nYDest As Integer, _
+                                ByVal nWidth As Integer, _
+                                ByVal nHeight As Integer, _
+                                ByVal hdcSrc As IntPtr, _
+                                ByVal nXSrc As Integer, _
+                                ByVal nYSrc As Integer, _
+                                ByVal dwRop As Integer) As Boolean
+    Private Declare Auto Function GetWindowDC Lib "user32" ( _
+            ByVal hwnd As IntPtr) As IntPtr
 
     Private Sub Button_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Print.Click
         Dim lStrSave As Object

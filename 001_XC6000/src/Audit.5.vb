@@ -7,7 +7,7 @@ Partial Public Class Audit
     ''' Prefix for every help topic key. Each key is this prefix followed by a handler name, so the
     ''' keys depend on the names used below.
     ''' </summary>
-    Dim sScreenName As String
+    Dim sScreenName As String = "Audit\"
     ''' <summary>
     ''' Within this file these four flags are read only by Final_Report. The banner shows only when
     ''' the run got to the end with neither side being redone.
@@ -16,6 +16,23 @@ Partial Public Class Audit
     Dim b_Re_Doing_A As Boolean
     Dim b_Re_Doing_B As Boolean
     Dim bFail_Flag As Boolean
+    Dim iDGM_Status As Integer
+    Dim b_Flowing_A As Boolean
+    Dim b_Flowing_B As Boolean
+    Dim b_Stop_Issued_A As Boolean
+    Dim b_Stop_Issued_B As Boolean
+    Dim b_DGM_A_Active As Boolean
+    Dim b_DGM_B_Active As Boolean
+    Dim b_TC_Active_Ice As Boolean
+    Dim b_TC_Active_Amb As Boolean
+    Dim b_Chiller_Done As Boolean
+    Dim b_Stack_Done As Boolean
+    Dim b_Chiller_Fail As Boolean
+    Dim bHelp_Flag As Boolean
+    Dim b_Stage_1_A As Boolean = True
+    Dim b_Stage_1_B As Boolean = True
+    Dim Out_of_Tol As System.Drawing.Color = System.Drawing.Color.Red
+    Const VAC_MINIMUM_cm As Integer = 41
 
     ''' <summary>
     ''' Every label handler assigns Gs_Help first and then raises Gb_Screen_Help, so the topic is in

@@ -256,8 +256,8 @@ Partial Public Class Leak_Test
             If Gb_End Then End
         End While
 
-        ' The second entry reuses columns 1 and 3 from above and is not waited for.
-        Gs_Message_Queue(i_Tmp, 0) = CStr(34)
+        ' The second entry reuses columns 0 and 3 from above and is not waited for.
+        Gs_Message_Queue(i_Tmp, 1) = CStr(34)
         Gs_Message_Queue(i_Tmp, 2) = FiveCharStr("1022")
 
         Label_Max_Target_Flow_A.Text = CStr(i_Maximum_Leak_Rate_A) & " ccm"
