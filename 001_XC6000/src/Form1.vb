@@ -8,6 +8,7 @@ Public Class Form1
     Private moService As Service_XC6000
     Private iQuiet_Ticks As Integer = 0
     Private bLink_Read As Boolean = False
+    Private sOld_Sec As String = ""
     Private Const iQUIET_LIMIT As Integer = 50  '5 seconds of 100 ms ticks
 
     Public Sub Open_COMM(ByVal iPort As Integer, ByVal lBaud As Integer)
@@ -57,12 +58,17 @@ Public Class Form1
                 Gs_Connection_Type = "COM" & Gi_XC6000_Comm_Port
             End If
             Update_Clock_Strings()
+            ' The console clock is known to advance once its seconds change.
+            If sOld_Sec <> "" And Gs_Sec <> sOld_Sec Then Gb_Clock_is_Updating = True
+            sOld_Sec = Gs_Sec
+            If Gb_Clock_Stopped Then Gb_Clock_is_Updating = False
             Label_Status.Text = "Connected (" & Gs_Connection_Type & ")   " & Gs_Inbound_RTC
             If Not bLink_Read Then Read_Link_Info()
         Else
             iQuiet_Ticks += 1
             If iQuiet_Ticks = iQUIET_LIMIT Then
                 Gi_Connection_State = 0
+                Gb_Clock_is_Updating = False
                 Gs_Connection_Type = ""
                 Label_Status.Text = "Not connected"
                 If Not Gb_Lost_Comm_Active Then

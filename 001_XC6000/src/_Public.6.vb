@@ -380,7 +380,7 @@ Partial Module _Public
         End If
         If Not (sReader Is Nothing) AndAlso sReader.EndOfStream = False Then
             Try
-                Gd_USB_Delay = CInt(Extract_CFG_Value_From_Line(sReader.ReadLine()))
+                Gd_USB_Delay = CDbl(Extract_CFG_Value_From_Line(sReader.ReadLine()))
                 ' Any value above 1 is replaced by the default.
                 If Gd_USB_Delay > 1 Then Gd_USB_Delay = Gd_DEFAULT_USB_DELAY
             Catch e4 As Exception
