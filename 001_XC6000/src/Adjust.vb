@@ -368,7 +368,7 @@ Public Class Adjust
             End If
         End If
     End Function
-    Private Sub TextBox_Temper_Absolute_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox_Temper_Absolute_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Temper_Absolute.TextChanged
         TextBox_Temper_Absolute.Text = Trim(TextBox_Temper_Absolute.Text)
         If Not _Public.IsInt(TextBox_Temper_Absolute.Text) Then
             TextBox_Temper_Absolute.Text = Strings.Left(TextBox_Temper_Absolute.Text, Len(TextBox_Temper_Absolute.Text) - 1)

@@ -134,7 +134,7 @@ Public Class Help
             If sLine = "EOF" Then Exit Do
             If sLine = "!OK" Then Exit Do
             ' A prefix match, so the first record whose start equals Gs_Help is taken.
-            If Left(sLine, Len(Gs_Help)) = Gs_Help Then
+            If Strings.Left(sLine, Len(Gs_Help)) = Gs_Help Then
                 bFound = True
                 Exit Do
             End If
@@ -149,7 +149,7 @@ Public Class Help
         If bFound Then
             ' Drops the key and the 3-character separator; for Gs_Help "Main" and "Main ~ Hi
             ' there", 11 - (4 + 3) = 4 characters, giving "Hi there".
-            sHelp = Right(sLine, Len(sLine) - (Len(Gs_Help) + 3))
+            sHelp = Strings.Right(sLine, Len(sLine) - (Len(Gs_Help) + 3))
             TextBox_Help.Text = sHelp
         Else
             TextBox_Help.Text = "Help not found!"
@@ -229,7 +229,7 @@ Public Class Help
 
             ' Every record starting with Gs_Help is left out, so the edited entry replaces them
             ' all.
-            If Left(sTemp, Len(Gs_Help)) <> Gs_Help Then
+            If Strings.Left(sTemp, Len(Gs_Help)) <> Gs_Help Then
                 HelpFile_Temp.Write(sTemp & vbCrLf)
             End If
         Loop ' Not EndOfStream Loop

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Monitor
     Inherits System.Windows.Forms.Form
 
@@ -2362,5 +2363,86 @@ Partial Public Class Monitor
 
     End Sub
 #End Region
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label_DGM_Temp As System.Windows.Forms.Label
+    Friend WithEvents Label_Porportional_Valves As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_Dry_Gas_Unit As System.Windows.Forms.Label
+    Friend WithEvents Label_Dry_Gas As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_StackFlow As System.Windows.Forms.Label
+    Friend WithEvents Label_CF_Val As System.Windows.Forms.Label
+    Friend WithEvents Label_CF As System.Windows.Forms.Label
+    Friend WithEvents Label_External_Input As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Flow_Cur_Fail_Flow As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Pitot_Tube As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label_Mass_Flow As System.Windows.Forms.Label
+    Friend WithEvents Label_Por_A As System.Windows.Forms.Label
+    Friend WithEvents Label_Por_B As System.Windows.Forms.Label
+    Friend WithEvents Label_Vac_A As System.Windows.Forms.Label
+    Friend WithEvents Label_Vac_B As System.Windows.Forms.Label
+    Friend WithEvents Label_DeltaP_10 As System.Windows.Forms.Label
+    Friend WithEvents Label_Stat As System.Windows.Forms.Label
+    Friend WithEvents Label_Time_Remain As System.Windows.Forms.Label
+    Friend WithEvents Label_Time_Rem As System.Windows.Forms.Label
+    Friend WithEvents Label_Profile As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label_Time As System.Windows.Forms.Label
+    Friend WithEvents Label_Status As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label_Man_Changed As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Pwr As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox_Connection As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox_AL_Modbus As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_Console_Temp As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Busy As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_A_400 As System.Windows.Forms.Label
+    Friend WithEvents Label_A_800 As System.Windows.Forms.Label
+    Friend WithEvents Label_A_1200 As System.Windows.Forms.Label
+    Friend WithEvents Label_A_1600 As System.Windows.Forms.Label
+    Friend WithEvents Label_A_2000 As System.Windows.Forms.Label
+    Friend WithEvents Label_B_2000 As System.Windows.Forms.Label
+    Friend WithEvents Label_B_1600 As System.Windows.Forms.Label
+    Friend WithEvents Label_B_1200 As System.Windows.Forms.Label
+    Friend WithEvents Label_B_800 As System.Windows.Forms.Label
+    Friend WithEvents Label_B_400 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label_Alarm_Delay As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Button_Help As System.Windows.Forms.Button
+    Friend WithEvents TextBox_Flow_Cur_Fail_Mac As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Baro_Error As System.Windows.Forms.TextBox
+    Friend WithEvents Button_Why_Paused As System.Windows.Forms.Button
 
 End Class

@@ -20,12 +20,19 @@ Partial Public Class Monitor
     Dim iRunButtonDelay As Int32 'After RUN or PAUSE Disable Control BUTTON for a few seconds to avoid multiple Error Alerts by Client Pacing button
     Dim b_Ext_Paused As Boolean
     Dim b_Over_A, b_Over_B As Boolean 'Mass Flow Over 3 Boolean
+    Dim sTimeRemain As String
+    Dim myPen As Pen
+    Dim b_OneTime As Boolean = True
+    Dim Color_A As Color = Color.Indigo
+    Dim Color_B As Color = Color.RoyalBlue
+    Dim Color_back_A As Color = Color.LavenderBlush
+    Dim Color_back_B As Color = Color.AliceBlue
 
 #End Region
 
 #Region "Event Procedures"
 
-    Private Sub Timer_Updates_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer_Updates_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Updates.Tick
 
         ' While uploading, the whole refresh is skipped. Blink, disconnect and button-delay
         ' counters freeze until it ends.

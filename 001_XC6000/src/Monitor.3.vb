@@ -19,7 +19,7 @@ Partial Public Class Monitor
     ''' </summary>
     Private Const DISCONNECT_DELAY As Integer = 30
     Private oOld_Color As Object ' Color of Test Status Button
-    Private sScreenName As String
+    Private sScreenName As String = "Monitor\"
     Private bHelp_Flag As Boolean ' turns ON/OFF the Help button for this screen
     Private b_Skip_Pause_Screen_Once As Boolean
 #End Region
@@ -38,7 +38,7 @@ Partial Public Class Monitor
     Friend WithEvents Label_ProfileName As System.Windows.Forms.Label
     Friend WithEvents Label_Slot As System.Windows.Forms.Label
 
-    Private Sub Monitor_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Monitor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim b_Flow_Constant As Boolean
         Dim sTemp As String
         Dim sResults As String
@@ -314,7 +314,7 @@ Partial Public Class Monitor
 
     End Sub
 
-    Private Sub Button_Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Run.Click
         Dim o_Inbox As String
         Dim o_Inbox1 As String
         Dim s_MSG As String
@@ -389,7 +389,7 @@ Partial Public Class Monitor
             End If
     End Sub
 
-    Private Sub Button_end_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_end_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_end.Click
         Dim o_Inbox1 As String
         If bHelp_Flag = True Then
             Gs_Help = sScreenName & "Button_end_Click"
@@ -425,7 +425,7 @@ Partial Public Class Monitor
         End If
     End Sub
 
-    Private Sub Button_End_Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_End_Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_End_Run.Click
         Dim o_Msg_Results As String
         Dim sResults As String
 
@@ -464,6 +464,7 @@ Partial Public Class Monitor
                 ' With inbound word 27 at 0, no mode has been set, so the screen simply closes
                 ' without sending anything to the console.
                 If Gi_Inbound(27) = 0 Then
+                    Gb_Monitor_Active = False
                     Dispose()
                     Exit Sub
                 End If
@@ -625,7 +626,7 @@ Partial Public Class Monitor
         oAdjust.Focus()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Alarm_Clr.Click
         If bHelp_Flag = True Then
             Gs_Help = sScreenName & "Button1_Click"
             Gb_Screen_Help = True

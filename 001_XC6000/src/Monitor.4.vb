@@ -366,7 +366,7 @@ Partial Public Class Monitor
 
 
 	End Sub
-	Private Sub Label24_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label24_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label24.Click
 		If Gs_Profile(71) = "Constant" Then
 			b_By_Pass_Stack_Temperature = True
 		End If
@@ -386,19 +386,19 @@ Partial Public Class Monitor
 		Gs_Help = sScreenName & "Label_Vac_Unit_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Porportional_Valves_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Porportional_Valves_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Porportional_Valves.Click
 		Gs_Help = sScreenName & "Label_Porportional_Valves_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Console_Temp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Console_Temp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Console_Temp.Click
 		Gs_Help = sScreenName & "Label_Console_Temp_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Dry_Gas_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Dry_Gas_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Dry_Gas.Click
 		Gs_Help = sScreenName & "Label_Dry_Gas_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Dry_Gas_Unit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Dry_Gas_Unit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Dry_Gas_Unit.Click
 		Gs_Help = sScreenName & "Label_Dry_Gas_Click"
 		Gb_Screen_Help = True
 	End Sub
@@ -418,23 +418,23 @@ Partial Public Class Monitor
 		Gs_Help = sScreenName & "Label_Base_Line__Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Man_Changed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Man_Changed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Man_Changed.Click
 		Gs_Help = sScreenName & "Label_Man_Changed_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Alarm_Delay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Alarm_Delay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Alarm_Delay.Click
 		Gs_Help = sScreenName & "Label_Alarm_Delay_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_Mass_Flow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Mass_Flow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Mass_Flow.Click
 		Gs_Help = sScreenName & "Label_Mass_Flow_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_External_Input_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_External_Input_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_External_Input.Click
 		Gs_Help = sScreenName & "Label_External_Input_Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub PictureBox_Connection_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub PictureBox_Connection_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PictureBox_Connection.Click
 		Gs_Help = sScreenName & "PictureBox_Connection_Click"
 		Gb_Screen_Help = True
 	End Sub
@@ -447,7 +447,7 @@ Partial Public Class Monitor
 		Gb_Screen_Help = True
 	End Sub
 
-	Private Sub Button_Help_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Button_Help_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Help.Click
 		If bHelp_Flag Then
 			bHelp_Flag = False
 			Button_Help.BackColor = System.Drawing.Color.Honeydew
@@ -463,7 +463,7 @@ Partial Public Class Monitor
 
 	End Sub
 
-	Private Sub Label_Pitot_Tube_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_Pitot_Tube_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_Pitot_Tube.Click
 		Gs_Help = sScreenName & "Label_Pitot_Tube_Click"
 		Gb_Screen_Help = True
 	End Sub
@@ -511,7 +511,7 @@ Partial Public Class Monitor
 		Gs_Help = sScreenName & "Label_Maintain__Click"
 		Gb_Screen_Help = True
 	End Sub
-	Private Sub Label_DGM_Temp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Label_DGM_Temp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label_DGM_Temp.Click
 		Gs_Help = sScreenName & "Label_DGM_Temp_Click"
 		Gb_Screen_Help = True
 	End Sub
@@ -524,7 +524,7 @@ Partial Public Class Monitor
 		Gb_Screen_Help = True
 	End Sub
 
-	Private Sub Button_Why_Paused_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Button_Why_Paused_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Why_Paused.Click
 
 		' A new dialog is created on each click. ShowDialog blocks until the user closes it.
 		Dim oForm As New Test_Paused

@@ -64,7 +64,7 @@ Partial Public Class Monitor_B
         End Try
     End Sub
 
-    Private Sub Monitor_B_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Monitor_B_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i_Temp As Integer
         Dim bStandard As Boolean
 
@@ -210,6 +210,7 @@ Partial Public Class Monitor_B
                     ' With Gi_Inbound(27) at 0 the form closes without sending any mode or end
                     ' command to the unit.
                     If Gi_Inbound(27) = 0 Then
+                        Gb_Monitor_B_Active = False
                         Me.Dispose()
                     Else
                         B_Delay(30)

@@ -7,6 +7,8 @@ Partial Public Class Monitor_B
 	Private b_By_Pass_Stack_Temperature As Boolean
 	Private i_Pause_Flags_Saved As Integer
 	Private b_Skip_Pause_Screen_Once As Boolean
+	Private b_OneTime As Boolean = True
+	Private b_Ext_Paused As Boolean
 	Friend WithEvents TextBox_Busy As System.Windows.Forms.TextBox
 	Friend WithEvents Label_Status As System.Windows.Forms.Label
     Friend WithEvents Label_Time_Rem As System.Windows.Forms.Label

@@ -170,7 +170,7 @@ Public Class Verify_Cartridges
             If gb_DGM_Backup = False Then
                 ' A post-test pass with no meter readings has nothing to enter, so the form closes
                 ' during Load.
-                Me.Dispose()
+                Me.Close()
                 Form1.Focus()
             Else
                 If gd_DGM_A_Start > 0 Then
