@@ -83,14 +83,14 @@ Public Class Service_XC6000
             Try '(Just in Case many rapid button pushes occur)
                 If Gi_Console_Type = 2 Then
                     If Gb_Monitor_B_Active = False Then '"Don't show Monitor_B, if already shown"
-                        Dim frm As New Monitor_B
+                        Dim frm As Monitor_B = My.Forms.Monitor_B
                         frm.StartPosition = FormStartPosition.CenterScreen
                         frm.Show()
                         frm.Focus()
                     End If
                 Else
                     If Gb_Monitor_Active = False Then '"Don't show Monitor, if already shown"
-                        Dim frm As New Monitor
+                        Dim frm As Monitor = My.Forms.Monitor
                         frm.StartPosition = FormStartPosition.CenterScreen
                         frm.Show()
                         frm.Focus()
@@ -109,6 +109,7 @@ Public Class Service_XC6000
                 Catch ex As Exception
 
                 End Try
+                Gb_Monitor_B_Active = False
             Else
                 Try
                     Monitor.Focus()
@@ -116,6 +117,7 @@ Public Class Service_XC6000
                 Catch ex As Exception
 
                 End Try
+                Gb_Monitor_Active = False
 
             End If
             Gb_Screen_Monitor = True

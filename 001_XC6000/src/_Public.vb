@@ -251,7 +251,7 @@ Partial Module _Public
     Public Gi_Heat_Set_Temp_, Gi_Heat_Bias_Temp_, Gi_Heat_Target_Temp_, Gi_Flow_Target_Adj_, Gi_Initial_Flow_Rate_, Gi_1_Status_, Gi_Multi_Status As Int32
     Public Gi_External_Flow_Input_ADC, Gi_External_Flow_Input_V_mA, Gi_External_MAC_Input_ADC, Gi_External_MAC_Input_V_mA As Int32
     Public Gi_External_MAC_Input_Unit, Gi_External_MAC_Input_Unit_, Gi_External_MAC_Input_Unit_S As Int32
-    Public Gi_Stack_Vel, Gi_Baseline, Gi_Moving_Target_Mass_Flow, Gi_U_Vac_A_S_debug, Gi_SD_MEM_Slot_State, Gi_Selected_Exp_Count As Int32
+    Public Gi_Stack_Vel, Gi_Stack_Vel_Old, Gi_Baseline, Gi_Moving_Target_Mass_Flow, Gi_U_Vac_A_S_debug, Gi_SD_MEM_Slot_State, Gi_Selected_Exp_Count As Int32
     Public Gl_Test_Actual, Gl_Test_Elapse As Int64
     Public Gf_External_Flow_Input_Unit, Gf_External_Flow_Input_Unit_, Gf_External_Flow_Input_Unit_S As Double
     Public Gd_DGM_A_Gamma, Gd_DGM_B_Gamma, Gd_DGM_A_Start_, Gd_DGM_B_Start_, Gd_Export_Gamma_A, Gd_Export_Gamma_B, Gd_DGM_Index_Multiplier_Temp As Double
