@@ -109,11 +109,11 @@ Partial Public Class Cal_Gas_Flow
 		' Rounds the millimetre reading half up to a whole number, e.g. 759.6 shows 760.
 		Label_Baro.Text = Int(Conv_In2mm(Gd_U_Baro) + 0.5)
         Label_Baro_Inches.Text = Format4Two(CStr(Gd_U_Baro))
-        ' Static locals keep their values between ticks, so totals, counts and elapsed seconds
-        ' carry across the whole run.
+        ' Static locals keep their values between ticks, so totals and counts carry across the
+        ' whole run. The elapsed seconds and completion flags are the form's fields, shared with
+        ' the compute and re-test code.
         Static iSum_1 As Integer
         Static iCount_1 As Integer
-		Static iElapse_1 As Integer
 		Static iSum_1_ As Integer
 		Static iCount_1_ As Integer
 		Static iSum_2_ As Integer
@@ -121,17 +121,12 @@ Partial Public Class Cal_Gas_Flow
 		
 		Static sElapse_old_sec As String
 		Static m As Double
-		Static iElapse_2 As Integer
 		Static iSum_2 As Integer
 		Static iCount_2 As Integer
-		Static iElapse_3 As Integer
         Static iSum_3 As Integer
         Static iCount_3 As Integer
         Static iSum_3_ As Integer
         Static iCount_3_ As Integer
-		Static bCompleted_1 As Boolean
-		Static bCompleted_2 As Boolean
-		Static bCompleted_3 As Boolean
 		Static i, j, k As Integer
 		
 		Static t, u As Double

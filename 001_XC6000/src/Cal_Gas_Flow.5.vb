@@ -53,7 +53,7 @@ Partial Public Class Cal_Gas_Flow
 
         End If
 
-        If TextBox_Target_1.Text >= TextBox_Target_2.Text Then
+        If CDbl(TextBox_Target_1.Text) >= CDbl(TextBox_Target_2.Text) Then
 
             Label_Status.Text = "Flow Target_1 must be greater than Flow Target_2."
             Label_Status.ForeColor = Color.Red
@@ -61,7 +61,7 @@ Partial Public Class Cal_Gas_Flow
 
         End If
 
-        If TextBox_Target_2.Text >= TextBox_Target_3.Text Then
+        If CDbl(TextBox_Target_2.Text) >= CDbl(TextBox_Target_3.Text) Then
 
             Label_Status.Text = "Flow Target_2 must be greater than Flow Target_3."
             Label_Status.ForeColor = Color.Red

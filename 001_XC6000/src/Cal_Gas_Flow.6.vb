@@ -272,7 +272,7 @@ Partial Public Class Cal_Gas_Flow
             dTemp = dKelvin + CDbl(Label_DGM_Temp_End_1.Text)
         End If
         dVol = CDbl(TextBox_DGM_Vol_End_1.Text) - CDbl(TextBox_DGM_Vol_Start_1.Text)
-        dReturn = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dVol * CDbl(Label_Baro.Text) / dTemp)
+        dReturn = dK3 * CDbl(TextBox_WTM_Gamma_A.Text) * (dVol * CDbl(Label_Baro.Text) / dTemp)
         Label_DGM_Std_Vol_1.Text = Format4Four(dReturn)
         ' Encoder Counter_A
         If Gb_English_Unit Then
@@ -283,7 +283,7 @@ Partial Public Class Cal_Gas_Flow
         ' The encoder volume is the end reading alone, because its start is shown as -0- rather
         ' than read.
         dVol = CDbl(Label_Encoder_Vol_End_1.Text)
-        dReturn = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dVol * CDbl(Label_Baro.Text) / dTemp)
+        dReturn = dK3 * CDbl(TextBox_WTM_Gamma_A.Text) * (dVol * CDbl(Label_Baro.Text) / dTemp)
         Label_Encoder_Std_Vol_1.Text = Format4Four(dReturn)
         ' Wet Test Meter_A
         If Gb_English_Unit Then
@@ -292,7 +292,7 @@ Partial Public Class Cal_Gas_Flow
             dTemp = dKelvin + CDbl(TextBox_WTM_Temp_End_1.Text)
         End If
         dVol = CDbl(TextBox_WTM_Vol_End_1.Text) - CDbl(TextBox_WTM_Vol_Start_1.Text)
-        dReturn = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dVol * CDbl(Label_Baro.Text) / dTemp)
+        dReturn = dK3 * CDbl(TextBox_WTM_Gamma_A.Text) * (dVol * CDbl(Label_Baro.Text) / dTemp)
         Label_WTM_Std_Vol_1.Text = Format4Four(dReturn)
         ' Compute Gamma_A
         Label_DGM_Gamma_1.Text = Format4Four(CDbl(Label_WTM_Std_Vol_1.Text) / CDbl(Label_DGM_Std_Vol_1.Text))

@@ -25,7 +25,7 @@ Partial Public Class Cal_Gas_Flow
         ' Validation rejects only blank fields, so any text reaching this point must parse as a
         ' number or CDbl throws.
         dVolDiff = CDbl(TextBox_DGM_Vol_End_1_.Text) - CDbl(TextBox_DGM_Vol_Start_1_.Text)
-        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
+        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma_B.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
         Label_DGM_Std_Vol_1_.Text = Format4Four(dStdVol)
 
         'Encoder Calculation
@@ -39,7 +39,7 @@ Partial Public Class Cal_Gas_Flow
         ' The encoder is reset when the test starts, so its end reading is already the volume
         ' passed and no start value is subtracted.
         dVolDiff = CDbl(Label_Encoder_Vol_End_1_.Text)
-        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
+        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma_B.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
         Label_Encoder_Std_Vol_1_.Text = Format4Four(dStdVol)
 
         'WTM calculation
@@ -51,7 +51,7 @@ Partial Public Class Cal_Gas_Flow
         ' This block must stay last. The flow rate below reuses dTemp, which must be the WTM
         ' temperature.
         dVolDiff = CDbl(TextBox_WTM_Vol_End_1_.Text) - CDbl(TextBox_WTM_Vol_Start_1_.Text)
-        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
+        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma_B.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
         Label_WTM_Std_Vol_1_.Text = Format4Four(dStdVol)
 
         'Gamma
@@ -373,7 +373,7 @@ Partial Public Class Cal_Gas_Flow
             dTemp = dKelvin + CDbl(Label_DGM_Temp_End_2.Text)
         End If
         dVolDiff = CDbl(TextBox_DGM_Vol_End_2.Text) - CDbl(TextBox_DGM_Vol_Start_2.Text)
-        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
+        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma_A.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
         Label_DGM_Std_Vol_2.Text = Format4Four(dStdVol)
 
         'Encoder Calculation
@@ -384,7 +384,7 @@ Partial Public Class Cal_Gas_Flow
         End If
         ' The encoder start was zeroed at test start, so its end reading alone is the volume.
         dVolDiff = CDbl(Label_Encoder_Vol_End_2.Text)
-        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
+        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma_A.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
         Label_Encoder_Std_Vol_2.Text = Format4Four(dStdVol)
 
         'WTM calculation
@@ -396,7 +396,7 @@ Partial Public Class Cal_Gas_Flow
         ' This must be the last dTemp assignment, because the flow rate below uses the WTM
         ' temperature.
         dVolDiff = CDbl(TextBox_WTM_Vol_End_2.Text) - CDbl(TextBox_WTM_Vol_Start_2.Text)
-        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
+        dStdVol = (dK3 * CDbl(TextBox_WTM_Gamma_A.Text)) * (dVolDiff * CDbl(Label_Baro.Text) / dTemp) ' Ti * Gamma * Vi * (Pa / Ti)
         Label_WTM_Std_Vol_2.Text = Format4Four(dStdVol)
 
         'Gamma

@@ -22,7 +22,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = (CDbl(TextBox_DGM_Vol_End_2_.Text) - CDbl(TextBox_DGM_Vol_Start_2_.Text))
 
         'DGM standard volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_B.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         ' Standard volume is dK3 × gamma × volume × Baro / Kelvin. With gamma 1.0, 10 L, Baro
         ' 29.92 and 293.15 K, the part after dK3 is about 1.0206. An empty or non-numeric box
         ' makes CDbl throw.
@@ -41,7 +41,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = CDbl(Label_Encoder_Vol_End_2_.Text)
 
         'Encoder Standard Volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_B.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         ' The encoder volume is its end reading alone, with no start value subtracted. The DGM end
         ' temperature is used for it as well.
         Label_Encoder_Std_Vol_2_.Text = Format4Four(dResult)
@@ -63,7 +63,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = (CDbl(TextBox_WTM_Vol_End_2_.Text) - CDbl(TextBox_WTM_Vol_Start_2_.Text))
 
         'WTM standard volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_B.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         Label_WTM_Std_Vol_2_.Text = Format4Four(dResult)
 
         'Calculate Gamma
@@ -480,7 +480,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = (CDbl(TextBox_DGM_Vol_End_3.Text) - CDbl(TextBox_DGM_Vol_Start_3.Text))
 
         'DGM standard volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_A.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         Label_DGM_Std_Vol_3.Text = Format4Four(dResult)
 
         't1, Kelvin
@@ -496,7 +496,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = CDbl(Label_Encoder_Vol_End_3.Text)
 
         'Encoder Standard Volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_A.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         ' No start value is subtracted because Button_3_Click calls Reset_Encoder before flow
         ' starts and shows the encoder start as "-0-".
         Label_Encoder_Std_Vol_3.Text = Format4Four(dResult)
@@ -516,7 +516,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = (CDbl(TextBox_WTM_Vol_End_3.Text) - CDbl(TextBox_WTM_Vol_Start_3.Text))
 
         'WTM standard volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_A.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         Label_WTM_Std_Vol_3.Text = Format4Four(dResult)
 
         'Calculate Gamma
@@ -555,7 +555,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = (CDbl(TextBox_DGM_Vol_End_3_.Text) - CDbl(TextBox_DGM_Vol_Start_3_.Text))
 
         'DGM standard volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_B.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         Label_DGM_Std_Vol_3_.Text = Format4Four(dResult)
 
         't1, Kelvin
@@ -571,7 +571,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = CDbl(Label_Encoder_Vol_End_3_.Text)
 
         'Encoder Standard Volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_B.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         ' No start value is subtracted because Button_3_Click calls Reset_Encoder before flow
         ' starts and shows the encoder start as "-0-".
         Label_Encoder_Std_Vol_3_.Text = Format4Four(dResult)
@@ -591,7 +591,7 @@ Partial Public Class Cal_Gas_Flow
         dTempRT2 = (CDbl(TextBox_WTM_Vol_End_3_.Text) - CDbl(TextBox_WTM_Vol_Start_3_.Text))
 
         'WTM standard volume in liters
-        dResult = dK3 * CDbl(TextBox_WTM_Gamma.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
+        dResult = dK3 * CDbl(TextBox_WTM_Gamma_B.Text) * (dTempRT2 * (CDbl(Label_Baro.Text)) / dTempT1)
         Label_WTM_Std_Vol_3_.Text = Format4Four(dResult)
 
         'Calculate Gamma

@@ -22,6 +22,7 @@ Partial Public Class Cal_Gas_Flow
     Function Elapse_Format(ByVal iElapse As Integer) As String
 
         Dim s1 As String = ""
+        Dim hour, min, sec, sec_left As Integer
 
         ' A zero elapse time shows as blank instead of "0m 00s".
         If iElapse = 0 Then Return ""
@@ -114,7 +115,20 @@ Partial Public Class Cal_Gas_Flow
 
 #Region " Codes Insert for Printing Screen "
 
+    Const SRCCOPY As Int32 = 13369376
+    Dim m_PrintBitmap As System.Drawing.Bitmap
     Private WithEvents m_PrintDocument As PrintDocument
+    Private Declare Auto Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, _
+                                ByVal nXDest As Integer, _
+                                ByVal nYDest As Integer, _
+                                ByVal nWidth As Integer, _
+                                ByVal nHeight As Integer, _
+                                ByVal hdcSrc As IntPtr, _
+                                ByVal nXSrc As Integer, _
+                                ByVal nYSrc As Integer, _
+                                ByVal dwRop As Integer) As Boolean
+    Private Declare Auto Function GetWindowDC Lib "user32" ( _
+            ByVal hwnd As IntPtr) As IntPtr
 
     Private Sub Button_Print_Screen_Click( _
         ByVal sender As Object,  _

@@ -1,6 +1,9 @@
 Partial Class Cal_Gas_Flow
     Inherits System.Windows.Forms.Form
 
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     Friend WithEvents Label_DGM_Temp_Start_3 As System.Windows.Forms.Label
     Friend WithEvents Label_Time_End_3 As System.Windows.Forms.Label
     Friend WithEvents Label_End_3 As System.Windows.Forms.Label

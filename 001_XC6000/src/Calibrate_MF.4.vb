@@ -101,12 +101,12 @@ Partial Public Class Calibrate_MF
         SendBlock((CInt(Gi_Out_Command)), Gs_OutData, False, "Calibration/TrackBar_Pump_B_Scroll")
 
     End Sub
-    Private Sub TrackBar_Pump_A_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar_Pump_A_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_Pump_A.Scroll
         Control_Pump_A()
 
     End Sub
 
-    Private Sub TrackBar_Pump_B_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar_Pump_B_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_Pump_B.Scroll
         Control_Pump_B()
 
     End Sub

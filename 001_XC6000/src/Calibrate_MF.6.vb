@@ -118,10 +118,10 @@ Partial Public Class Calibrate_MF
         TextBox_Target_ADC_(li_Flow_Num).Text = CStr(li_Calc_Adc)
         li_Stage = 10
 
-        F_Log_Events("------------- % -----------------")
-        F_Log_Events("                   li_ADC_Value_Previous: " & li_ADC_Value_Previous)
-        F_Log_Events("li_Last_Tested_ADC_Val/li_Last_Flow_Rate: " & Make_Len(CStr(li_Last_Tested_ADC_Val), 6) & Make_Len(CStr(li_Last_Flow_Rate), 6))
-        F_Log_Events("                              Target ADC: " & li_Calc_Adc)
+        Log_Events("------------- % -----------------")
+        Log_Events("                   li_ADC_Value_Previous: " & li_ADC_Value_Previous)
+        Log_Events("li_Last_Tested_ADC_Val/li_Last_Flow_Rate: " & UniformLen(CStr(li_Last_Tested_ADC_Val), 6) & UniformLen(CStr(li_Last_Flow_Rate), 6))
+        Log_Events("                              Target ADC: " & li_Calc_Adc)
         ' Keeps the computed value in li_Trans_From_Adjust_By_Percent as well as in the target
         ' text box.
         li_Trans_From_Adjust_By_Percent = li_Calc_Adc
@@ -167,14 +167,14 @@ Partial Public Class Calibrate_MF
         End If
 
         i_Loop_Counter = i_Loop_Counter + 1
-        F_Log_Events("-------------- " & sTemp & "-------------------")
-        F_Log_Events("                                Loop Counter: " & i_Loop_Counter)
-        F_Log_Events("                            li_Flow_Target_x: " & li_Flow_Target_x)
-        F_Log_Events("li_ADC_Value_Previous/li_Flow_Value_Previous: " & Make_Len(CStr(li_ADC_Value_Previous), 6) & Make_Len(CStr(li_Flow_Value_Previous), 6))
-        F_Log_Events("    li_Last_Tested_ADC_Val/li_Last_Flow_Rate: " & Make_Len(CStr(li_Last_Tested_ADC_Val), 6) & Make_Len(CStr(li_Last_Flow_Rate), 6))
-        F_Log_Events("                                     d_Slope: " & Format4Four(d_Slope))
-        F_Log_Events("                                 y_Intercept: " & Format4One(d_Y_Intercept))
-        F_Log_Events("                                  Target ADC: " & li_Calc_Adc)
+        Log_Events("-------------- " & sTemp & "-------------------")
+        Log_Events("                                Loop Counter: " & i_Loop_Counter)
+        Log_Events("                            li_Flow_Target_x: " & li_Flow_Target_x)
+        Log_Events("li_ADC_Value_Previous/li_Flow_Value_Previous: " & UniformLen(CStr(li_ADC_Value_Previous), 6) & UniformLen(CStr(li_Flow_Value_Previous), 6))
+        Log_Events("    li_Last_Tested_ADC_Val/li_Last_Flow_Rate: " & UniformLen(CStr(li_Last_Tested_ADC_Val), 6) & UniformLen(CStr(li_Last_Flow_Rate), 6))
+        Log_Events("                                     d_Slope: " & Format4Four(d_Slope))
+        Log_Events("                                 y_Intercept: " & Format4One(d_Y_Intercept))
+        Log_Events("                                  Target ADC: " & li_Calc_Adc)
         TextBox_Target_ADC_(li_Flow_Num).Text = CStr(li_Calc_Adc)
 
         ' The point just tested becomes the previous point for the next slope. Its flow comes from

@@ -88,7 +88,7 @@ Partial Public Class Calibrate_MF
             ls_Adj_Msg = ""
 
             Panel_HL.BackColor = System.Drawing.Color.Yellow
-            F_Log_Events("________________________________________________") ' Event Log.
+            Log_Events("________________________________________________") ' Event Log.
 
             i_Loop_Counter = 0
 

@@ -15,6 +15,47 @@ Partial Public Class Calibrations
 
     Private Const PW_DELAY As Integer = 10
 
+    Private TextBox_TC() As Windows.Forms.TextBox                 ' Live TC readings, TextBox_TC1-8.
+    Private mButtons() As Windows.Forms.Button                    ' TC point buttons (Button1-88).
+    Private mMF_Label() As Windows.Forms.Label                     ' Mass-flow row labels 0-10.
+    Private mMF_A_ADC() As Windows.Forms.TextBox
+    Private mMF_A_Temp() As Windows.Forms.TextBox
+    Private mMF_B_ADC() As Windows.Forms.TextBox
+    Private mMF_B_Temp() As Windows.Forms.TextBox
+
+    Private b_Saving As Boolean = False
+    Private b_OneTime As Boolean = True
+    Private b_OneTime_Temp_HI_Flow As Boolean = True
+    Private i_Valves_Action_Delay As Integer = 0
+    Private i_Password_Console_Serial_Delay As Integer = PW_DELAY
+    Private i_Password_DGM_Serial_Delay As Integer = PW_DELAY
+    Private i_Password_Gamma_Delay As Integer = PW_DELAY
+    Private d_StepSize As Double = 1
+    Private d_Por_A As Double = 20
+    Private d_Por_B As Double = 20
+
+    ' Codes typed into TextBox_Protect (case sensitive), as the help list of Timer1_Tick names them.
+    Private Const s_Password_Enable As String = "enable"
+    Private Const s_Password_Stat As String = "stat"
+    Private Const s_Password_Console_Serial As String = "Console"
+    Private Const s_Password_DGM_Serial As String = "DGM"
+    Private Const s_Password_Gamma As String = "Gamma"
+    Private Const s_Password_Temp_HI_Flow As String = "upgrade"
+    Private Const s_Password_TC_Help As String = "help"
+
+    ' Lines of a .cal file: sLineRead(0) is the header, then one value a line.
+    Private Const MAX_CAL_LINE As Integer = 1000
+    Private sLineRead(MAX_CAL_LINE) As String
+
+    ''' <summary>
+    ''' The CRC part of the file check that Save To File and Restore From File share: the CRC digits
+    ''' of the program's validation string (Data_File_Validations) for s. Fixed offsets make them
+    ''' depend on s alone.
+    ''' </summary>
+    Private Function cCRC(ByVal s As String) As Integer
+        Return CInt(Mid(Get_Validation_String(s, 1, 1), 6, 5))
+    End Function
+
     ''' <summary>
     ''' Builds one calibration block on moComm, keeping a running sum of every byte value, then pads
     ''' to position 509 and ends with the checksum high byte, low byte and a null. Fields carry no

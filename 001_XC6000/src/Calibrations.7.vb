@@ -484,6 +484,18 @@ Partial Public Class Calibrations
         If CheckBox_Val_A.Checked = False And CheckBox_Val_B.Checked = True Then _Public.moComm.Manually_Set_Vales(2)
         If CheckBox_Val_A.Checked = True And CheckBox_Val_B.Checked = True Then _Public.moComm.Manually_Set_Vales(3)
     End Sub
+    Dim m_PrintBitmap As System.Drawing.Bitmap
+    Private Declare Auto Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, _
+                                ByVal nXDest As Integer, _
+                                ByVal nYDest As Integer, _
+                                ByVal nWidth As Integer, _
+                                ByVal nHeight As Integer, _
+                                ByVal hdcSrc As IntPtr, _
+                                ByVal nXSrc As Integer, _
+                                ByVal nYSrc As Integer, _
+                                ByVal dwRop As Integer) As Boolean
+    Private Declare Auto Function GetWindowDC Lib "user32" ( _
+            ByVal hwnd As IntPtr) As IntPtr
     Dim WithEvents m_PrintDocument As System.Drawing.Printing.PrintDocument
     Private Sub Button_Print_Screen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Print_Screen.Click
         If _Public.B_Delay(0) = True Then Exit Sub
