@@ -84,6 +84,7 @@ Public Class ConsoleModel
     Public ReadOnly Firmware As New SortedDictionary(Of Integer, Byte())
     Public FirmwareGood As Integer
     Public FirmwareBad As Integer
+    Public FirmwareRefuse As Integer
 
     Public Function ConsoleNow() As DateTime
         Return DateTime.Now + mClockOffset

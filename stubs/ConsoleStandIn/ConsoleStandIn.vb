@@ -4,6 +4,8 @@
 '   mono ConsoleStandIn.exe --tcp PORT [--setup-port 9999]   console link on 127.0.0.1:PORT
 '   mono ConsoleStandIn.exe --stdio                          the same protocol on stdin/stdout
 '   mono ConsoleStandIn.exe --rfd FLOW --stdio               reference flow meter, FLOW cc/min
+'   --refuse N (with --tcp or --stdio): the boot loader answers "N" to the first N blocks, as to
+'   blocks garbled on the line.
 ' One line per event goes to stderr.
 Imports System.IO
 Imports System.Net
@@ -38,8 +40,9 @@ Public Module Program
                 Case "--setup-port" : i += 1 : setupPort = CInt(args(i))
                 Case "--rfd" : i += 1 : rfdFlow = CInt(args(i))
                 Case "--stdio" : stdio = True
+                Case "--refuse" : i += 1 : Model.FirmwareRefuse = CInt(args(i))
                 Case Else
-                    Console.Error.WriteLine("usage: ConsoleStandIn.exe --tcp PORT [--setup-port N] | --stdio | --rfd FLOW --stdio")
+                    Console.Error.WriteLine("usage: ConsoleStandIn.exe --tcp PORT [--setup-port N] [--refuse N] | --stdio [--refuse N] | --rfd FLOW --stdio")
                     Return 2
             End Select
             i += 1
@@ -62,7 +65,7 @@ Public Module Program
                                 c.Close()
                             End Sub)
         Else
-            Console.Error.WriteLine("usage: ConsoleStandIn.exe --tcp PORT [--setup-port N] | --stdio | --rfd FLOW --stdio")
+            Console.Error.WriteLine("usage: ConsoleStandIn.exe --tcp PORT [--setup-port N] [--refuse N] | --stdio [--refuse N] | --rfd FLOW --stdio")
             Return 2
         End If
         Return 0
@@ -492,11 +495,12 @@ Public Class Link
         Dim sum As Integer = 0
         For Each x As Byte In b : sum += x : Next
         Dim address As Integer = b(0) * 65536 + b(1) * 256 + b(2)
-        If sum Mod 256 = 0 AndAlso b(3) = 64 Then
+        If sum Mod 256 = 0 AndAlso b(3) = 64 AndAlso Model.FirmwareRefuse = 0 Then
             Model.Firmware(address) = b.GetRange(4, 64).ToArray()
             Model.FirmwareGood += 1
             Send("K")
         Else
+            If Model.FirmwareRefuse > 0 Then Model.FirmwareRefuse -= 1
             Model.FirmwareBad += 1
             Log(mName & ": boot loader: bad block at 0x" & Hex(address) & " (sum " & (sum Mod 256) & ", length " & b(3) & ")")
             Send("N")
