@@ -226,15 +226,18 @@ Public Class Comm
         Static i As Integer
         Try
             ' EndRead returns 0 when the far end closes; nothing is appended then.
-            Gi_TCP_Inbound_Len = tcpClient.GetStream().EndRead(arMsg)
-            tcpClient.GetStream().BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), tcpClient.GetStream())
+            ' The read is ended and restarted on the stream it was started on, which after a
+            ' reconnect is no longer tcpClient's.
+            Gi_TCP_Inbound_Len = arMsg.AsyncState.EndRead(arMsg)
+            arMsg.AsyncState.BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), arMsg.AsyncState)
             For i = 0 To Gi_TCP_Inbound_Len - 1
                 strIncoming &= Chr(bytDataRead(i))
             Next
             Gs_TCP_Inbound &= strIncoming
         Catch ex As Exception
-            ' A read error skips the BeginRead above, so no further reads are started.
-            SocketDispost()
+            ' A read error skips the BeginRead above, so no further reads are started. Only the
+            ' current connection is closed; a closed earlier one leaves the new one alone.
+            If arMsg.AsyncState Is networkStream Then SocketDispost()
         End Try
     End Sub
 
