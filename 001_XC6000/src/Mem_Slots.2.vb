@@ -293,9 +293,10 @@ Partial Public Class Mem_Slots
         Gi_Ext_Digi_Inputs = Asc(Mid$(sTemp, 1, 1)) Mod 16
 
         Try
-            ' The date text is built as day/month/year, so it is parsed under the current culture.
-            ' A date that will not parse returns 14.
-            d_SDR_Date = CDate(iDay & "/" & iMonth & "/" & iYear & "  " & iHour & ":" & iMinute & ":" & iSecond)
+            ' Built from day, month and year directly: a d/m/y text parsed under the current culture
+            ' failed for days above 12 where the culture reads m/d/y. A date that is not valid
+            ' returns 14.
+            d_SDR_Date = New Date(2000 + iYear, iMonth, iDay, iHour, iMinute, iSecond)
         Catch ex As Exception
             Par_SD_RAM_Data2 = 14
             Exit Function

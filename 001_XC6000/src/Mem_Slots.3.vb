@@ -359,7 +359,7 @@ Partial Public Class Mem_Slots
                     sOut_Str = sOut_Str & _UniformLen(CStr(dTemp), 8)
                     sOut_CSV = sOut_CSV & _UniformLen(CStr(dTemp), 8) & ","
                 End If
-                If b_Do_Avg Then dExt_Flow_Sum = dExt_Flow_Sum + dTemp
+                If b_Do_Avg Then dExt_Flow_Sum = dExt_Flow_Sum + dTemp : dExt_Flow_Count = dExt_Flow_Count + 1
             ElseIf dTemp = 0.0 Then
                 sOut_Str = sOut_Str & _UniformLen("Err.Udr", 8)
                 sOut_CSV = sOut_CSV & _UniformLen("Err.Udr", 8) & ","

@@ -53,6 +53,20 @@ Partial Public Class Mem_Slots
         ng.Close()
     End Sub
 
+    ''' <summary>
+    ''' The checksum a sector carries in bytes 511 and 512 (high first), by the rule UploadString_
+    ''' writes: 65536 minus the 16-bit sum of the 510 data bytes, 0 for a zero sum.
+    ''' </summary>
+    Function iCS(ByVal s As String) As Integer
+        Dim i As Integer, iSum As Integer
+        iSum = 0
+        For i = 1 To Math.Min(510, Len(s))
+            iSum = iSum + Asc(Mid(s, i, 1))
+            If iSum > 65535 Then iSum = iSum - 65536
+        Next i
+        Return (65536 - iSum) Mod 65536
+    End Function
+
     ' READ ONE SECTOR (512 bytes) at a time for 100 sector...
     Function SDRAM_100_Blocks_Reader(ByVal iSwitch As Integer, ByVal iSlotNum As Integer) As String
         Static Gi_First_Time_Flag As Boolean

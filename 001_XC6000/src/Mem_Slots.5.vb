@@ -2,13 +2,34 @@ Partial Public Class Mem_Slots
     Inherits System.Windows.Forms.Form
 
     Dim bExport_Raw As Boolean
-    Dim sScreenName As String 'to hold the screen name for the help function
+    Dim sScreenName As String = "Mem_Slots\" 'to hold the screen name for the help function
     Dim bHelp_Flag As Boolean
-    Dim mButton_Enable() As Boolean
-    Dim mButton_Visible() As Boolean
+    Dim mButton_Enable(8) As Boolean
+    Dim mButton_Visible(8) As Boolean
     Dim bNo_Congrag As Boolean
     Dim CheckBox_Exp() As CheckBox
-    Dim Exp_Slected() As Boolean
+    ' Indexed by slot number; Buttons_Slot_Refresh reaches 100 on the last page.
+    Dim Exp_Slected(100) As Boolean
+    ' Rows 1 to 20 of a page, filled by ControlArrayUtils in Mem_Slots_Load.
+    Dim Buttons_Slot() As Button
+    Dim Buttons_Del() As Button
+    Dim Label_Name_Slot() As Label
+    Dim Label_Date_Slot() As Label
+    Dim Label_Size_Slot() As Label
+    ' Zero-based page shown: slots iCurrentPage * 20 + 1 to + 20.
+    Dim iCurrentPage As Integer
+    Dim b_Eporting_While_Running As Boolean
+    Dim bTest_Currently_Active As Boolean
+    ' Timer1 puts the console's assigned name into the title once.
+    Dim b_OneTime As Boolean = True
+    Dim dExt_Flow_Count As Double
+    ' Data records written by the last ExportData, shown in the success message.
+    Dim iExportSize As Integer
+    ' Test duration from profile slots 66 to 68, and the running time of the last logged event,
+    ' both in seconds (Get_Actual_Running_Time).
+    Dim l_Test_Duration As Long
+    Dim l_Test_Duration_Real_Time As Long
+    Dim sExporting_Profile_Name As String
     Dim sDirectory_Name As String
     Dim sExport_Progress As String
     Dim stream_writer_CSV_Final As System.IO.StreamWriter

@@ -1,6 +1,11 @@
 Partial Class Mem_Slots
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents Button_Slot1 As System.Windows.Forms.Button
+    Friend WithEvents Button_Slot2 As System.Windows.Forms.Button
+    Friend WithEvents Button_Slot3 As System.Windows.Forms.Button
+    Friend WithEvents Button_Slot4 As System.Windows.Forms.Button
+    Friend WithEvents Button_Slot5 As System.Windows.Forms.Button
     Friend WithEvents Button_Slot6 As System.Windows.Forms.Button
     Friend WithEvents Button_Slot7 As System.Windows.Forms.Button
 

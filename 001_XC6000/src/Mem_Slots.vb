@@ -1,7 +1,7 @@
 Partial Public Class Mem_Slots
     Inherits System.Windows.Forms.Form
 
-    Private Sub Mem_Slots_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Mem_Slots_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '........................................................................
         Dim gp As New Delay
         '........................................................................
@@ -306,10 +306,10 @@ Partial Public Class Mem_Slots
         Dim ind, ind_Spce As Integer
         ind_Spce = 0
         For ind = 1 To Len(sTemp)
-            If Mid(sTemp, ind, 1) = "\" Then ind_Spce = ind
+            If Mid(sTemp, ind, 1) = "\" Or Mid(sTemp, ind, 1) = "/" Then ind_Spce = ind
         Next ind
-        ' Returns the path up to and including the last backslash, so "C:\a\b.txt" gives "C:\a\";
-        ' a path without a backslash gives "".
+        ' Returns the path up to and including the last separator ("\", or "/" as Mono's dialog
+        ' gives), so "C:\a\b.txt" gives "C:\a\"; a path without one gives "".
         Get_Dir_Name = Microsoft.VisualBasic.Left(sTemp, ind_Spce)
     End Function
 
@@ -416,6 +416,7 @@ Partial Public Class Mem_Slots
         Gi_Slot_Number = (iCurrentPage * 20) + iButtonNumber
         ' The current profile name is copied into entry 9 before the form closes.
         Gs_Profile(9) = Gs_Profile_Name
+        Save_Profile_To_Slot(Gi_Slot_Number)
         ' End is checked before and after DoEvents, because pending events may set it while they
         ' are processed.
         If Gb_End Then End
@@ -423,5 +424,188 @@ Partial Public Class Mem_Slots
         If Gb_End Then End
         Me.Dispose(True)
     End Sub
+
+    ''' <summary>
+    ''' Sends the working profile to a memory slot in the layout Load_Profile_From_Console reads
+    ''' back: sector 1 holds Gs_Profile(1 to 99) tab-separated and ended by a CR (Pars_Profile),
+    ''' sector 0 the name block with the profile name from position 256 (Get_Profile_Name).
+    ''' </summary>
+    Sub Save_Profile_To_Slot(ByVal iSlotNum As Integer)
+        Dim sProfile As String, sName_Block As String
+        Dim i As Integer
+
+        sProfile = Gs_Profile(1)
+        For i = 2 To 99
+            sProfile = sProfile & vbTab & Gs_Profile(i)
+        Next i
+        sProfile = sProfile & vbCr
+        ' The first 255 characters of the slot's directory record are kept, as Add_BAD_2_Slot_Name
+        ' does; the name fills the other 255 of the 510 data bytes.
+        sName_Block = Microsoft.VisualBasic.Left(Gs_Slot_Name2(iSlotNum) & Space(255), 255)
+        sName_Block = sName_Block & Microsoft.VisualBasic.Left(Gs_Profile_Name & Space(255), 255)
+
+        Gs_Msg = "Saving Profile to internal Memory Slot number " & iSlotNum
+        Gs_Msg2 = ""
+        Dim frmMsg As New Msg
+        frmMsg.StartPosition = FormStartPosition.CenterScreen
+        frmMsg.Show()
+        Set_CPU_to_Manual_Mode()
+        If Set_Memory_Slot(iSlotNum) = "OK" Then
+            UploadString(sProfile, 1, "Mem_Slots/Save_Profile_To_Slot")
+            UploadString(sName_Block, 0, "Mem_Slots/Save_Profile_To_Slot")
+        End If
+        Set_CPU_to_Auto_Mode()
+        ' An empty message closes the Msg form.
+        Gs_Msg = ""
+    End Sub
+
+    ''' <summary>
+    ''' Writes one slot's test to sFileName: a header (the profile when CheckBox_Include_Profile is
+    ''' checked, console and DGM serial numbers, leak test results), one line per data record with
+    ''' the logged events between them when CheckBox_Interlace_Events is checked, the averages and
+    ''' totals, and last the validation string that Config's Check Data File verifies. Records are
+    ''' typed by the high nibble of their first byte (Par_SD_RAM_Data2): 1 a data record, 2 to 8 the
+    ''' events the Get_* helpers read, 14 a record that failed its date check.
+    ''' </summary>
+    Sub ExportData(ByVal iSlotNum As Integer, ByVal sFileName As String, ByVal iSlot_Size As Integer)
+        Dim oWriter As System.IO.StreamWriter
+        Dim sRecord As String, sEvent As String, sHeader As String
+        Dim i As Integer, iType As Integer
+
+        iExportSize = 0
+        l_Test_Duration_Real_Time = 0
+        ' 293.15 K over 760 mmHg, the standard conditions the program uses elsewhere (dK3).
+        d_Standard_PV = dK3
+        Try
+            oWriter = New System.IO.StreamWriter(sFileName & "_Temp", False)
+        Catch ex As Exception
+            MsgBox("ERROR: Unable to write to file - " & sFileName)
+            bNo_Congrag = True
+            Exit Sub
+        End Try
+
+        Gs_Msg = "Exporting Memory Slot #" & iSlotNum & "  " & sExport_Progress
+        Gs_Msg2 = "<<< Please Wait >>>"
+        Dim frmMsg As New Msg
+        frmMsg.StartPosition = FormStartPosition.CenterScreen
+        frmMsg.Show()
+        Set_CPU_to_Manual_Mode()
+        ' Reads the slot's first 100 sectors: profile, calibration and leak results (Pars_Profile).
+        SDRAM_Sub_Block_Reader("init", iSlotNum)
+        Try
+            l_Test_Duration = ((CLng(Gs_Profile(66)) * 24 + CLng(Gs_Profile(67))) * 60 + CLng(Gs_Profile(68))) * 60
+        Catch ex As Exception
+            l_Test_Duration = 0
+        End Try
+
+        '---------- Header ----------
+        oWriter.WriteLine("'Memory Slot:'," & iSlotNum & ",'" & sExporting_Profile_Name & "','" & Gs_Slot_Names(iSlotNum, 1) & " " & Gs_Slot_Names(iSlotNum, 2) & "'")
+        oWriter.WriteLine("'Console:','" & Trim(Gs_Export_Console_Name) & "','Console S/N:','" & Trim(Gs_Export_Console_Sr) & "'")
+        oWriter.WriteLine("'DGM A S/N:','" & Trim(Gs_Export_DGM_Sr_A) & "','Gamma A:'," & Gd_Export_Gamma_A)
+        oWriter.WriteLine("'DGM B S/N:','" & Trim(Gs_Export_DGM_Sr_B) & "','Gamma B:'," & Gd_Export_Gamma_B)
+        oWriter.WriteLine("'Pre-Leak Test:','" & Trim(Gs_Pre_Leak_Test_Results) & "'")
+        oWriter.WriteLine("'Post-Leak Test:','" & Trim(Gs_Post_Leak_Test_Results) & "'")
+        If CheckBox_Include_Profile.Checked Then
+            Profile_Members_Def()
+            For i = 1 To 99
+                oWriter.WriteLine(Format(i, "00") & ". " & Gs_Profile_Def(i) & " " & Gs_Profile(i))
+            Next i
+        End If
+        oWriter.WriteLine()
+        ' The columns of Create_Output_String; the standard volumes only where a gamma was read.
+        sHeader = "Date,Time,Stack,Probe,Chiller,Aux,DGM_A_Temp,DGM_B_Temp,Trap,Internal,Mass_A,Vac_A,Vol_A,Mass_B,Vac_B,Vol_B,Delta_P,Baro,"
+        If Gb_Export_Gamma_Err_A = False Then sHeader = sHeader & "Std_Vol_A,"
+        If Gb_Export_Gamma_Err_B = False Then sHeader = sHeader & "Std_Vol_B,"
+        sHeader = sHeader & "Ext_Flow,Moisture,Target,Valve_A_%,Valve_B_%,Por_Flow_A,Por_Flow_B,"
+        If Gb_English_Unit Then
+            oWriter.WriteLine("'Units:','°F','inHg','inH2O'")
+        Else
+            oWriter.WriteLine("'Units:','°C','cmHg','cmH2O'")
+        End If
+        oWriter.WriteLine(sHeader)
+
+        '---------- Records ----------
+        For i = 1 To iSlot_Size
+            If Gb_End Then End
+            If i Mod 10 = 0 Then Gs_Msg2 = i & " / " & iSlot_Size
+            sRecord = SDRAM_Sub_Block_Reader("", iSlotNum)
+            iType = Par_SD_RAM_Data2("", sRecord)
+            sEvent = ""
+            Select Case iType
+                Case 1
+                    Create_Output_String(True)
+                    oWriter.Write(Record_Time_Stamp() & "," & sOut_CSV)
+                    iExportSize = iExportSize + 1
+                Case 2
+                    sEvent = "Flow Adjust: " & Get_Flow_Adjust(sRecord)
+                Case 3
+                    sEvent = "New Trap/Probe Temperature: " & Get_New_Trap_temp(sRecord)
+                Case 4
+                    sEvent = "Alarms Disabled:" & Get_Alam_Disables(sRecord)
+                Case 5
+                    sEvent = "New Test Duration: " & Get_New_Duration_Time(sRecord)
+                Case 6
+                    sEvent = "Pause:" & Get_Pause_Events(sRecord)
+                Case 7
+                    sEvent = "Actual Running Time: " & Get_Actual_Running_Time(sRecord)
+                Case 8
+                    sEvent = Get_Flow_Type(sRecord)
+            End Select
+            If sEvent <> "" And CheckBox_Interlace_Events.Checked Then
+                oWriter.WriteLine(Record_Time_Stamp() & ",'" & sEvent & "'")
+            End If
+        Next i
+
+        '---------- Averages and totals ----------
+        oWriter.WriteLine()
+        oWriter.WriteLine("'Data Records:'," & iExportSize)
+        If l_Test_Duration_Real_Time > 0 Then oWriter.WriteLine("'Actual Running Time:','" & Get_Actual_Running_Time("") & "'")
+        oWriter.WriteLine("'Average Stack:'," & Average_Of(dStack_Sum, dStack_Count))
+        oWriter.WriteLine("'Average Probe:'," & Average_Of(dProbe_Sum, dProbe_Count))
+        oWriter.WriteLine("'Average Chiller:'," & Average_Of(dChiller_Sum, dChiller_Count))
+        oWriter.WriteLine("'Average Aux:'," & Average_Of(dAux_Sum, dAux_Count))
+        oWriter.WriteLine("'Average DGM A Temp:'," & Average_Of(dDGM_Sum_A, dDGM_Count_A))
+        oWriter.WriteLine("'Average DGM B Temp:'," & Average_Of(dDGM_Sum_B, dDGM_Count_B))
+        oWriter.WriteLine("'Average Trap:'," & Average_Of(dTrap_Sum, dTrap_Count))
+        oWriter.WriteLine("'Average Internal:'," & Average_Of(dInternal_Sum, dInternal_Count))
+        oWriter.WriteLine("'Average Mass A:'," & Average_Of(dMass_Sum_A, dMass_Count_A))
+        oWriter.WriteLine("'Average Mass B:'," & Average_Of(dMass_Sum_B, dMass_Count_B))
+        oWriter.WriteLine("'Average Vac A:'," & Average_Of(dVac_Sum_A, dVac_Count_A))
+        oWriter.WriteLine("'Average Vac B:'," & Average_Of(dVac_Sum_B, dVac_Count_B))
+        oWriter.WriteLine("'Average Delta P:'," & Average_Of(dDel_P_Sum, dDel_P_Count))
+        oWriter.WriteLine("'Average Baro:'," & Average_Of(dBaro_Sum, dBaro_Count))
+        oWriter.WriteLine("'Average Ext Flow:'," & Average_Of(dExt_Flow_Sum, dExt_Flow_Count))
+        ' Moisture is summed as read: whole numbers from Modbus, hundredths from the analog input.
+        If InStr(Gs_Profile(82), "External") And Gs_Profile(84) = "Modbus" Then
+            oWriter.WriteLine("'Average Moisture:'," & Average_Of(dExt_Moisture_Sum, dExt_Moisture_Count))
+        Else
+            oWriter.WriteLine("'Average Moisture:'," & Average_Of(dExt_Moisture_Sum / 100.0, dExt_Moisture_Count))
+        End If
+        oWriter.WriteLine("'Total Volume A:'," & Format4Three(dTotal_Vol_A * Gd_Export_Gamma_A))
+        oWriter.WriteLine("'Total Volume B:'," & Format4Three(dTotal_Vol_B * Gd_Export_Gamma_B))
+        If Gb_Export_Gamma_Err_A = False Then oWriter.WriteLine("'Total Standard Volume A:'," & Format4Three(dTotal_Std_Vol_A))
+        If Gb_Export_Gamma_Err_B = False Then oWriter.WriteLine("'Total Standard Volume B:'," & Format4Three(dTotal_Std_Vol_B))
+        oWriter.Close()
+
+        ' Copies the _Temp file into sFileName and appends the validation string.
+        Add_Validation_String(sFileName, "CSV_File")
+        Set_CPU_to_Auto_Mode()
+        Gs_Msg2 = ""
+        Gs_Msg = ""
+    End Sub
+
+    ''' <summary>
+    ''' Date and time of the record Par_SD_RAM_Data2 parsed last: Gi_Inbound(20) = year * 100 +
+    ''' day, (21) = month * 100 + hour, (22) = minute * 100 + second; written mm/dd/yy,hh:mm:ss.
+    ''' </summary>
+    Function Record_Time_Stamp() As String
+        Return Format(Gi_Inbound(21) \ 100, "00") & "/" & Format(Gi_Inbound(20) Mod 100, "00") & "/" & Format(Gi_Inbound(20) \ 100, "00") & "," & _
+               Format(Gi_Inbound(21) Mod 100, "00") & ":" & Format(Gi_Inbound(22) \ 100, "00") & ":" & Format(Gi_Inbound(22) Mod 100, "00")
+    End Function
+
+    Function Average_Of(ByVal dSum As Double, ByVal dCount As Double) As String
+        If dCount = 0 Then Return "-"
+        Return Format4Two(dSum / dCount)
+    End Function
 
 End Class

@@ -262,6 +262,8 @@ Partial Public Class Sample4
     ''' that drives the tick handler above.
     ''' </summary>
     Private Sub Button_Return_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Return.Click
+        ' The read-only view ends here, so the next wizard visit can edit again.
+        Gb_Alarm_View_Only = False
         Dispose()
     End Sub
 
