@@ -280,10 +280,10 @@ Public Class Test_Paused
             bTesting_With_Pause_Options = True
         End If
 
-        If Get_Member(Gs_Profile(44), 4) = "Pause Test" Then 'ALL OTHER CASES
+        If Get_Member(Gs_Profile(44), 3) = "Pause Test" Then 'ALL OTHER CASES
             bTesting_With_Pause_Options = True
         End If
-        If Get_Member(Gs_Profile(45), 4) = "Pause Test" Then 'ALL OTHER CASES
+        If Get_Member(Gs_Profile(45), 3) = "Pause Test" Then 'ALL OTHER CASES
             bTesting_With_Pause_Options = True
         End If
         If Get_Member(Gs_Profile(46), 4) = "Pause Test" Then 'ALL OTHER CASES
@@ -292,7 +292,7 @@ Public Class Test_Paused
         If Get_Member(Gs_Profile(47), 4) = "Pause Test" Then 'ALL OTHER CASES
             bTesting_With_Pause_Options = True
         End If
-        If Get_Member(Gs_Profile(48), 4) = "Pause Test" Then 'ALL OTHER CASES
+        If Get_Member(Gs_Profile(48), 5) = "Pause Test" Then 'ALL OTHER CASES
             bTesting_With_Pause_Options = True
         End If
         If Get_Member(Gs_Profile(49), 4) = "Pause Test" Then 'ALL OTHER CASES

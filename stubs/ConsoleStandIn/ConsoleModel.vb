@@ -358,7 +358,7 @@ Public Class ConsoleModel
             mSectors(key) = sector
         End If
         Array.Copy(rec, 0, sector, (mRecordCount Mod RECORDS_PER_SECTOR) * RECORD_SIZE, RECORD_SIZE)
-        SetBlockChecksum(sector, False)
+        SetBlockChecksum(sector, True)
         mRecordCount += 1
         Dim nameBlock As Byte() = Nothing
         If mSectors.TryGetValue(base, nameBlock) Then SetDirectorySize(nameBlock, mRecordCount)
