@@ -3,7 +3,7 @@
 #   stubs/start.sh xc6000|upload [tcp|usb]
 # Builds what is missing, prepares the working folder run/<program> with the config file under
 # the flat name the program opens, starts the stand-in on 127.0.0.1:$STANDIN_PORT (set-up menu on
-# 9999) and on COM7 (socat pseudo-terminal, --stdio), for xc6000 also a reference flow meter on
+# 9999 for the uploader) and on COM7 (socat pseudo-terminal, --stdio), for xc6000 also a reference flow meter on
 # COM8, then runs the program with mono (under xvfb-run when DISPLAY is unset). The stand-ins
 # stop when the program exits; their log is run/<program>/standin.log.
 set -e
@@ -71,7 +71,9 @@ trap stop_standins EXIT
 trap 'exit 143' INT TERM
 
 : > standin.log
-mono "$STANDIN" --tcp "$PORT" --setup-port 9999 2>>standin.log &
+SETUP_PORT=9999
+[ "$PROGRAM" = upload ] || SETUP_PORT=0
+mono "$STANDIN" --tcp "$PORT" --setup-port "$SETUP_PORT" 2>>standin.log &
 PIDS+=($!)
 rm -f COM7 COM8
 socat PTY,link=COM7,raw,echo=0 EXEC:"mono $STANDIN --stdio" 2>>standin.log &

@@ -48,7 +48,7 @@ Partial Class Form1
         Me.FlowLayoutPanel1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Button_Monitor, Me.Button_Test_Setup, Me.Button_Load_Profile, Me.Button_Save_Profile, Me.Button_Export_Data, Me.Button_Verify_Cartridges, Me.Button_Set_Probe, Me.Button_Pre_Leak_Test, Me.Button_Mass_Flow_Cal, Me.Button_Utilities, Me.Button_Stat, Me.Button_Help, Me.Button_Exit})
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(12, 12)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
-        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(492, 246)
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(492, 300)
         Me.Button_Monitor.Size = New System.Drawing.Size(156, 54)
         Me.Button_Monitor.Text = "Monitor"
         Me.Button_Test_Setup.Size = New System.Drawing.Size(156, 54)
@@ -78,13 +78,13 @@ Partial Class Form1
         '
         'Label_Status
         '
-        Me.Label_Status.Location = New System.Drawing.Point(12, 264)
+        Me.Label_Status.Location = New System.Drawing.Point(12, 318)
         Me.Label_Status.Name = "Label_Status"
         Me.Label_Status.Size = New System.Drawing.Size(492, 22)
         '
         'Form1
         '
-        Me.ClientSize = New System.Drawing.Size(516, 294)
+        Me.ClientSize = New System.Drawing.Size(516, 348)
         Me.Controls.Add(Me.FlowLayoutPanel1)
         Me.Controls.Add(Me.Label_Status)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
