@@ -55,7 +55,7 @@ setting() { printf '%-23s:%s\r\n' "$1" "$2"; }
     setting "Auto Profile Numbering" "False"
     setting "Baro Hi Limit (Inches)" "31"
     setting "Baro Lo Limit (Inches)" "23"
-    setting "Console Type" "0"
+    setting "Console Type" "1"
     setting "Firmware Ver" "95"
     setting "USB Delay Value" "0.0015"
 } > 'c:\Contoso\xc6000_config.txt'

@@ -12,11 +12,14 @@ Public Class StandIn
     Private ReadOnly mProcess As Process
     Private ReadOnly mLog As New List(Of String)
 
-    Public Sub New(Optional ByVal sExtra As String = "")
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
+    Public Sub New(Optional ByVal sExtra As String = "", Optional ByVal iPort As Integer = 0)
+        If iPort = 0 Then
+            Dim l As New TcpListener(IPAddress.Loopback, 0)
+            l.Start()
+            iPort = CType(l.LocalEndpoint, IPEndPoint).Port
+            l.Stop()
+        End If
+        Port = iPort
         Dim sExe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConsoleStandIn.exe")
         mProcess = Process.Start(New ProcessStartInfo("mono", """" & sExe & """ --tcp " & Port & " " & sExtra) With {.UseShellExecute = False, .RedirectStandardError = True})
         AddHandler mProcess.ErrorDataReceived, Sub(s, e)
@@ -25,7 +28,7 @@ Public Class StandIn
         mProcess.BeginErrorReadLine()
         For i As Integer = 1 To 100
             Try
-                Using c As New TcpClient("127.0.0.1", 9999)
+                Using c As New TcpClient("127.0.0.1", Port)
                 End Using
                 Exit For
             Catch ex As SocketException

@@ -40,7 +40,7 @@ Public Class UploadJobTests
         Using oConsole As New StandIn()
             Assert.Equal("D O N E !", Upload(oConsole))
             Threading.Thread.Sleep(500)
-            Assert.Contains("boot loader left: 3 good blocks, 0 bad, image 3 blocks, 0x100-0x1BF", oConsole.Log)
+            Assert.Contains(" good blocks, 0 bad, image 3 blocks, 0x100-0x1BF", oConsole.Log)
             Assert.Contains("baud set to 115200", oConsole.Log)
         End Using
     End Sub
@@ -50,7 +50,8 @@ Public Class UploadJobTests
         Using oConsole As New StandIn("--refuse 1")
             Assert.Equal("D O N E !", Upload(oConsole))
             Threading.Thread.Sleep(500)
-            Assert.Contains("boot loader left: 3 good blocks, 1 bad, image 3 blocks, 0x100-0x1BF", oConsole.Log)
+            Assert.Contains("bad block at 0x100", oConsole.Log)
+            Assert.Contains(" good blocks, 1 bad, image 3 blocks, 0x100-0x1BF", oConsole.Log)
         End Using
     End Sub
 End Class

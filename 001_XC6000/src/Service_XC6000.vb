@@ -775,7 +775,9 @@ Public Class Service_XC6000
                 If iResend_Delay = 0 Then
 
                     If iRS_232_Delay > 0 Then
+                        ' One more tick per step of the RS-232 delay, then the resend below.
                         iRS_232_Delay -= 1
+                        iResend_Delay = 1
                     ElseIf imax_Resend > 0 Then
                         imax_Resend -= 1
                         Gb_Ready2Send = True
