@@ -16,10 +16,17 @@ Public Class Form1
         moPort.Open(iPort, lBaud, 8, Rs232.DataParity.Parity_None, Rs232.DataStopBit.StopBit_1, 65535)
     End Sub
 
+    ''' <summary>
+    ''' All waiting characters, "" when none or when the port has gone (a USB adapter pulled).
+    ''' </summary>
     Public Function Read_COMM() As String
-        If moPort.InBufferCount = 0 Then Return ""
-        moPort.Read(moPort.InBufferCount)
-        Return moPort.InputStreamString
+        Try
+            If moPort.InBufferCount = 0 Then Return ""
+            moPort.Read(moPort.InBufferCount)
+            Return moPort.InputStreamString
+        Catch ex As Exception
+            Return ""
+        End Try
     End Function
 
     Public Sub Write_COMM(ByVal sTemp As String)
