@@ -150,9 +150,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button_Test_Setup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Test_Setup.Click
-        Dim frm As New Sample1
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+        Show_Dialog(New Sample1)
     End Sub
 
     Private Sub Button_Load_Profile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Load_Profile.Click
@@ -160,14 +158,17 @@ Public Class Form1
     End Sub
 
     Private Sub Button_Save_Profile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save_Profile.Click
-        Dim frm As New Rename_Profile_Option
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+        Show_Dialog(New Rename_Profile_Option)
         Show_Mem_Slots(3)
     End Sub
 
     Private Sub Button_Export_Data_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Export_Data.Click
         Show_Mem_Slots(2)
+    End Sub
+
+    Sub Show_Dialog(ByVal frm As Form)
+        frm.StartPosition = FormStartPosition.CenterScreen
+        frm.ShowDialog()
     End Sub
 
     Sub Show_Mem_Slots(ByVal iState As Integer)
@@ -179,28 +180,20 @@ Public Class Form1
 
     Private Sub Button_Verify_Cartridges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Verify_Cartridges.Click
         Gs_Verify_Cartridges = 0
-        Dim frm As New Verify_Cartridges
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+        Show_Dialog(New Verify_Cartridges)
     End Sub
 
     Private Sub Button_Set_Probe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Set_Probe.Click
-        Dim frm As New Set_Probe
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+        Show_Dialog(New Set_Probe)
     End Sub
 
     Private Sub Button_Pre_Leak_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Leak_Test.Click
         Gb_LeakTestScreen_Mode_Preleakcheck = True
-        Dim frm As New Leak_Test
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+        Show_Dialog(New Leak_Test)
     End Sub
 
     Private Sub Button_Mass_Flow_Cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Mass_Flow_Cal.Click
-        Dim frm As New Calibrate_MF
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+        Show_Dialog(New Calibrate_MF)
     End Sub
 
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
