@@ -627,8 +627,10 @@ Public Class Adjust
             End If
         End If
 
-        ' Cleared before Dispose so the rest of the program treats this screen as closed.
+        ' Cleared before Dispose so the rest of the program treats this screen as closed. Close
+        ' first ends ShowDialog, so under Mono the monitor gets its input back.
         Gb_Adjust_Screen_Active = False
+        Me.Close()
         Me.Dispose()
         Monitor.Focus()
     End Sub

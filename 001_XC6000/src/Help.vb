@@ -20,6 +20,8 @@ Public Class Help
     Dim sVer As String
 
     Private Sub Button_Close_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Close.Click
+        ' Close first ends ShowDialog, so under Mono the screen below gets its input back.
+        Me.Close()
         Me.Dispose()
     End Sub
     ''' <summary>
@@ -200,7 +202,8 @@ Public Class Help
             End If
             If sTemp = "EOF" Then Exit Do
 
-            Backup_Help_file.Write(sTemp & vbCrLf)
+            ' The raw line keeps the Chr(248) markers; sTemp has them turned into line breaks.
+            Backup_Help_file.Write(sRead_Line & vbCrLf)
         Loop ' Not EndOfStream Loop
         sTemp = Get_Record(CLOSE_)
         If sTemp = "!OK" Then
@@ -230,7 +233,7 @@ Public Class Help
             ' Every record starting with Gs_Help is left out, so the edited entry replaces them
             ' all.
             If Strings.Left(sTemp, Len(Gs_Help)) <> Gs_Help Then
-                HelpFile_Temp.Write(sTemp & vbCrLf)
+                HelpFile_Temp.Write(sRead_Line & vbCrLf)
             End If
         Loop ' Not EndOfStream Loop
         sTemp = Get_Record(CLOSE_)
@@ -277,6 +280,7 @@ Public Class Help
             MsgBox("[Saving] Unable to close (" & Gs_Help_File & ") (2nd round)")
         End Try
 
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

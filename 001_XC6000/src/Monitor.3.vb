@@ -412,6 +412,7 @@ Partial Public Class Monitor
                 Gb_Monitor_Active = False
                 Me.Dispose(True)
                 Gb_Monitor_Scr_Active = False
+                Gb_Monitor_View_ONLY = False ' the Utilities view ends with this screen
                 ' Send focus back to Form1.
                 Form1.Focus()
             End If
@@ -420,6 +421,7 @@ Partial Public Class Monitor
             Me.Dispose(True)
             Gi_Update_Main_Screen = 3
             Gb_Monitor_Scr_Active = False
+            Gb_Monitor_View_ONLY = False
             ' Send focus back to Form1.
             Form1.Focus()
         End If

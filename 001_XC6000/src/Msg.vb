@@ -86,6 +86,8 @@ Public Class Msg
         Gs_Msg2 = ""
         Gi_Button_Delay = 0
         Gb_Msg_Closed = True
+        ' Close first ends a ShowDialog, so under Mono the caller gets its input back.
+        Me.Close()
         Me.Dispose(True)
     End Sub
 
@@ -97,6 +99,7 @@ Public Class Msg
         If Gs_Msg = "" Then  '7/9/04                 Closes the form briefly after <br> msg.
             Gs_Message_Progress = ""
             Gb_Msg_Closed = True
+            Me.Close()
             Me.Dispose(True)
             Me.Refresh() '2/7/06
 

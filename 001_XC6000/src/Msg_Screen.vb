@@ -16,6 +16,8 @@ Public Class Msg_Screen
 
         ' Closing resets Gi_Button_Delay to 0, as the OK button on Msg does.
         Gi_Button_Delay = 0
+        ' Close first ends ShowDialog, so under Mono the caller gets its input back.
+        Me.Close()
         Me.Dispose(True)
     End Sub
 End Class

@@ -313,8 +313,10 @@ Public Class Test_Paused
     Private Sub Close_Window()
         Gb_Pause_Screen_Active = False
         Gi_Skip_Pause_Form_Delay = 15
-        ' Dispose rather than Close also disposes the components container, which stops Timer1 and
-        ' Timer2, so no tick runs after this window goes away.
+        ' Close ends ShowDialog and gives the caller back its input (under Mono a bare Dispose
+        ' leaves the caller disabled). Dispose then also disposes the components container, which
+        ' stops Timer1 and Timer2, so no tick runs after this window goes away.
+        Me.Close()
         Me.Dispose()
     End Sub
 

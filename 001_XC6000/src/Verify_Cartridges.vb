@@ -184,8 +184,11 @@ Public Class Verify_Cartridges
                     TextBox_Vol_B_Start.Text = "0"
                 End If
 
+                ' The IDs accepted before the test are shown, locked; Accept still checks them.
                 Label_Cartridge.Text = "Cartridge IDs"
                 Label_Cartridge.Enabled = False
+                TextBox_A.Text = gs_Profile(40)
+                TextBox_B.Text = gs_Profile(41)
                 TextBox_A.Enabled = False
                 TextBox_B.Enabled = False
 
@@ -302,7 +305,8 @@ Public Class Verify_Cartridges
 
             Gb_First_into_Monitor_Scr = True
             ' Gs_Verify_Cartridges stays 0, so the post-test block below does not run after this
-            ' Dispose.
+            ' Dispose. Close first ends ShowDialog, so under Mono the caller gets its input back.
+            Me.Close()
             Me.Dispose()
             Form1.Focus()
 
@@ -357,6 +361,7 @@ Public Class Verify_Cartridges
             End If
 
             Gs_Verify_Cartridges = 1
+            Me.Close()
             Me.Dispose()
             Form1.Focus()
             Exit Sub

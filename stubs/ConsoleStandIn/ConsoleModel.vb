@@ -12,6 +12,7 @@ Public Class ConsoleModel
     Private Const CAL_SNAPSHOT_SECTOR As Integer = 26   ' calibration copied here at test start
     Private Const RECORD_SECONDS As Integer = 5         ' one data record per 5 s of running
     Private Const AMBIENT As Double = 70.0              ' °F
+    Private Const HIGH_VACUUM As Double = 10.0          ' inHg
     Public Const FIRMWARE_VERSION As String = "00095"
 
     ' Sensor scales (ADC counts); the default calibration block is built on the same scales.
@@ -138,9 +139,9 @@ Public Class ConsoleModel
                 Case 32, 34 : mValve((id - 32) \ 2) = Clamp(v) : mManual = True
                 Case 37
                     If mRunState = 2 OrElse mRunState = 3 Then FinishTest()
-                Case 38
-                    mMacRelay = data.StartsWith("1")
-                    mFlowRelay = data.Length > 1 AndAlso data(1) = "1"c
+                Case 38                                             ' flow relay, then MAC relay
+                    mFlowRelay = data.StartsWith("1")
+                    mMacRelay = data.Length > 1 AndAlso data(1) = "1"c
                 Case 41
                     mValve(0) = If((v And 1) <> 0, 1000, 0)
                     mValve(1) = If((v And 2) <> 0, 1000, 0)
@@ -164,8 +165,12 @@ Public Class ConsoleModel
                     mDgmStart(start) = v \ 10000
                     mDgmStart(start + 1) = v Mod 10000
                 Case 51 : mDurationMin = v
-                Case 52 : mFlowType = 1 - mFlowType
-                Case 53 : mOverride = v Mod 100000
+                Case 52 : mFlowType = 1 - mFlowType                ' proportional override on/off
+                Case 53                                             ' "1"/"0" per alarm, flow tolerance first
+                    mOverride = 0
+                    For Each c As Char In data.Trim()
+                        mOverride = mOverride * 2 + If(c = "1"c, 1, 0)
+                    Next
                 Case 54
                     mDeltaPZero = DELTAP_ZERO_ADC
                     Return "00000"
@@ -237,6 +242,8 @@ Public Class ConsoleModel
             mFlow(s) += (flow - mFlow(s)) * k
             mVac(s) += (vac - mVac(s)) * k
             If mRunState = 3 Then mVacMax(s) = Math.Max(mVacMax(s), mVac(s))
+            ' High vacuum alarm (A bit 7, B bit 6), latched until ".Clr.Alm", unless overridden.
+            If mRunState = 3 AndAlso mVac(s) > HIGH_VACUUM AndAlso (mOverride And 32) = 0 Then mAlarm = mAlarm Or (128 >> s)
             mDgm(s) += mFlow(s) / 30.0 * dt                 ' 0.5 cc a quad
         Next
         ' Heaters (probe 1, trap 6) move toward set + bias; the chiller cools while running.
@@ -398,9 +405,9 @@ Public Class ConsoleModel
         If mRunState = 0 Then remain = 0
         w(28) = remain \ 3600 : w(29) = remain Mod 3600
         w(31) = mDeltaPZero
-        w(38) = mFlowType * 1000 + If(mRecordCount > 0 AndAlso mRunState <> 0, 1, 0)
+        w(38) = If(mRecordCount > 0 AndAlso mRunState <> 0, 1, 0)
         w(39) = mRecordCount Mod 100000
-        w(40) = Math.Max(0, mTargetFlow + SignedWord(mFlowAdjust))
+        w(40) = mTargetFlow                                        ' moving target; word 47 adds the adjustment
         w(44) = mSetTemp : w(45) = mBias : w(46) = mSetTemp + SignedWord(mBias)
         w(47) = mFlowAdjust
         If mRunState <> 0 Then
@@ -413,7 +420,7 @@ Public Class ConsoleModel
         For i As Integer = 0 To 3 : w(60 + i) = mDgmStart(i) : Next
         w(64) = If(mHeaterOn AndAlso mTemp(1) < w(46), 100, If(mHeaterOn, 20, 0))
         w(65) = If(mHeaterOn AndAlso mTemp(6) < w(46), 100, If(mHeaterOn, 20, 0))
-        w(67) = mOverride
+        w(67) = mOverride + mFlowType * 4096                       ' above 4095: proportional override
         Dim run As Integer = CInt(mRunSeconds)
         w(69) = run \ 10000 : w(70) = run Mod 10000
         w(73) = mPauseBits And 255
