@@ -145,7 +145,13 @@ Public Class MonitorTests
     Public Sub MonitorRunPauseResumeEndAndReopen()
         Using s As New XC6000Session(), a As New Answerer()
             Try
+                ' End Test with no run: the screen just closes, and opens again.
+                Dim m0 As Monitor = OpenMonitor(Of Monitor)(s)
+                Click(m0.Button_End_Run)
+                Assert.True(m0.IsDisposed)
+                Assert.False(Gb_Monitor_Active)
                 Dim m As Monitor = OpenMonitor(Of Monitor)(s)
+                Assert.NotSame(m0, m)
                 Click(m.Button_Run)
                 WaitState(3)
                 Click(m.Button_Run)                                 ' Pause, confirmed Yes
