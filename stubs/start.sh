@@ -88,5 +88,5 @@ sleep 1
 RUN=(mono "$EXE")
 [ -n "$DISPLAY" ] || RUN=(xvfb-run -a "${RUN[@]}")
 set +e
-LANG=C.UTF-8 LD_PRELOAD="$NATIVE/libtiocm_shim.so" LD_LIBRARY_PATH="$NATIVE" "${RUN[@]}"
+FONTCONFIG_FILE="$ROOT/stubs/fonts.conf" LANG=C.UTF-8 LD_PRELOAD="$NATIVE/libtiocm_shim.so" LD_LIBRARY_PATH="$NATIVE" "${RUN[@]}"
 exit $?
