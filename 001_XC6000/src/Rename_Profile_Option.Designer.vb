@@ -5,6 +5,9 @@ Partial Class Rename_Profile_Option
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Closed by Dispose while modal, Mono re-enables the forms ShowDialog disabled only when
+        ' the form has a DialogResult.
+        If disposing And Modal Then DialogResult = DialogResult.Cancel
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If

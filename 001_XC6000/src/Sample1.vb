@@ -21,12 +21,14 @@ Public Class Sample1
         'Save the data
         Call SaveInfo()
 
-        ' The next screen is created before this one is disposed. ShowDialog then blocks inside
-        ' this handler until Sample2 closes.
+        ' This screen is hidden, not disposed, before the next one shows: under Mono disposing a
+        ' modal form ends the next dialog at once. ShowDialog then blocks inside this handler
+        ' until Sample2 closes, and this screen is disposed after it.
         Dim ScreenObj As New Sample2                                 'New Screen
         ScreenObj.StartPosition = FormStartPosition.CenterScreen        ' center screen
-        Dispose(True)                                                  'Get rid of current screen
+        Me.Hide()                                                  'Hide current screen (disposed below)
         ScreenObj.ShowDialog()                                           'Display new screen
+        Me.Dispose(True)
     End Sub
     ''' <summary>
     ''' Copies the twelve text boxes into Gs_Profile slots 11 through 22. The slot order here must
@@ -138,9 +140,10 @@ Public Class Sample1
         Call SaveInfo()
 
         Dim ScreenObj As New Sample5                                 'New Screen
-        Dispose(True)                                               'Get rid of current screen
+        Me.Hide()                                               'Hide current screen (disposed below)
         ScreenObj.StartPosition = FormStartPosition.CenterScreen        ' center screen
         ScreenObj.ShowDialog()                                           'Display new screen
+        Me.Dispose(True)
 
     End Sub
 
@@ -156,8 +159,9 @@ Public Class Sample1
 
         Dim ScreenObj As New Sample4                                 'New Screen
         ScreenObj.StartPosition = FormStartPosition.CenterScreen        ' center screen
-        Dispose(True)                                               'Get rid of current screen
+        Me.Hide()                                               'Hide current screen (disposed below)
         ScreenObj.ShowDialog()                                           'Display new screen
+        Me.Dispose(True)
 
     End Sub
     ''' <summary>

@@ -15,10 +15,12 @@ Public Class Sample2
             SaveInfo()                         'save contents of screen into Profile before going to next screen.
             Dim Info3_Stack As New Sample3
             Info3_Stack.StartPosition = FormStartPosition.CenterScreen
-            ' This form is disposed before the next page opens. ShowDialog then blocks, so this
-            ' handler does not return until Sample3 closes.
-            Me.Dispose(True)
+            ' This form is hidden before the next page opens (disposing it first ends the next
+            ' dialog at once under Mono). ShowDialog then blocks, so this handler does not return
+            ' until Sample3 closes; the form is disposed then.
+            Me.Hide()
             Info3_Stack.ShowDialog()
+            Me.Dispose(True)
         End If
     End Sub
 
@@ -61,8 +63,9 @@ Public Class Sample2
             SaveInfo()                         'save contents of screen into Profile before going to next screen.
             Dim Info1_Sample As New Sample1
             Info1_Sample.StartPosition = FormStartPosition.CenterScreen
-            Me.Dispose(True)
+            Me.Hide()
             Info1_Sample.ShowDialog()
+            Me.Dispose(True)
         End If
     End Sub
 

@@ -25,9 +25,11 @@ Partial Class Sample3
         Dim NewForm As New XC6000.Sample4
         NewForm.StartPosition = FormStartPosition.CenterScreen
         ' SaveInfo must run before Dispose, because it reads the text of this form's controls. The
-        ' next screen is shown modally only after this one is torn down.
-        Me.Dispose(True)
+        ' next screen is shown modally once this one is hidden, and this one is torn down when it
+        ' closes (disposed first, a modal form ends the next dialog at once under Mono).
+        Me.Hide()
         NewForm.ShowDialog()
+        Me.Dispose(True)
 
     End Sub
     Public Sub SaveInfo()
@@ -63,8 +65,9 @@ Partial Class Sample3
         Gb_Keep_Trap_ID = True
         Dim NewForm As New XC6000.Sample2
         NewForm.StartPosition = FormStartPosition.CenterScreen
-        Me.Dispose(True)
+        Me.Hide()
         NewForm.ShowDialog()
+        Me.Dispose(True)
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click

@@ -583,8 +583,9 @@ Partial Public Class Sample4
         SaveInfo()
         Dim NewForm As New XC6000.Sample5
         NewForm.StartPosition = FormStartPosition.CenterScreen
-        Me.Dispose(True)
+        Me.Hide()
         NewForm.ShowDialog()
+        Me.Dispose(True)
     End Sub
 
     Private Sub BtnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrev.Click
@@ -593,8 +594,9 @@ Partial Public Class Sample4
         SaveInfo()
         Dim NewForm As New XC6000.Sample3
         NewForm.StartPosition = FormStartPosition.CenterScreen
-        Me.Dispose(True)
+        Me.Hide()
         NewForm.ShowDialog()
+        Me.Dispose(True)
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click

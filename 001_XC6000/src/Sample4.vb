@@ -115,6 +115,9 @@ Partial Public Class Sample4
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Closed by Dispose while modal, Mono re-enables the forms ShowDialog disabled only when
+        ' the form has a DialogResult.
+        If disposing And Modal Then DialogResult = DialogResult.Cancel
         ' Disposing is True only on an explicit Dispose call; from the finalizer it is False, and
         ' other managed objects must not be touched then.
         If disposing Then

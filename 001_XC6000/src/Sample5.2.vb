@@ -158,12 +158,14 @@ Partial Public Class Sample5
         Frm = New Sample6
         Frm.StartPosition = FormStartPosition.CenterScreen
 
-        ' This step is disposed before the next one opens, so only one wizard step is on screen at
-        ' a time.
-        Me.Dispose(True)
+        ' This step is hidden before the next one opens, so only one wizard step is on screen at
+        ' a time; it is disposed when the next one closes (disposed first, it would end the next
+        ' dialog at once under Mono).
+        Me.Hide()
         ' ShowDialog blocks here until the next step closes, so this handler returns only after
         ' that step ends.
         Frm.ShowDialog()
+        Me.Dispose(True)
 
 
     End Sub
@@ -414,8 +416,9 @@ Partial Public Class Sample5
         SaveInfo()
         Dim Frm As New Sample4
         Frm.StartPosition = FormStartPosition.CenterScreen
-        Me.Dispose(True)
+        Me.Hide()
         Frm.ShowDialog()
+        Me.Dispose(True)
 
     End Sub
     '==============================================================================================================================

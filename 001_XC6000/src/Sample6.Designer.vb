@@ -5,6 +5,9 @@ Partial Class Sample6
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Closed by Dispose while modal, Mono re-enables the forms ShowDialog disabled only when
+        ' the form has a DialogResult.
+        If disposing And Modal Then DialogResult = DialogResult.Cancel
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
@@ -327,10 +330,10 @@ Partial Class Sample6
         '
         Me.Button_Help.BackColor = System.Drawing.Color.Honeydew
         Me.Button_Help.ForeColor = System.Drawing.Color.Black
-        Me.Button_Help.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button_Help.Location = New System.Drawing.Point(691, 484)
+        Me.Button_Help.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button_Help.Location = New System.Drawing.Point(320, 512)
         Me.Button_Help.Name = "Button_Help"
-        Me.Button_Help.Size = New System.Drawing.Size(69, 22)
+        Me.Button_Help.Size = New System.Drawing.Size(90, 22)
         Me.Button_Help.TabIndex = 24
         Me.Button_Help.Text = "Help"
         Me.Button_Help.UseVisualStyleBackColor = False

@@ -123,8 +123,9 @@ Public Class Sample6
         SaveInfo()
         Dim NewForm As New XC6000.Sample5
         NewForm.StartPosition = FormStartPosition.CenterScreen
-        Me.Dispose(True)
+        Me.Hide()
         NewForm.ShowDialog()
+        Me.Dispose(True)
     End Sub
 
     Private Sub Button_MainMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MainMenu.Click

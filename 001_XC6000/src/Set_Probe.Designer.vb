@@ -3,6 +3,9 @@ Partial Public Class Set_Probe
 
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Closed by Dispose while modal, Mono re-enables the forms ShowDialog disabled only when
+        ' the form has a DialogResult.
+        If disposing And Modal Then DialogResult = DialogResult.Cancel
         If disposing Then
             If Not (components Is Nothing) Then
                 components.Dispose()
