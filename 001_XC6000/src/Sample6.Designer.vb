@@ -319,9 +319,9 @@ Partial Class Sample6
         '
         Me.Label_Profile.BackColor = System.Drawing.Color.Transparent
         Me.Label_Profile.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label_Profile.Location = New System.Drawing.Point(148, 472)
+        Me.Label_Profile.Location = New System.Drawing.Point(165, 468)
         Me.Label_Profile.Name = "Label_Profile"
-        Me.Label_Profile.Size = New System.Drawing.Size(526, 20)
+        Me.Label_Profile.Size = New System.Drawing.Size(526, 28)
         Me.Label_Profile.TabIndex = 23
         Me.Label_Profile.Text = "<None>"
         Me.Label_Profile.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

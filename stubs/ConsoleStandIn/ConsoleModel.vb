@@ -118,6 +118,7 @@ Public Class ConsoleModel
                 Case 21 : mSlot = Math.Max(0, Math.Min(99, v))
                 Case 22
                     If data.StartsWith("PC") Then
+                        If mRunState = 3 Then AppendEvent(6, "1000000000")
                         If mRunState = 3 OrElse mRunState = 2 Then mRunState = 2 : mPauseBits = mPauseBits Or 1
                     ElseIf v = 3 Then
                         If mRunState = 0 Then StartTest()
@@ -149,7 +150,7 @@ Public Class ConsoleModel
                 Case 44
                     If data.Contains("Cmd1") Then Reset()
                     If data.Contains("Cmd2") Then ClearRun()
-                Case 45 : mFlowAdjust = v
+                Case 45 : mFlowAdjust = v : AppendEvent(2, (v Mod 10000).ToString("0000"))
                 Case 46
                     If data.Length >= 8 Then
                         mValve(0) = Clamp(LeadingInt(data.Substring(0, 3)))
@@ -340,15 +341,32 @@ Public Class ConsoleModel
             Dim q As Long = CLng(mDgm(s))
             Put16(rec, 27 + 4 * s, CInt((q >> 16) And &HFFFF)) : Put16(rec, 29 + 4 * s, CInt(q And &HFFFF))
         Next
+        Put16(rec, 43, w(40))
+        rec(45) = CByte(mValve(0) \ 4) : rec(46) = CByte(mValve(1) \ 4)
+        Put16(rec, 47, mAlarm And &HFFFF)
+        StoreRecord(rec)
+    End Sub
+
+    ''' <summary>
+    ''' An event record as Mem_Slots' Get_* helpers read it: the type in the high nibble of byte 0,
+    ''' its text from byte 2 (2 flow adjust "nnnn", 6 pause flags, "1" first = manual), the stamp.
+    ''' </summary>
+    Private Sub AppendEvent(ByVal type As Integer, ByVal text As String)
+        If mRunState <> 2 AndAlso mRunState <> 3 Then Return
+        Dim rec(RECORD_SIZE - 1) As Byte
+        rec(0) = CByte(type << 4)
+        Encoding.ASCII.GetBytes(text).CopyTo(rec, 2)
+        StoreRecord(rec)
+    End Sub
+
+    ''' <summary>Stamps the record with the console clock and appends it to the running slot.</summary>
+    Private Sub StoreRecord(ByVal rec As Byte())
         Dim t As DateTime = ConsoleNow()                           ' packed stamp; the PC reads 4 bits of day
         Dim yy As Integer = t.Year Mod 100 And 63, dd As Integer = t.Day And 15
         rec(35) = CByte((yy << 2) Or (dd >> 2))
         rec(36) = CByte(((dd And 3) << 6) Or (t.Month << 1) Or (t.Hour >> 4))
         rec(37) = CByte(((t.Hour And 15) << 4) Or (t.Minute >> 2))
         rec(38) = CByte(((t.Minute And 3) << 6) Or t.Second)
-        Put16(rec, 43, w(40))
-        rec(45) = CByte(mValve(0) \ 4) : rec(46) = CByte(mValve(1) \ 4)
-        Put16(rec, 47, mAlarm And &HFFFF)
 
         Dim base As Integer = mRunSlot * 10000
         Dim key As Integer = base + FIRST_DATA_SECTOR + mRecordCount \ RECORDS_PER_SECTOR
