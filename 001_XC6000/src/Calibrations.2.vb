@@ -12,6 +12,10 @@ Partial Public Class Calibrations
         Label_Msg.Text = ""
 		CheckBox_Restore_TC_Only.Checked = False
 
+        ' Update_Local commits the pending DGM multiplier: it starts as the stored one, as
+        ' Calibrations2 seeds it, so a save from this screen alone keeps it.
+        Gd_DGM_Index_Multiplier_Temp = Gd_DGM_Index_Multiplier
+
 		'  If you are debugging, skip the warning message and use your free will....
 		If Gb_Console_Debug_Mode Then
 			TextBox_Protect.Text = "enable"

@@ -26,7 +26,8 @@ Partial Public Class Calibrations
     Private b_Saving As Boolean = False
     Private b_OneTime As Boolean = True
     Private b_OneTime_Temp_HI_Flow As Boolean = True
-    Private i_Valves_Action_Delay As Integer = 0
+    ' The valve-close boxes start disabled (designer) and unlock when this delay runs out.
+    Private i_Valves_Action_Delay As Integer = 20
     Private i_Password_Console_Serial_Delay As Integer = PW_DELAY
     Private i_Password_DGM_Serial_Delay As Integer = PW_DELAY
     Private i_Password_Gamma_Delay As Integer = PW_DELAY

@@ -647,11 +647,15 @@ Partial Public Class Calibrations2
     Private Sub Button_Return_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Return.Click
         ' The unsaved test reads Label_Msg, not b_Saved, so a change made since the last timer
         ' tick closes without the prompt.
+        ' Close ends the modal loop first: a modal form only disposed leaves the other forms
+        ' disabled under Mono.
         If Label_Msg.Visible Then
             If MsgBoxResult.Yes = MsgBox("Changes were not saved. Do you want to discard changes?", MsgBoxStyle.YesNo) Then
+                Me.Close()
                 Me.Dispose()
             End If
         Else
+            Me.Close()
             Me.Dispose()
         End If
     End Sub

@@ -386,10 +386,12 @@ Public Class ConsoleModel
         Next
         w(4) = DELTAP_ZERO_ADC : w(5) = BARO_ADC
         For i As Integer = 0 To 7 : w(8 + i) = TcAdc(mTemp(i)) : Next
-        Dim qa As Long = CLng(mDgm(0)), qb As Long = CLng(mDgm(1))
-        w(16) = CInt(qa Mod 10) * 1000 : w(17) = CInt((qa \ 10) Mod 100000)
-        w(18) = CInt(qb Mod 10) * 1000 : w(19) = CInt((qb \ 10) Mod 100000)
-        w(43) = CInt((qa \ 100000000) Mod 100) * 100 + CInt((qb \ 100000000) Mod 100)
+        ' DGM volume in liters as the PC reads it: w43 high digits * 10^8 + w17 * 10 + w16 / 1000,
+        ' so w16 holds the milliliters below 10 L (0.5 cc a quad).
+        Dim qa As Long = CLng(mDgm(0) / 2), qb As Long = CLng(mDgm(1) / 2)
+        w(16) = CInt(qa Mod 10000) : w(17) = CInt((qa \ 10000) Mod 100000)
+        w(18) = CInt(qb Mod 10000) : w(19) = CInt((qb \ 10000) Mod 100000)
+        w(43) = CInt((qa \ 100000000000L) Mod 100) * 100 + CInt((qb \ 100000000000L) Mod 100)
         Dim t As DateTime = ConsoleNow()
         w(20) = (t.Year Mod 100) * 100 + t.Month : w(21) = t.Day * 100 + t.Hour : w(22) = t.Minute * 100 + t.Second
         w(24) = mTargetFlow
@@ -522,9 +524,9 @@ Public Class ConsoleModel
         Next
         Dim vac As Integer() = {VacAdc(0), 0, VacAdc(20), 2000}   ' 89..96: ADC / inHg x100, A then B
         For i As Integer = 0 To 3 : vals(89 + i) = vac(i) : vals(93 + i) = vac(i) : Next
-        For p As Integer = 0 To 5                                  ' 97..120: mass-flow ADC and sccm
-            vals(97 + p) = FlowAdc(500 * p) : vals(103 + p) = 500 * p
-            vals(109 + p) = FlowAdc(500 * p) : vals(115 + p) = 500 * p
+        For p As Integer = 0 To 5                                  ' 97..120: mass-flow ADC and sccm at the
+            vals(97 + p) = FlowAdc(200 * p) : vals(103 + p) = 200 * p  ' screen's rows 0, 200 .. 1000 sccm
+            vals(109 + p) = FlowAdc(200 * p) : vals(115 + p) = 200 * p
         Next
         vals(121) = DELTAP_ZERO_ADC : vals(122) = 0 : vals(123) = DELTAP_ZERO_ADC - 2000 : vals(124) = 100
         vals(125) = BARO_ADC : vals(126) = 2992
