@@ -202,10 +202,15 @@ Partial Public Class Cal_Gas_Flow
 
         ' GetWindowDC covers the whole window, including the title bar and borders, so the copy
         ' uses Me.Width and Me.Height rather than the client size.
-        Dim hdcSource As IntPtr = GetWindowDC(Me.Handle)
-        BitBlt(hdcImage, 0, 0, Me.Width, Me.Height, hdcSource, 0, 0, SRCCOPY)
-        ' The device context must be released before the bitmap is used through GDI+ again.
-        m_Graphics.ReleaseHdc(hdcImage)
+        ' The device context is released even when the Windows calls fail (under Mono GetWindowDC
+        ' is missing): a Graphics finalized while its DC is out ends the program.
+        Try
+            Dim hdcSource As IntPtr = GetWindowDC(Me.Handle)
+            BitBlt(hdcImage, 0, 0, Me.Width, Me.Height, hdcSource, 0, 0, SRCCOPY)
+        Finally
+            ' The device context must be released before the bitmap is used through GDI+ again.
+            m_Graphics.ReleaseHdc(hdcImage)
+        End Try
 
         ' The bitmap 'm_PrintBitmap' now contains an image that represents the window painting.
         Return m_PrintBitmap

@@ -169,8 +169,10 @@ Partial Public Class Calibrate_MF
 
     Private Sub Exit_Mod()
 
-        ' The port is closed before the form is disposed.
+        ' The port is closed before the form is disposed. Close ends the modal loop first: a modal
+        ' form only disposed leaves the other forms disabled under Mono.
         USB.Close()
+        Close()
         Dispose()
     End Sub
 

@@ -120,25 +120,6 @@ Partial Public Class Calibrations
             Me.Refresh()
             Gb_Transfer_Gamma_Values = False
         End If
-        ' Calibrate_MF's Commit Changes wrote new mass-flow slots: refill the mass boxes from them
-        ' (the slot layout of Fill_in_Fields).
-        If Gb_Update_Mass_Flow_Values Then
-            For i As Integer = 0 To 5
-                mMF_A_ADC(i).Text = CStr(Gi_Calibrated_Values(97 + i))
-                mMF_A_Temp(i).Text = CStr(Gi_Calibrated_Values(103 + i))
-                mMF_B_ADC(i).Text = CStr(Gi_Calibrated_Values(109 + i))
-                mMF_B_Temp(i).Text = CStr(Gi_Calibrated_Values(115 + i))
-            Next i
-            For i As Integer = 6 To 10
-                mMF_A_ADC(i).Text = CStr(Gi_Calibrated_Values(134 + i))
-                mMF_A_Temp(i).Text = CStr(Gi_Calibrated_Values(139 + i))
-                mMF_B_ADC(i).Text = CStr(Gi_Calibrated_Values(144 + i))
-                mMF_B_Temp(i).Text = CStr(Gi_Calibrated_Values(149 + i))
-            Next i
-            NotSaved()
-            Me.Refresh()
-            Gb_Update_Mass_Flow_Values = False
-        End If
         If b_OneTime Then
             b_OneTime = False
             ' The title is set only when a user-assigned name exists, and only on the first pass.
@@ -179,6 +160,27 @@ Partial Public Class Calibrations
             SendBlock(Gi_Out_Command, Gs_OutData, True, "Calibration/Timer1_Tick")
             Call Fill_in_Fields()
             Label_Msg.Text = ""
+        End If
+
+        ' Calibrate_MF's Commit Changes wrote new mass-flow slots: refill the mass boxes from them
+        ' (the slot layout of Fill_in_Fields), after the first fill so that the mark stays when
+        ' this screen opens after the commit.
+        If Gb_Update_Mass_Flow_Values Then
+            For i As Integer = 0 To 5
+                mMF_A_ADC(i).Text = CStr(Gi_Calibrated_Values(97 + i))
+                mMF_A_Temp(i).Text = CStr(Gi_Calibrated_Values(103 + i))
+                mMF_B_ADC(i).Text = CStr(Gi_Calibrated_Values(109 + i))
+                mMF_B_Temp(i).Text = CStr(Gi_Calibrated_Values(115 + i))
+            Next i
+            For i As Integer = 6 To 10
+                mMF_A_ADC(i).Text = CStr(Gi_Calibrated_Values(134 + i))
+                mMF_A_Temp(i).Text = CStr(Gi_Calibrated_Values(139 + i))
+                mMF_B_ADC(i).Text = CStr(Gi_Calibrated_Values(144 + i))
+                mMF_B_Temp(i).Text = CStr(Gi_Calibrated_Values(149 + i))
+            Next i
+            NotSaved()
+            Me.Refresh()
+            Gb_Update_Mass_Flow_Values = False
         End If
 
         ' Live readings refresh only when the latest inbound block is type 1. Otherwise the boxes

@@ -540,12 +540,17 @@ Partial Public Class Calibrations
         Dim OutputBitmap As System.Drawing.Bitmap = New Bitmap(Me.Width, Me.Height, g)
         Dim BitmapGraphics As Graphics = Graphics.FromImage(OutputBitmap)
         hWndDestDC = BitmapGraphics.GetHdc
-        ' Get and initialize DC for the current form (window).
-        Dim hWndSrcDC As IntPtr = GetWindowDC(Me.Handle)
-        ' Blit image into target bitmap DC.
-        BitBlt(hWndDestDC, 0, 0, Me.Width, Me.Height, hWndSrcDC, 0, 0, &HCC0020)
-        ' Release the bitmap DC.
-        BitmapGraphics.ReleaseHdc(hWndDestDC)
+        ' The bitmap DC is released even when the Windows calls fail (under Mono GetWindowDC is
+        ' missing): a Graphics finalized while its DC is out ends the program.
+        Try
+            ' Get and initialize DC for the current form (window).
+            Dim hWndSrcDC As IntPtr = GetWindowDC(Me.Handle)
+            ' Blit image into target bitmap DC.
+            BitBlt(hWndDestDC, 0, 0, Me.Width, Me.Height, hWndSrcDC, 0, 0, &HCC0020)
+        Finally
+            ' Release the bitmap DC.
+            BitmapGraphics.ReleaseHdc(hWndDestDC)
+        End Try
         GetDecoratedFormImage = OutputBitmap
     End Function
     Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage

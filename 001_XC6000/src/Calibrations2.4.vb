@@ -340,9 +340,14 @@ Partial Public Class Calibrations2
         Dim dc1 As IntPtr = s.GetHdc
         ' The window DC covers border and caption, which is why the bitmap uses the outer Width
         ' and Height.
-        Dim dc2 As IntPtr = GetWindowDC(Me.Handle)
-        BitBlt(dc1, 0, 0, Me.Width, Me.Height, dc2, 0, 0, SRCCOPY)
-        s.ReleaseHdc(dc1)
+        ' The bitmap DC is released even when the Windows calls fail (under Mono GetWindowDC is
+        ' missing): a Graphics finalized while its DC is out ends the program.
+        Try
+            Dim dc2 As IntPtr = GetWindowDC(Me.Handle)
+            BitBlt(dc1, 0, 0, Me.Width, Me.Height, dc2, 0, 0, SRCCOPY)
+        Finally
+            s.ReleaseHdc(dc1)
+        End Try
 
         GetDecoratedFormImage = screensnap
 

@@ -131,13 +131,14 @@ Public Class Console_Stat
             TextBox1.Text = "Content is NOT the logs sector"
         End If
 
+        ' Stops the timer from overwriting the report (the stream goes on during the delay below)
+        ' and shows the Resume Update button.
+        bUpdate = False
         Write_Internal_Stat_2_File(TextBox1.Text)
 
 
         d.T100ms(10)
         d = Nothing
-        ' Stops the timer from overwriting the report and shows the Resume Update button.
-        bUpdate = False
         Call Set_CPU_to_Auto_Mode()
     End Sub
     Sub Write_Internal_Stat_2_File(ByVal sTemp As String)

@@ -240,6 +240,7 @@ Public Class Link
     Private ReadOnly mBuf As New StringBuilder                  ' received bytes as characters 0..255
     Private mAlive As Boolean = True
     Private mBinaryBusy As Boolean
+    Private mQuietUntil As DateTime                             ' no streaming for a moment after a RAM block
     Private mLargeBlock As List(Of Byte)
     Private mLastByte As DateTime = DateTime.Now
     Private mBootReady As Boolean                               ' "J" sent: 69-byte blocks follow
@@ -303,7 +304,7 @@ Public Class Link
                     mBootBlock = Nothing : Model.FirmwareBad += 1 : Send("N")
                 End If
             End SyncLock
-            If Not Model.BootMode AndAlso Not mBinaryBusy Then Send(Model.StreamBlock())
+            If Not Model.BootMode AndAlso Not mBinaryBusy AndAlso DateTime.Now >= mQuietUntil Then Send(Model.StreamBlock())
         Loop
     End Sub
 
@@ -389,6 +390,7 @@ Public Class Link
                 Dim n As Integer = ConsoleModel.LeadingInt(data)
                 Dim hex As New StringBuilder("1")
                 For Each b As Byte In Model.RamBlock(n) : hex.Append(b.ToString("X2")) : Next
+                mQuietUntil = DateTime.Now.AddSeconds(1)            ' the console reads the block, then streams again
                 Send(ConsoleModel.Block(hex.ToString(), "1"c))
                 Log(mName & ": RAM block " & n & " sent")
             Case 39, 40, 151
