@@ -5,6 +5,18 @@ Partial Class Calibrations
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'Form overrides dispose to clean up the component list (Timer1 stops with the screen).
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents TextBox_Mass_B As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_Mass_A As System.Windows.Forms.TextBox

@@ -89,20 +89,20 @@ Partial Public Class Calibrations
                     iCalibValue = CInt(TextBox_Vac_A_Lo_ADC.Text)
                 Case 2
                     ' Vacuum readings go out in hundredths of an inch of mercury, so 2.50 becomes
-                    ' 250.
-                    iCalibValue = CInt(CDbl(TextBox_Vac_A_Lo_inHg.Text) * 100 + 0.5)
+                    ' 250 and 1.25 becomes 125 (Int: CInt would round 125.5 to the even 126).
+                    iCalibValue = Int(CDbl(TextBox_Vac_A_Lo_inHg.Text) * 100 + 0.5)
                 Case 3
                     iCalibValue = CInt(TextBox_Vac_A_Hi_ADC.Text)
                 Case 4
-                    iCalibValue = CInt(CDbl(TextBox_Vac_A_Hi_inHg.Text) * 100 + 0.5)
+                    iCalibValue = Int(CDbl(TextBox_Vac_A_Hi_inHg.Text) * 100 + 0.5)
                 Case 5
                     iCalibValue = CInt(TextBox_Vac_B_Lo_ADC.Text)
                 Case 6
-                    iCalibValue = CInt(CDbl(TextBox_Vac_B_Lo_inHg.Text) * 100 + 0.5)
+                    iCalibValue = Int(CDbl(TextBox_Vac_B_Lo_inHg.Text) * 100 + 0.5)
                 Case 7
                     iCalibValue = CInt(TextBox_Vac_B_Hi_ADC.Text)
                 Case 8
-                    iCalibValue = CInt(CDbl(TextBox_Vac_B_Hi_inHg.Text) * 100 + 0.5)
+                    iCalibValue = Int(CDbl(TextBox_Vac_B_Hi_inHg.Text) * 100 + 0.5)
             End Select
             ' Vacuum points fill slots 89–96 in the order A low, A high, B low, B high, each as an
             ' ADC and inHg pair.
