@@ -234,6 +234,7 @@ Partial Public Class Leak_Test
             Gs_Leak_Test_Result_A = ""
             Gs_Leak_Test_Result_B = ""
             StopTests()
+            Me.Close() ' ends ShowDialog first; a dialog that only disposes itself leaves its owner disabled under Mono
             Me.Dispose(True)
         End If
     End Sub
@@ -466,6 +467,7 @@ Partial Public Class Leak_Test
                 ' Runs in both modes, so in post-leak mode auto mode is set twice.
                 Set_CPU_to_Auto_Mode()
                 Gb_LeakTest_Passed = True
+                Me.Close() ' ends ShowDialog first, as in Button_End_Click
                 Me.Dispose(True)
             End If
         End If

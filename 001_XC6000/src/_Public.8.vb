@@ -596,12 +596,13 @@ Partial Module _Public
 
             End If
 
-' Gs_Maintenance_Display is filled outside this routine, and this spins with DoEvents until it is
-' non-empty. There is no timeout; only Gb_End stops the wait, by ending the program.
+' Gs_In_Block_1024 is filled outside this routine (Gs_Maintenance_Display, which showed it, is
+' overwritten by the next streaming block), and this spins with DoEvents until it is non-empty.
+' There is no timeout; only Gb_End stops the wait, by ending the program.
 TryAgain:
             If Gb_End Then End
             Application.DoEvents()
-            s_Out = Gs_Maintenance_Display
+            s_Out = Gs_In_Block_1024
             If s_Out = "" Then GoTo TryAgain
 
             ' Drops the first character of the reply, which comes before the hex payload.

@@ -12,6 +12,7 @@ Public Class ConsoleModel
     Private Const CAL_SNAPSHOT_SECTOR As Integer = 26   ' calibration copied here at test start
     Private Const RECORD_SECONDS As Integer = 5         ' one data record per 5 s of running
     Private Const AMBIENT As Double = 70.0              ' °F
+    Private Const LEAK_CCM_PER_INHG As Double = 0.5     ' leak of a capped sample line
     Public Const FIRMWARE_VERSION As String = "00095"
 
     ' Sensor scales (ADC counts); the default calibration block is built on the same scales.
@@ -47,6 +48,7 @@ Public Class ConsoleModel
     Private mPump(1) As Integer
     Private mValve(1) As Integer
     Private mManual As Boolean
+    Private mCapped As Boolean              ' leak test (id 46): sample inlets capped
     Private mDgmFlowing As Boolean
     Private mTargetFlow As Integer = 1000
     Private mFlowAdjust As Integer
@@ -134,8 +136,8 @@ Public Class ConsoleModel
                     If data.StartsWith("7") Then mDgmFlowing = True
                     If data.StartsWith("8") Then mDgmFlowing = False
                     Return "00000"
-                Case 31, 33 : mPump((id - 31) \ 2) = Clamp(v) : mManual = True
-                Case 32, 34 : mValve((id - 32) \ 2) = Clamp(v) : mManual = True
+                Case 31, 33 : mPump((id - 31) \ 2) = Clamp(v) : mManual = True : mCapped = False
+                Case 32, 34 : mValve((id - 32) \ 2) = Clamp(v) : mManual = True : mCapped = False
                 Case 37
                     If mRunState = 2 OrElse mRunState = 3 Then FinishTest()
                 Case 38
@@ -144,7 +146,7 @@ Public Class ConsoleModel
                 Case 41
                     mValve(0) = If((v And 1) <> 0, 1000, 0)
                     mValve(1) = If((v And 2) <> 0, 1000, 0)
-                    mManual = True
+                    mManual = True : mCapped = False
                 Case 43 : mHeaterOn = Not mHeaterOn
                 Case 44
                     If data.Contains("Cmd1") Then Reset()
@@ -156,7 +158,7 @@ Public Class ConsoleModel
                         mValve(1) = Clamp(LeadingInt(data.Substring(3, 3)))
                         mPump(0) = If(data(6) = "1"c, 1000, 0)
                         mPump(1) = If(data(7) = "1"c, 1000, 0)
-                        mManual = True
+                        mManual = True : mCapped = True
                     End If
                 Case 47 : mAlarm = 0
                 Case 49, 50
@@ -186,7 +188,7 @@ Public Class ConsoleModel
     Private Sub Reset()
         ClearRun()
         mPump(0) = 0 : mPump(1) = 0 : mValve(0) = 0 : mValve(1) = 0
-        mManual = False : mDgmFlowing = False : mAlarm = 0 : mOverride = 0
+        mManual = False : mCapped = False : mDgmFlowing = False : mAlarm = 0 : mOverride = 0
     End Sub
 
     Private Sub ClearRun()
@@ -227,7 +229,11 @@ Public Class ConsoleModel
         Dim autoFlow As Boolean = mRunState = 3 OrElse mDgmFlowing
         For s As Integer = 0 To 1
             Dim flow As Double = 0, vac As Double = 0
-            If mManual Then
+            If mManual AndAlso mCapped Then
+                ' Capped inlet: the pump pulls the line down through the valve; the DGM sees the leak only.
+                vac = 20.0 * mPump(s) / 1000 * mValve(s) / 1000
+                flow = LEAK_CCM_PER_INHG * mVac(s)
+            ElseIf mManual Then
                 flow = 2500.0 * mPump(s) / 1000 * mValve(s) / 1000
                 vac = 20.0 * mPump(s) / 1000 * (1 - 0.7 * mValve(s) / 1000)
             ElseIf autoFlow Then
@@ -386,10 +392,11 @@ Public Class ConsoleModel
         Next
         w(4) = DELTAP_ZERO_ADC : w(5) = BARO_ADC
         For i As Integer = 0 To 7 : w(8 + i) = TcAdc(mTemp(i)) : Next
-        Dim qa As Long = CLng(mDgm(0)), qb As Long = CLng(mDgm(1))
-        w(16) = CInt(qa Mod 10) * 1000 : w(17) = CInt((qa \ 10) Mod 100000)
-        w(18) = CInt(qb Mod 10) * 1000 : w(19) = CInt((qb \ 10) Mod 100000)
-        w(43) = CInt((qa \ 100000000) Mod 100) * 100 + CInt((qb \ 100000000) Mod 100)
+        ' DGM volumes in mL (0.5 cc a quad): the PC reads litres as w43 hundreds * 10^8 + w17 * 10 + w16 / 1000.
+        Dim qa As Long = CLng(mDgm(0)) \ 2, qb As Long = CLng(mDgm(1)) \ 2
+        w(16) = CInt(qa Mod 10000) : w(17) = CInt((qa \ 10000) Mod 100000)
+        w(18) = CInt(qb Mod 10000) : w(19) = CInt((qb \ 10000) Mod 100000)
+        w(43) = CInt((qa \ 100000000000L) Mod 100) * 100 + CInt((qb \ 100000000000L) Mod 100)
         Dim t As DateTime = ConsoleNow()
         w(20) = (t.Year Mod 100) * 100 + t.Month : w(21) = t.Day * 100 + t.Hour : w(22) = t.Minute * 100 + t.Second
         w(24) = mTargetFlow
