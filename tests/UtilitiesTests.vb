@@ -70,10 +70,6 @@ Public Class UtilitiesTests
         Return Regex.Matches(sLog, sPattern).Count
     End Function
 
-    Private Shared Function Field(Of T)(ByVal o As Object, ByVal sName As String) As T
-        Return CType(o.GetType().GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o), T)
-    End Function
-
     Private Shared Sub SetField(ByVal o As Object, ByVal sName As String, ByVal v As Object)
         o.GetType().GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(o, v)
     End Sub
@@ -251,6 +247,10 @@ Public Class UtilitiesTests
                 Assert.Equal(2, Gi_Console_Type)
                 Assert.Equal("XC-30B: Config/Utilities", f.Text)
                 Assert.False(f.Panel_Conn_Method.Visible)
+                Gb_Screen_Monitor = True
+                Assert.True(XC6000Session.Wait(Function() Gb_Monitor_B_Active AndAlso XC6000.My.MyProject.Forms.Monitor_B.Visible, 10))
+                XC6000.My.MyProject.Forms.Monitor_B.Dispose()
+                Gb_Monitor_B_Active = False
                 Assert.True(f.Update_Info())
                 Dim asLines As String() = File.ReadAllLines(Gs_XC6000_CFG_NAME)
                 Assert.Equal({"Metric ONLY            :TRUE", "Military Time          :TRUE", "DDMMYY Date Format     :TRUE"}, asLines.Skip(5).Take(3))
