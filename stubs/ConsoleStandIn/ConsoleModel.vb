@@ -13,6 +13,7 @@ Public Class ConsoleModel
     Private Const RECORD_SECONDS As Integer = 5         ' one data record per 5 s of running
     Private Const AMBIENT As Double = 70.0              ' °F
     Private Const HIGH_VACUUM As Double = 10.0          ' inHg
+    Private Const LEAK_CCM_PER_INHG As Double = 0.5     ' leak of a capped sample line
     Public Const FIRMWARE_VERSION As String = "00095"
 
     ' Sensor scales (ADC counts); the default calibration block is built on the same scales.
@@ -48,6 +49,7 @@ Public Class ConsoleModel
     Private mPump(1) As Integer
     Private mValve(1) As Integer
     Private mManual As Boolean
+    Private mCapped As Boolean              ' leak test (id 46): sample inlets capped
     Private mDgmFlowing As Boolean
     Private mTargetFlow As Integer = 1000
     Private mFlowAdjust As Integer
@@ -136,8 +138,8 @@ Public Class ConsoleModel
                     If data.StartsWith("7") Then mDgmFlowing = True
                     If data.StartsWith("8") Then mDgmFlowing = False
                     Return "00000"
-                Case 31, 33 : mPump((id - 31) \ 2) = Clamp(v) : mManual = True
-                Case 32, 34 : mValve((id - 32) \ 2) = Clamp(v) : mManual = True
+                Case 31, 33 : mPump((id - 31) \ 2) = Clamp(v) : mManual = True : mCapped = False
+                Case 32, 34 : mValve((id - 32) \ 2) = Clamp(v) : mManual = True : mCapped = False
                 Case 37
                     If mRunState = 2 OrElse mRunState = 3 Then FinishTest()
                 Case 38                                             ' flow relay, then MAC relay
@@ -146,7 +148,7 @@ Public Class ConsoleModel
                 Case 41
                     mValve(0) = If((v And 1) <> 0, 1000, 0)
                     mValve(1) = If((v And 2) <> 0, 1000, 0)
-                    mManual = True
+                    mManual = True : mCapped = False
                 Case 43 : mHeaterOn = Not mHeaterOn
                 Case 44
                     If data.Contains("Cmd1") Then Reset()
@@ -158,7 +160,7 @@ Public Class ConsoleModel
                         mValve(1) = Clamp(LeadingInt(data.Substring(3, 3)))
                         mPump(0) = If(data(6) = "1"c, 1000, 0)
                         mPump(1) = If(data(7) = "1"c, 1000, 0)
-                        mManual = True
+                        mManual = True : mCapped = True
                     End If
                 Case 47 : mAlarm = 0
                 Case 49, 50
@@ -192,7 +194,7 @@ Public Class ConsoleModel
     Private Sub Reset()
         ClearRun()
         mPump(0) = 0 : mPump(1) = 0 : mValve(0) = 0 : mValve(1) = 0
-        mManual = False : mDgmFlowing = False : mAlarm = 0 : mOverride = 0
+        mManual = False : mCapped = False : mDgmFlowing = False : mAlarm = 0 : mOverride = 0
     End Sub
 
     Private Sub ClearRun()
@@ -233,7 +235,11 @@ Public Class ConsoleModel
         Dim autoFlow As Boolean = mRunState = 3 OrElse mDgmFlowing
         For s As Integer = 0 To 1
             Dim flow As Double = 0, vac As Double = 0
-            If mManual Then
+            If mManual AndAlso mCapped Then
+                ' Capped inlet: the pump pulls the line down through the valve; the DGM sees the leak only.
+                vac = 20.0 * mPump(s) / 1000 * mValve(s) / 1000
+                flow = LEAK_CCM_PER_INHG * mVac(s)
+            ElseIf mManual Then
                 flow = 2500.0 * mPump(s) / 1000 * mValve(s) / 1000
                 vac = 20.0 * mPump(s) / 1000 * (1 - 0.7 * mValve(s) / 1000)
             ElseIf autoFlow Then
