@@ -118,9 +118,14 @@ Partial Public Class Audit
         Dim image As System.Drawing.Bitmap = New System.Drawing.Bitmap(Me.Width, Me.Height, FormGraphics)
         Dim g As Graphics = Graphics.FromImage(image)
         Dim dc1 As IntPtr = g.GetHdc
-        Dim dc2 As IntPtr = GetWindowDC(Me.Handle)
-        BitBlt(dc1, 0, 0, Me.Width, Me.Height, dc2, 0, 0, SRCCOPY)
-        g.ReleaseHdc(dc1)
+        ' The bitmap DC is released even when the Windows calls fail (under Mono GetWindowDC is
+        ' missing): a Graphics finalized while its DC is out ends the program.
+        Try
+            Dim dc2 As IntPtr = GetWindowDC(Me.Handle)
+            BitBlt(dc1, 0, 0, Me.Width, Me.Height, dc2, 0, 0, SRCCOPY)
+        Finally
+            g.ReleaseHdc(dc1)
+        End Try
         Return image
     End Function
 
