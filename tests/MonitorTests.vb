@@ -118,7 +118,7 @@ Public Class MonitorTests
             Try
                 Dim m As Monitor = OpenMonitor(Of Monitor)(s)
                 Assert.True(XC6000Session.Wait(Function() m.Label_Stat.Text = "Click RUN below to start....", 5))
-                Assert.Equal("29.92", m.Label_Baro.Text)
+                Assert.True(XC6000Session.Wait(Function() m.Label_Baro.Text = "29.92", 5), m.Label_Baro.Text)
                 Assert.Equal("70°F", m.Label_TC_Stack.Text)
                 Assert.Equal("0", m.Label_MassFlow_A.Text)
                 Assert.Equal("", m.Label_Time_Remain.Text)
