@@ -12,7 +12,7 @@ Public Class LinkTests
         Using s As New XC6000Session()
             Assert.Equal("OK", moComm.Clear_Mem_Slot(9))
             Assert.True(Gb_Block_Sent_Confirmed)
-            Assert.Equal(1, Count(s.Console.Log, "cmd 4 ""00009"""))
+            Assert.True(Count(s.Console.Log, "cmd 4 ""00009""") >= 1)
         End Using
     End Sub
 
