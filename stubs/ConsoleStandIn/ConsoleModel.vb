@@ -419,7 +419,7 @@ Public Class ConsoleModel
         For i As Integer = 0 To 7 : w(8 + i) = TcAdc(mTemp(i)) : Next
         ' DGM volume in liters as the PC reads it: w43 high digits * 10^8 + w17 * 10 + w16 / 1000,
         ' so w16 holds the milliliters below 10 L (0.5 cc a quad).
-        Dim qa As Long = CLng(mDgm(0) / 2), qb As Long = CLng(mDgm(1) / 2)
+        Dim qa As Long = CLng(mDgm(0)) \ 2, qb As Long = CLng(mDgm(1)) \ 2
         w(16) = CInt(qa Mod 10000) : w(17) = CInt((qa \ 10000) Mod 100000)
         w(18) = CInt(qb Mod 10000) : w(19) = CInt((qb \ 10000) Mod 100000)
         w(43) = CInt((qa \ 100000000000L) Mod 100) * 100 + CInt((qb \ 100000000000L) Mod 100)
