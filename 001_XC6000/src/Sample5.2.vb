@@ -503,70 +503,10 @@ Partial Public Class Sample5
     End Sub
     '==============================================================================================================================
     ' Choices: in help mode each posts its help key; the panels always follow the choice.
-    Private Sub RadioButton_Flow_Constant_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Flow_Constant.CheckedChanged
+    Private Sub Choice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Flow_Constant.CheckedChanged, RadioButton_Flow_Internal.CheckedChanged, RadioButton_Flow_External.CheckedChanged, RadioButton_Linear.CheckedChanged, RadioButton_Sqrt.CheckedChanged, RadioButton_MAC_Const.CheckedChanged, RadioButton_MAC_Ext.CheckedChanged
 
         If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_Flow_Constant_CheckedChanged"
-            Gb_Screen_Help = True
-        End If
-        Show_Panels()
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_Flow_Internal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Flow_Internal.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_Flow_Internal_CheckedChanged"
-            Gb_Screen_Help = True
-        End If
-        Show_Panels()
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_Flow_External_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Flow_External.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_Flow_External_CheckedChanged"
-            Gb_Screen_Help = True
-        End If
-        Show_Panels()
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_Linear_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Linear.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_Linear_CheckedChanged"
-            Gb_Screen_Help = True
-        End If
-        Show_Panels()
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_Sqrt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Sqrt.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_Sqrt_CheckedChanged"
-            Gb_Screen_Help = True
-        End If
-        Show_Panels()
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_MAC_Const_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_MAC_Const.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_MAC_Const_CheckedChanged"
-            Gb_Screen_Help = True
-        End If
-        Show_Panels()
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_MAC_Ext_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_MAC_Ext.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "RadioButton_MAC_Ext_CheckedChanged"
+            Gs_Help = sScreenName & CType(sender, Control).Name & "_CheckedChanged"
             Gb_Screen_Help = True
         End If
         Show_Panels()
@@ -584,31 +524,11 @@ Partial Public Class Sample5
     End Sub
     '==============================================================================================================================
     ' The external pause choice needs no panel; SaveInfo reads it.
-    Private Sub RadioButton_Ext_Pause_Disabled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Ext_Pause_Disabled.CheckedChanged
-
+    Private Sub RadioButton_Ext_Pause_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Ext_Pause_Disabled.CheckedChanged, RadioButton_Ext_Pause_Open.CheckedChanged, RadioButton_Ext_Pause_Short.CheckedChanged
         If bHelp_Flag Then
             Gs_Help = sScreenName & "Label_External_Pause_Click"
             Gb_Screen_Help = True
         End If
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_Ext_Pause_Open_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Ext_Pause_Open.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "Label_External_Pause_Click"
-            Gb_Screen_Help = True
-        End If
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub RadioButton_Ext_Pause_Short_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Ext_Pause_Short.CheckedChanged
-
-        If bHelp_Flag Then
-            Gs_Help = sScreenName & "Label_External_Pause_Click"
-            Gb_Screen_Help = True
-        End If
-
     End Sub
     '==============================================================================================================================
     Private Sub TextBox_Ext_Signal_Unit_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Ext_Signal_Unit.TextChanged
@@ -636,188 +556,26 @@ Partial Public Class Sample5
     End Sub
     '==============================================================================================================================
     ' Caption labels check their radio button, as the labels of Linear/Sqr and the moisture source do.
-    Private Sub Label_RadioButton_Flow_Constant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Flow_Constant.Click
-
-        RadioButton_Flow_Constant.Checked = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_RadioButton_Flow_Internal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Flow_Internal.Click
-
-        RadioButton_Flow_Internal.Checked = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_RadioButton_Flow_External_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Flow_External.Click
-
-        RadioButton_Flow_External.Checked = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_RadioButton_Ext_Pause_Disabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Ext_Pause_Disabled.Click
-
-        RadioButton_Ext_Pause_Disabled.Checked = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_RadioButton_Ext_Pause_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Ext_Pause_Open.Click
-
-        RadioButton_Ext_Pause_Open.Checked = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_RadioButton_Ext_Pause_Short_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Ext_Pause_Short.Click
-
-        RadioButton_Ext_Pause_Short.Checked = True
-
+    Private Sub Label_RadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RadioButton_Flow_Constant.Click, Label_RadioButton_Flow_Internal.Click, Label_RadioButton_Flow_External.Click, Label_RadioButton_Ext_Pause_Disabled.Click, Label_RadioButton_Ext_Pause_Open.Click, Label_RadioButton_Ext_Pause_Short.Click
+        CType(Me.Controls.Find(Mid(CType(sender, Control).Name, Len("Label_") + 1), True)(0), RadioButton).Checked = True
     End Sub
     '==============================================================================================================================
     ' Help labels post their key; hint labels post the key of the field beside them.
-    Private Sub AlarmInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlarmInfo.Click
-
-        Gs_Help = sScreenName & "AlarmInfo_Click"
+    Private Sub Help_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlarmInfo.Click, Label_Flow_Control.Click, Label_Use_Porportional.Click, Label_Target_Flow_Rate.Click, Label_Target_Flow_Rate_Range.Click, Label_Trap_n_Prob_Temp.Click, Label37.Click, Label_Chiller_Temp.Click, Label35.Click, Label_Minutes_Baseline.Click, Label27.Click, Label_External_Pause.Click, Label_Pitot_Coef_1.Click, Label_Pitot_Coef_2.Click, Label_Flow_Rate.Click, Label_Flow_Span.Click, Label_Flow_VA.Click, Label_Zero.Click, Label_Stack_Moisture.Click, Label_MAC_Unit.Click, Label_Moisture_Signal.Click
+        Dim sKey As String = CType(sender, Control).Name
+        Select Case sKey
+            Case "Label_Target_Flow_Rate_Range" : sKey = "Label_Target_Flow_Rate"
+            Case "Label37" : sKey = "Label_Trap_n_Prob_Temp"
+            Case "Label35" : sKey = "Label_Chiller_Temp"
+            Case "Label27" : sKey = "Label_Minutes_Baseline"
+            Case "Label_Pitot_Coef_2" : sKey = "Label_Pitot_Coef_1"
+            Case "Label_Flow_Rate" : sKey = "Label_Ext_Flow_Input"
+            Case "Label_Flow_Span" : sKey = "Label_Ext_Flow_Input"
+            Case "Label_Flow_VA" : sKey = "Label_Ext_Flow_Input"
+            Case "Label_Zero" : sKey = "Label_Ext_Flow_Input"
+            Case "Label_MAC_Unit" : sKey = "Label_Stack_Moisture"
+        End Select
+        Gs_Help = sScreenName & sKey & "_Click"
         Gb_Screen_Help = True
-
     End Sub
-    '==============================================================================================================================
-    Private Sub Label_Flow_Control_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Flow_Control.Click
-
-        Gs_Help = sScreenName & "Label_Flow_Control_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Use_Porportional_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Use_Porportional.Click
-
-        Gs_Help = sScreenName & "Label_Use_Porportional_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Target_Flow_Rate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Target_Flow_Rate.Click
-
-        Gs_Help = sScreenName & "Label_Target_Flow_Rate_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Target_Flow_Rate_Range_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Target_Flow_Rate_Range.Click
-
-        Gs_Help = sScreenName & "Label_Target_Flow_Rate_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Trap_n_Prob_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Trap_n_Prob_Temp.Click
-
-        Gs_Help = sScreenName & "Label_Trap_n_Prob_Temp_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label37.Click
-
-        Gs_Help = sScreenName & "Label_Trap_n_Prob_Temp_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Chiller_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Chiller_Temp.Click
-
-        Gs_Help = sScreenName & "Label_Chiller_Temp_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label35.Click
-
-        Gs_Help = sScreenName & "Label_Chiller_Temp_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Minutes_Baseline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Minutes_Baseline.Click
-
-        Gs_Help = sScreenName & "Label_Minutes_Baseline_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label27.Click
-
-        Gs_Help = sScreenName & "Label_Minutes_Baseline_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_External_Pause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_External_Pause.Click
-
-        Gs_Help = sScreenName & "Label_External_Pause_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Pitot_Coef_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Pitot_Coef_1.Click
-
-        Gs_Help = sScreenName & "Label_Pitot_Coef_1_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Pitot_Coef_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Pitot_Coef_2.Click
-
-        Gs_Help = sScreenName & "Label_Pitot_Coef_1_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Flow_Rate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Flow_Rate.Click
-
-        Gs_Help = sScreenName & "Label_Ext_Flow_Input_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Flow_Span_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Flow_Span.Click
-
-        Gs_Help = sScreenName & "Label_Ext_Flow_Input_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Flow_VA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Flow_VA.Click
-
-        Gs_Help = sScreenName & "Label_Ext_Flow_Input_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Zero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Zero.Click
-
-        Gs_Help = sScreenName & "Label_Ext_Flow_Input_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Stack_Moisture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Stack_Moisture.Click
-
-        Gs_Help = sScreenName & "Label_Stack_Moisture_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_MAC_Unit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_MAC_Unit.Click
-
-        Gs_Help = sScreenName & "Label_Stack_Moisture_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-    '==============================================================================================================================
-    Private Sub Label_Moisture_Signal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Moisture_Signal.Click
-
-        Gs_Help = sScreenName & "Label_Moisture_Signal_Click"
-        Gb_Screen_Help = True
-
-    End Sub
-
 End Class
