@@ -62,6 +62,9 @@ setting() { printf '%-23s:%s\r\n' "$1" "$2"; }
 if [ -f "$ROOT/001_XC6000/src/XC6000_Help.txt" ]; then
     cp "$ROOT/001_XC6000/src/XC6000_Help.txt" 'c:\Contoso\XC6000_Help.txt'
 fi
+if [ -f "$ROOT/001_XC6000/src/XC6000_Default_Profile.pro" ]; then
+    cp "$ROOT/001_XC6000/src/XC6000_Default_Profile.pro" 'C:\Contoso\XC6000_Default_Profile.pro'
+fi
 
 PIDS=()
 stop_standins() {

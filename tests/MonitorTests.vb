@@ -186,6 +186,31 @@ Public Class MonitorTests
     End Sub
 
     <Fact>
+    Public Sub NextRunAfterAClearedRunCountsItsElapsedTimeFromItsOwnStart()
+        Using s As New XC6000Session(), a As New Answerer()
+            Try
+                Dim m As Monitor = OpenMonitor(Of Monitor)(s)
+                Assert.True(XC6000Session.Wait(Function() Gd_U_TP_Stack > 0, 5))
+                Click(m.Button_Run)
+                WaitState(3)
+                Assert.True(XC6000Session.Wait(Function() Gdt_Start_DT <> Nothing, 5))
+                Dim dtFirst As Date = Gdt_Start_DT
+                XC6000Session.Wait(Function() False, 3)
+                Click(m.Button_end)
+                Clear_Current_Run()                                 ' Utilities' Clear Current Run
+                WaitState(0)
+                m = OpenMonitor(Of Monitor)(s)
+                Click(m.Button_Run)
+                WaitState(3)
+                Assert.True(XC6000Session.Wait(Function() Gdt_Start_DT >= dtFirst.AddSeconds(3), 5), "the second run's start was not read")
+                Assert.Matches("^0d 0h 0m 0\ds$", Gs_Test_Elapse)
+            Finally
+                CloseScreens(s)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MonitorAlarmsClearedBeforeRunAndViewedReadOnly()
         Using s As New XC6000Session(), a As New Answerer()
             Try

@@ -102,6 +102,16 @@ Public Class SetupAndSlotsTests
     End Sub
 
     <Fact>
+    Public Sub DefaultProfileTheConfigNamesIsLoadedAtStart()
+        Gb_Profile_Available = False : Gs_Profile_Name = ""
+        Using s As New XC6000Session()
+            Assert.True(Gb_Profile_Available)
+            Assert.Equal("XC6000_Default_Profile.pro", Gs_Profile_Name)
+            Assert.Equal("Constant", Gs_Profile(71))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WizardKeepsAPageWithABadValueAndSavesTheProfileOnFinishMainMenuButNotCancel()
         Using s As New XC6000Session()
             Gb_Profile_Available = False                          ' a new profile, none loaded

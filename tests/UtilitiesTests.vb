@@ -543,9 +543,11 @@ Public Class UtilitiesTests
                 Assert.Contains("Sample A: POST-Leak Test PASSED", Gs_Leak_Test_Result_A)
                 Assert.Contains("Sample B: POST-Leak Test PASSED", Gs_Leak_Test_Result_B)
                 Assert.Equal("Test name: " & Gs_Profile_Name & " is now completed.  Congratulations!", Gs_Msg)
+                Assert.True(XC6000Session.Wait(Function() Gi_Inbound(27) = 0, 5), "the console was not reset")
+                Assert.Contains("cmd 44 ""1Cmd1""", s.Console.Log)
                 Gb_LeakTestScreen_Mode_Preleakcheck = True : Gb_LeakTest_Passed = False
                 Gi_U_Mass_A_R = 0 : Gi_U_Mass_B_R = 0 : Gs_Msg = "" : Gb_Msg_OK_Flag = False
-                Gb_Form1_Active = False : Gb_Restart_Run = False : Gb_Mem_Slot_Set_Flag_4_NewLoad = False : Gb_Clear_Test_Run_Buttons = False : Gi_Restart_Test = 0
+                Gb_Form1_Active = False : Gb_Restart_Run = False : Gb_Mem_Slot_Set_Flag_4_NewLoad = False : Gb_Clear_Test_Run_Buttons = False
             End Using
         End Using
     End Sub

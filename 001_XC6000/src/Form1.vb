@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The start form: reads the configuration, opens the link, creates Service_XC6000 (whose timers
 ''' run the link) and opens the screens that only it opens. Its timer keeps the service alive,
-''' tracks the link and builds the console clock strings from streaming words 20-22.
+''' tracks the link, builds the console clock strings from streaming words 20-22 and resets the
+''' console when a screen asks for it (Gi_Restart_Test).
 ''' </summary>
 Public Class Form1
     Private moPort As New Rs232
@@ -44,6 +45,7 @@ Public Class Form1
         Init_Values()
         Init_Profile()
         Get_Program_Config_From_File()
+        LoadData(Gs_Default_Profile)
         bTCP_Connection = (UCase(Trim(Gs_CFG_Connection_Type)) = "TCP")
         Gi_XC6000_Comm_Port = Val(Gs_CFG_Target_CommPort)
         QueryPerformanceFrequency(Gl_Freq)
@@ -55,6 +57,12 @@ Public Class Form1
     Private Sub Timer_Main_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Main.Tick
         Gi_KeepAlive += 1
         If Gi_Clock_Checking_Delay > 0 Then Gi_Clock_Checking_Delay -= 1
+        ' Ticks left before the console is reset (2 from Calibrations' "Reset Console on Exit" and
+        ' the post-leak Accept).
+        If Gi_Restart_Test > 0 Then
+            Gi_Restart_Test -= 1
+            If Gi_Restart_Test = 0 Then Reset_()
+        End If
         If Gb_Got_Good_Block Then
             Gb_Got_Good_Block = False
             iQuiet_Ticks = 0
@@ -65,6 +73,8 @@ Public Class Form1
                 Gs_Connection_Type = "COM" & Gi_XC6000_Comm_Port
             End If
             Update_Clock_Strings()
+            ' Back at idle: the next run's start is read again.
+            If Gi_Inbound(27) = 0 Then Gdt_Start_DT = Nothing
             ' The console clock is known to advance once its seconds change.
             If sOld_Sec <> "" And Gs_Sec <> sOld_Sec Then Gb_Clock_is_Updating = True
             sOld_Sec = Gs_Sec
