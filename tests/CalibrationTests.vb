@@ -95,10 +95,11 @@ Public Class CalibrationTests
         Return f
     End Function
 
-    ''' <summary>The "upgrade" code fills mass-flow points 6-10, which the stand-in's table lacks.</summary>
+    ''' <summary>The "upgrade" code spreads mass-flow points 6-10 from point 5 up to 8192 ADC counts.</summary>
     Private Shared Sub Upgrade(ByVal f As Calibrations)
         f.TextBox_Protect.Text = "upgrade"
-        Assert.True(Wait(Function() f.TextBox_Mass_B_sccm_10.Text = "1900"))
+        Dim iStep As Integer = (8192 - CDbl(f.TextBox_Mass_B_ADC_5.Text)) / 6
+        Assert.True(Wait(Function() f.TextBox_Mass_B_ADC_10.Text = CStr(CInt(f.TextBox_Mass_B_ADC_5.Text) + 5 * iStep)))
         f.TextBox_Protect.Text = "enable"
     End Sub
 
@@ -257,7 +258,7 @@ Public Class CalibrationTests
         Using s As New XC6000Session(), d As New DialogAnswers()
             Dim f As Calibrations = ScreenOne()
             Try
-                Upgrade(f)
+                f.TextBox_User_Assigned_Name.Text = "Stand-in console 1"    ' the table as the console gave it
                 SaveToConsole(f)
                 Dim sFile As String = Path.Combine(Environment.CurrentDirectory, "cal-" & s.Console.Port & ".cal")
                 d.FileName = sFile

@@ -211,6 +211,31 @@ Public Class MonitorTests
     End Sub
 
     <Fact>
+    Public Sub RunOfADeltaPProfileInTheSlotStartsWithTheBaselineWhoseEndButtonAborts()
+        Using s As New XC6000Session(), a As New Answerer()
+            Try
+                Gs_Profile(71) = "Internal" : Gs_Profile(92) = "1"       ' Delta-P, one minute of baseline
+                Using ms As New Mem_Slots
+                    ms.Save_Profile_To_Slot(1)
+                End Using
+                Dim m As Monitor = OpenMonitor(Of Monitor)(s)
+                Assert.True(XC6000Session.Wait(Function() Gd_U_TP_Stack > 0, 5))
+                Click(m.Button_Run)
+                WaitState(1)
+                Assert.True(XC6000Session.Wait(Function() m.Label_Stat.Text.StartsWith("Establishing Baseline") AndAlso m.Button_End_Run.Text = "Abort Test", 5))
+                a.Reply = "No"                                      ' not now: it ends the program
+                Click(m.Button_End_Run)
+                Assert.Contains(a.Texts, Function(t) t.Contains("This will Abort the current test run and END PROGRAM."))
+                Assert.Equal(1, Gi_Inbound(27))
+                Assert.False(m.IsDisposed)
+            Finally
+                Gs_Profile(71) = "Constant" : Gs_Profile(92) = "60"
+                CloseScreens(s)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MonitorAlarmsClearedBeforeRunAndViewedReadOnly()
         Using s As New XC6000Session(), a As New Answerer()
             Try
@@ -425,6 +450,8 @@ Public Class MonitorTests
                 WaitState(3)
                 Assert.True(XC6000Session.Wait(Function() m.Label_Stat.Text.StartsWith("RUNNING") AndAlso CInt(m.Label_Mass_Flow_A_Current.Text) > 990, 10))
                 Assert.Equal("1000", m.Label_Target_Flow_Rate.Text)
+                ' The run-average and sample-average blocks fill their columns.
+                Assert.True(XC6000Session.Wait(Function() Val(m.Label_Mass_Flow_A_Run.Text) > 0 AndAlso Val(m.Label_Mass_Flow_B_Sample.Text) > 0, 5))
 
                 m.TextBox_Adj_Flow.Text = "1500"
                 Click(m.Button_Flow)

@@ -524,14 +524,17 @@ Public Class UtilitiesTests
     Public Sub PostLeakTestAfterARunPassesAndAcceptUploadsTheResultsToTheSlot()
         Using s As New XC6000Session()
             Using a As New Answerer()
+                Gi_U_Mass_A_R = 0 : Gi_U_Mass_B_R = 0
                 Assert.Equal("OK", moComm.Set_Mode(3))
+                Assert.True(XC6000Session.Wait(Function() Gi_U_Mass_A_R > 100 AndAlso Gi_U_Mass_B_R > 100, 10), "no run average")
                 Assert.Equal("OK", moComm.End_Early())
                 Assert.True(XC6000Session.Wait(Function() Gi_Inbound(27) = 4, 5))
                 Gb_LeakTestScreen_Mode_Preleakcheck = False
-                Gi_U_Mass_A_R = 500 : Gi_U_Mass_B_R = 500
                 Dim f As New Leak_Test
                 f.Show()
-                Assert.True(XC6000Session.Wait(Function() f.Label_Max_Target_Flow_B.Text = "20 ccm", 10))
+                ' The allowed leak is 4 % of the run's average flow.
+                Assert.True(XC6000Session.Wait(Function() f.Label_Max_Target_Flow_B.Text = CInt(Gi_U_Mass_B_R * 0.04) & " ccm", 10))
+                Assert.Equal(CInt(Gi_U_Mass_A_R * 0.04) & " ccm", f.Label_Max_Target_Flow_A.Text)
                 Assert.StartsWith("POST-LEAK TEST: Prior to preforming the test", a.Texts.Single())
                 Start_Both(f)
                 Assert.True(XC6000Session.Wait(Function() f.Label_A_PassedFail.Text = "PASSED" AndAlso f.Label_B_PassedFail.Text = "PASSED", 10))

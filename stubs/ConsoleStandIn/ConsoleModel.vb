@@ -36,7 +36,8 @@ Public Class ConsoleModel
     Private ReadOnly mPowerOn As DateTime = DateTime.Now
 
     ' Run
-    Private mRunState As Integer            ' 0 idle, 2 paused, 3 running, 4 completed
+    Private mRunState As Integer            ' 0 idle, 1 baseline, 2 paused, 3 running, 4 completed
+    Private mBaselineLeft As Double         ' seconds of baseline before running
     Private mPauseBits As Integer
     Private mDurationMin As Integer = 60
     Private mRunSeconds As Double
@@ -44,6 +45,10 @@ Public Class ConsoleModel
     Private mRecordClock As Double
     Private mRecordCount As Integer
     Private mRunSlot As Integer
+    Private ReadOnly mRunSum(15) As Double          ' ADC words 0-15 integrated over the run
+    Private mRunTime As Double
+    Private ReadOnly mSampleSum(15) As Double       ' and over the current record period
+    Private mSampleTime As Double
 
     ' Pumps and valves (per mille), flows (sccm), vacuum (inHg), DGM counters (quads)
     Private mPump(1) As Integer
@@ -124,8 +129,8 @@ Public Class ConsoleModel
                         If mRunState = 3 Then AppendEvent(6, "1000000000")
                         If mRunState = 3 OrElse mRunState = 2 Then mRunState = 2 : mPauseBits = mPauseBits Or 1
                     ElseIf v = 3 Then
-                        If mRunState = 0 Then StartTest()
-                        If mRunState <> 4 Then mRunState = 3 : mPauseBits = 0
+                        If mRunState = 0 Then StartTest() : mBaselineLeft = BaselineSeconds()
+                        If mRunState <> 4 Then mRunState = If(mBaselineLeft > 0, 1, 3) : mPauseBits = 0
                     ElseIf v >= 0 AndAlso v <= 4 Then
                         mRunState = v
                     End If
@@ -198,7 +203,7 @@ Public Class ConsoleModel
     End Sub
 
     Private Sub ClearRun()
-        mRunState = 0 : mPauseBits = 0 : mRunSeconds = 0
+        mRunState = 0 : mPauseBits = 0 : mRunSeconds = 0 : mBaselineLeft = 0
         mRecordClock = 0 : mVacMax(0) = 0 : mVacMax(1) = 0
     End Sub
 
@@ -258,12 +263,19 @@ Public Class ConsoleModel
         Approach(1, heat, dt) : Approach(6, heat, dt)
         Approach(2, If(mRunState = 3, 40.0, AMBIENT), dt)
         Approach(4, AMBIENT + mFlow(0) / 200, dt) : Approach(5, AMBIENT + mFlow(1) / 200, dt)
-        If mRunState = 3 Then
+        If mRunState = 1 Then
+            mBaselineLeft -= dt
+            If mBaselineLeft <= 0 Then mRunState = 3
+        ElseIf mRunState = 3 Then
             mRunSeconds += dt : mRunSecondsLogged += dt
+            Dim w As Integer() = Words()
+            For i As Integer = 0 To 15 : mRunSum(i) += w(i) * dt : mSampleSum(i) += w(i) * dt : Next
+            mRunTime += dt : mSampleTime += dt
             mRecordClock += dt
             Do While mRecordClock >= RECORD_SECONDS
                 mRecordClock -= RECORD_SECONDS
                 AppendRecord()
+                Array.Clear(mSampleSum, 0, 16) : mSampleTime = 0
             Loop
             If mDurationMin > 0 AndAlso mRunSeconds >= mDurationMin * 60.0 Then FinishTest()
         End If
@@ -291,8 +303,26 @@ Public Class ConsoleModel
         Return CInt(n)
     End Function
 
+    ''' <summary>
+    ''' The baseline of the profile in the current slot (Gs_Profile(1 to 99) tab-separated from
+    ''' sector 1, ended by a CR): record 92 minutes, unless record 71 (flow control) is "Constant".
+    ''' </summary>
+    Private Function BaselineSeconds() As Double
+        Dim sb As New StringBuilder
+        Dim b As Byte() = Nothing
+        Dim n As Integer = 1
+        Do While sb.ToString().IndexOf(vbCr) < 0 AndAlso mSectors.TryGetValue(mSlot * 10000 + n, b)
+            sb.Append(Encoding.ASCII.GetString(b, 0, 510))
+            n += 1
+        Loop
+        Dim f As String() = sb.ToString().Split(CChar(vbCr))(0).Split(CChar(vbTab))
+        If f.Length < 92 OrElse f(70) = "Constant" Then Return 0
+        Return Val(f(91)) * 60
+    End Function
+
     Private Sub StartTest()
         mRunSeconds = 0 : mRecordClock = 0 : mRecordCount = 0
+        Array.Clear(mRunSum, 0, 16) : Array.Clear(mSampleSum, 0, 16) : mRunTime = 0 : mSampleTime = 0
         mTestStart = ConsoleNow()
         mRunSlot = mSlot
         mLogs(30) += 1
@@ -456,15 +486,33 @@ Public Class ConsoleModel
         Return w
     End Function
 
-    ''' <summary>The "S" streaming block, with the marker "`!*^" ahead of it.</summary>
-    Public Function StreamBlock() As String
-        Dim sb As New StringBuilder(440)
+    ''' <summary>
+    ''' The "S" streaming block, with the marker "`!*^" ahead of it. With averages, while a test has
+    ''' run, a run-average (type 2) and a sample-average block (type 3, the current record period)
+    ''' come first: the live words with words 0-15 averaged.
+    ''' </summary>
+    Public Function StreamBlock(Optional ByVal averages As Boolean = False) As String
+        Dim s As String = ""
         SyncLock mLock
             UpdateLocked()
-            For Each v As Integer In Words()
-                sb.Append(v.ToString("00000"))
-            Next
+            Dim w As Integer() = Words()
+            If averages AndAlso mRunState >= 1 AndAlso mRunState <= 3 Then
+                If mRunTime > 0 Then s &= StreamWords(w, mRunSum, mRunTime, 2)
+                If mSampleTime > 0 Then s &= StreamWords(w, mSampleSum, mSampleTime, 3)
+            End If
+            s &= StreamWords(w, Nothing, 0, 1)
         End SyncLock
+        Return s
+    End Function
+
+    Private Shared Function StreamWords(ByVal w As Integer(), ByVal sums As Double(), ByVal time As Double, ByVal type As Integer) As String
+        Dim sb As New StringBuilder(440)
+        For i As Integer = 0 To 83
+            Dim v As Integer = w(i)
+            If sums IsNot Nothing AndAlso i <= 15 Then v = CInt(sums(i) / time)
+            If i = 83 Then v = type
+            sb.Append(v.ToString("00000"))
+        Next
         sb.Append("0"c)
         Return "`!*^" & Block(sb.ToString(), "S"c)
     End Function
@@ -563,11 +611,16 @@ Public Class ConsoleModel
         vals(125) = BARO_ADC : vals(126) = 2992
         For i As Integer = 1 To 134 : Put16(b, 2 * (i - 1), vals(i)) : Next
         Dim text As String = "SI-000001".PadRight(16) & "DGM-A-0001".PadRight(16) & "DGM-B-0001".PadRight(16) &
-            "1.0000".PadRight(8) & "1.0000".PadRight(8) & "Stand-in console".PadRight(50) & "0N"
-        Encoding.ASCII.GetBytes(text).CopyTo(b, 268)              ' 268..383
+            "1.0000".PadRight(8) & "1.0000".PadRight(8) & "Stand-in console".PadRight(50) & "0"
+        Encoding.ASCII.GetBytes(text).CopyTo(b, 268)              ' 268..382
+        b(383) = &HAA                                              ' heater-table mark: the PC reads 384..459
         For i As Integer = 0 To 7                                  ' 384..415: trap and probe tables
             b(384 + 2 * i) = CByte(i) : b(385 + 2 * i) = CByte(i)
             b(400 + 2 * i) = CByte(i) : b(401 + 2 * i) = CByte(i)
+        Next
+        For p As Integer = 0 To 4                                  ' 416..455: mass-flow rows 6-10, 1100 .. 1900 sccm
+            Put16(b, 416 + 2 * p, FlowAdc(1100 + 200 * p)) : Put16(b, 426 + 2 * p, 1100 + 200 * p)
+            Put16(b, 436 + 2 * p, FlowAdc(1100 + 200 * p)) : Put16(b, 446 + 2 * p, 1100 + 200 * p)
         Next
         For i As Integer = 0 To 10 : Put16(b, 460 + 2 * i, TC_POINTS(i)) : Next   ' TC table temperatures
         For i As Integer = 490 To 509 : b(i) = 1 : Next

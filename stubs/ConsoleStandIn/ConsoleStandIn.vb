@@ -295,8 +295,10 @@ Public Class Link
     End Sub
 
     Private Sub StreamLoop()
+        Dim ticks As Integer = 0
         Do While mAlive
             Thread.Sleep(250)
+            ticks += 1
             SyncLock mBuf
                 If mLargeBlock IsNot Nothing AndAlso (DateTime.Now - mLastByte).TotalSeconds > 2 Then FinishLargeBlock()
                 If mBootBlock IsNot Nothing AndAlso (DateTime.Now - mLastByte).TotalSeconds > 1 Then
@@ -304,7 +306,7 @@ Public Class Link
                     mBootBlock = Nothing : Model.FirmwareBad += 1 : Send("N")
                 End If
             End SyncLock
-            If Not Model.BootMode AndAlso Not mBinaryBusy AndAlso DateTime.Now >= mQuietUntil Then Send(Model.StreamBlock())
+            If Not Model.BootMode AndAlso Not mBinaryBusy AndAlso DateTime.Now >= mQuietUntil Then Send(Model.StreamBlock(ticks Mod 4 = 0))
         Loop
     End Sub
 
