@@ -521,6 +521,37 @@ Public Class SetupAndSlotsTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sample5's moisture constant box is on the screen once "No Moisture Display" is cleared (its
+    ''' colour where it stands), and what is typed there is record 83, shown again on the page.
+    ''' </summary>
+    <Fact>
+    Public Sub MoistureConstantBoxShowsWhenChosenAndItsValueIsRecord83()
+        Init_Profile()                                               ' "No Moisture Display", constant
+        Dim oPage As New Sample5
+        oPage.Show()
+        Try
+            oPage.CheckBox_No_MAC_Display.Checked = False
+            Dim tb As TextBox = oPage.TextBox_MAC_Const
+            Dim Pixel As Func(Of Integer) = Function()
+                                                 Using b As New Drawing.Bitmap(1, 1), g As Drawing.Graphics = Drawing.Graphics.FromImage(b)
+                                                     g.CopyFromScreen(tb.PointToScreen(New Drawing.Point(tb.Width * 3 \ 4, tb.Height \ 2)), Drawing.Point.Empty, b.Size)
+                                                     Return b.GetPixel(0, 0).ToArgb()
+                                                 End Using
+                                             End Function
+            Assert.True(XC6000Session.Wait(Function() Pixel() = tb.BackColor.ToArgb(), 3), "the box is not on the screen")
+            tb.Text = "12.5"
+            oPage.SaveInfo()
+            Assert.Equal("12.5", Gs_Profile(83))
+        Finally
+            oPage.Dispose()
+        End Try
+        Using oAgain As New Sample5
+            oAgain.Show()
+            Assert.Equal("12.5", oAgain.TextBox_MAC_Const.Text)
+        End Using
+    End Sub
+
     ''' <summary>iCS gives the two checksum bytes UploadString_ appends: 65536 minus the 16-bit sum.</summary>
     <Fact>
     Public Sub SectorChecksumIsTheComplementOfThe16BitByteSum()

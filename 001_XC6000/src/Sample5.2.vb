@@ -395,6 +395,9 @@ Partial Public Class Sample5
     ''' </summary>
     Sub Show_Panels()
 
+        ' The designer's Checked values call this before the form has its window. Under Mono, a
+        ' TextBox shown or hidden then gets its own window outside the form and never appears.
+        If Not IsHandleCreated Then Exit Sub
         Panel_Data_Translations.Visible = Not RadioButton_Flow_Constant.Checked
         Panel_Pitot_Coef.Visible = RadioButton_Flow_Internal.Checked
         Panel_Baseline.Visible = Not RadioButton_Flow_Constant.Checked
