@@ -89,10 +89,17 @@ Public Class MonitorTests
         Return f
     End Function
 
-    ''' <summary>Form1's Monitor button: the service shows Monitor or Monitor_B by console type.</summary>
+    ''' <summary>
+    ''' Form1's Monitor button: the service shows Monitor or Monitor_B by console type. Returns once
+    ''' the screen's first update has replaced the Run button's designer text ("Post-Leak Test"),
+    ''' which a click would take for the post-leak test.
+    ''' </summary>
     Private Shared Function OpenMonitor(Of T As Form)(ByVal s As XC6000Session) As T
         s.Main.Button_Monitor.PerformClick()
-        Return Shown(Of T)()
+        Dim f As T = Shown(Of T)()
+        Dim b As Button = CType(f.Controls.Find("Button_Run", True)(0), Button)
+        Assert.True(XC6000Session.Wait(Function() b.Text <> "Post-Leak Test" OrElse Gi_Inbound(27) = 4 OrElse Gb_Monitor_View_ONLY, 5), "the screen was not updated")
+        Return f
     End Function
 
     ''' <summary>Closes every screen but the main one and clears what they leave set.</summary>
