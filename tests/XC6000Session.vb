@@ -13,7 +13,7 @@ Public Class XC6000Session
     Public ReadOnly Console As StandIn
     Public ReadOnly Main As Form1
     Private ReadOnly sOld_Dir As String = Environment.CurrentDirectory
-    Public Const PROFILE As String = "c:\Contoso\XC6000_Default_Profile.pro"
+    Private Const PROFILE As String = "c:\Contoso\XC6000_Default_Profile.pro"
 
     Public Sub New()
         Console = New StandIn("--setup-port 0")
