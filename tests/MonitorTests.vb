@@ -229,7 +229,7 @@ Public Class MonitorTests
                 Assert.True(XC6000Session.Wait(Function() Gd_U_TP_Stack > 0, 5))
                 Click(m.Button_Run)
                 WaitState(1)
-                Assert.True(XC6000Session.Wait(Function() m.Label_Stat.Text.StartsWith("Establishing Baseline") AndAlso m.Button_End_Run.Text = "Abort Test", 5))
+                Assert.True(XC6000Session.Wait(Function() Regex.IsMatch(m.Label_Stat.Text, "^Establishing Baseline \( - [1-9]\d* sec \)$") AndAlso m.Button_End_Run.Text = "Abort Test", 5))
                 a.Reply = "No"                                      ' not now: it ends the program
                 Click(m.Button_End_Run)
                 Assert.Contains(a.Texts, Function(t) t.Contains("This will Abort the current test run and END PROGRAM."))

@@ -14,6 +14,7 @@ Public Class ConsoleModel
     Private Const AMBIENT As Double = 70.0              ' °F
     Private Const HIGH_VACUUM As Double = 10.0          ' inHg
     Private Const LEAK_CCM_PER_INHG As Double = 0.5     ' leak of a capped sample line
+    Private Const STACK_VELOCITY As Double = 1000.0     ' cm/s, the stack signal's nominal value
     Public Const FIRMWARE_VERSION As String = "00095"
 
     ' Sensor scales (ADC counts); the default calibration block is built on the same scales.
@@ -49,6 +50,8 @@ Public Class ConsoleModel
     Private mRunTime As Double
     Private ReadOnly mSampleSum(15) As Double       ' and over the current record period
     Private mSampleTime As Double
+    Private mBaseSum As Double                      ' the stack velocity integrated over the baseline
+    Private mBaseTime As Double
 
     ' Pumps and valves (per mille), flows (sccm), vacuum (inHg), DGM counters (quads)
     Private mPump(1) As Integer
@@ -248,7 +251,7 @@ Public Class ConsoleModel
                 flow = 2500.0 * mPump(s) / 1000 * mValve(s) / 1000
                 vac = 20.0 * mPump(s) / 1000 * (1 - 0.7 * mValve(s) / 1000)
             ElseIf autoFlow Then
-                flow = Math.Max(0, mTargetFlow + SignedWord(mFlowAdjust))
+                flow = Math.Max(0, MovingTarget() + SignedWord(mFlowAdjust))
                 vac = 3 + 4 * flow / 1000
             End If
             mFlow(s) += (flow - mFlow(s)) * k
@@ -264,6 +267,7 @@ Public Class ConsoleModel
         Approach(2, If(mRunState = 3, 40.0, AMBIENT), dt)
         Approach(4, AMBIENT + mFlow(0) / 200, dt) : Approach(5, AMBIENT + mFlow(1) / 200, dt)
         If mRunState = 1 Then
+            mBaseSum += StackVelocity() * dt : mBaseTime += dt
             mBaselineLeft -= dt
             If mBaselineLeft <= 0 Then mRunState = 3
         ElseIf mRunState = 3 Then
@@ -280,6 +284,21 @@ Public Class ConsoleModel
             If mDurationMin > 0 AndAlso mRunSeconds >= mDurationMin * 60.0 Then FinishTest()
         End If
     End Sub
+
+    ''' <summary>The stack velocity (cm/s): a slow drift of 10 % around the nominal value, two minutes a cycle.</summary>
+    Private Function StackVelocity() As Integer
+        Return CInt(STACK_VELOCITY * (1 + 0.1 * Math.Sin(2 * Math.PI * (DateTime.Now - mPowerOn).TotalSeconds / 120)))
+    End Function
+
+    Private Function Baseline() As Integer
+        Return CInt(mBaseSum / mBaseTime)
+    End Function
+
+    ''' <summary>Once the baseline is set, the target follows the stack velocity, unless overridden (cmd 52).</summary>
+    Private Function MovingTarget() As Integer
+        If mRunState < 2 OrElse mBaseTime = 0 OrElse mFlowType = 1 Then Return mTargetFlow
+        Return CInt(mTargetFlow * StackVelocity() / Baseline())
+    End Function
 
     Private Sub Approach(ByVal i As Integer, ByVal target As Double, ByVal dt As Double)
         Dim stepMax As Double = 3.0 * dt                    ' at most 3 °F a second
@@ -323,6 +342,7 @@ Public Class ConsoleModel
     Private Sub StartTest()
         mRunSeconds = 0 : mRecordClock = 0 : mRecordCount = 0
         Array.Clear(mRunSum, 0, 16) : Array.Clear(mSampleSum, 0, 16) : mRunTime = 0 : mSampleTime = 0
+        mBaseSum = 0 : mBaseTime = 0
         mTestStart = ConsoleNow()
         mRunSlot = mSlot
         mLogs(30) += 1
@@ -455,15 +475,21 @@ Public Class ConsoleModel
         w(43) = CInt((qa \ 100000000000L) Mod 100) * 100 + CInt((qb \ 100000000000L) Mod 100)
         Dim t As DateTime = ConsoleNow()
         w(20) = (t.Year Mod 100) * 100 + t.Month : w(21) = t.Day * 100 + t.Hour : w(22) = t.Minute * 100 + t.Second
+        If mRunState = 1 Then                                      ' baseline: seconds left, then its value
+            w(23) = CInt(Math.Ceiling(mBaselineLeft))
+        ElseIf mRunState >= 2 AndAlso mBaseTime > 0 Then
+            w(23) = Baseline()
+        End If
         w(24) = mTargetFlow
         w(27) = mRunState
         Dim remain As Integer = Math.Max(0, CInt(mDurationMin * 60 - mRunSeconds))
         If mRunState = 0 Then remain = 0
         w(28) = remain \ 3600 : w(29) = remain Mod 3600
+        w(30) = StackVelocity() : w(37) = w(30)                    ' stack velocity, and as the stack flow input
         w(31) = mDeltaPZero
         w(38) = If(mRecordCount > 0 AndAlso mRunState <> 0, 1, 0)
         w(39) = mRecordCount Mod 100000
-        w(40) = mTargetFlow                                        ' moving target; word 47 adds the adjustment
+        w(40) = MovingTarget()                                     ' moving target; word 47 adds the adjustment
         w(44) = mSetTemp : w(45) = mBias : w(46) = mSetTemp + SignedWord(mBias)
         w(47) = mFlowAdjust
         If mRunState <> 0 Then
@@ -472,7 +498,7 @@ Public Class ConsoleModel
             w(50) = mTestStart.Minute * 100 + mTestStart.Second
         End If
         w(53) = mAlarm : w(59) = mAlarm
-        w(57) = RECORD_SECONDS
+        w(57) = CInt(Math.Ceiling(RECORD_SECONDS - mRecordClock))   ' seconds left of the record period
         For i As Integer = 0 To 3 : w(60 + i) = mDgmStart(i) : Next
         w(64) = If(mHeaterOn AndAlso mTemp(1) < w(46), 100, If(mHeaterOn, 20, 0))
         w(65) = If(mHeaterOn AndAlso mTemp(6) < w(46), 100, If(mHeaterOn, 20, 0))
