@@ -15,6 +15,8 @@ Public Class ConsoleModel
     Private Const HIGH_VACUUM As Double = 10.0          ' inHg
     Private Const LEAK_CCM_PER_INHG As Double = 0.5     ' leak of a capped sample line
     Private Const STACK_VELOCITY As Double = 1000.0     ' cm/s, the stack signal's nominal value
+    Private Const DEFAULT_FLOW As Integer = 1000        ' sccm and minutes of a run whose profile has none
+    Private Const DEFAULT_MINUTES As Integer = 60
     Public Const FIRMWARE_VERSION As String = "00095"
 
     ' Sensor scales (ADC counts); the default calibration block is built on the same scales.
@@ -40,7 +42,7 @@ Public Class ConsoleModel
     Private mRunState As Integer            ' 0 idle, 1 baseline, 2 paused, 3 running, 4 completed
     Private mBaselineLeft As Double         ' seconds of baseline before running
     Private mPauseBits As Integer
-    Private mDurationMin As Integer = 60
+    Private mDurationMin As Integer = DEFAULT_MINUTES
     Private mRunSeconds As Double
     Private mTestStart As DateTime
     Private mRecordClock As Double
@@ -59,7 +61,7 @@ Public Class ConsoleModel
     Private mManual As Boolean
     Private mCapped As Boolean              ' leak test (id 46): sample inlets capped
     Private mDgmFlowing As Boolean
-    Private mTargetFlow As Integer = 1000
+    Private mTargetFlow As Integer = DEFAULT_FLOW
     Private mFlowAdjust As Integer
     Private mFlowType As Integer
     Private mFlow(1) As Double
@@ -132,7 +134,7 @@ Public Class ConsoleModel
                         If mRunState = 3 Then AppendEvent(6, "1000000000")
                         If mRunState = 3 OrElse mRunState = 2 Then mRunState = 2 : mPauseBits = mPauseBits Or 1
                     ElseIf v = 3 Then
-                        If mRunState = 0 Then StartTest() : mBaselineLeft = BaselineSeconds()
+                        If mRunState = 0 Then StartTest() : ReadProfile()
                         If mRunState <> 4 Then mRunState = If(mBaselineLeft > 0, 1, 3) : mPauseBits = 0
                     ElseIf v >= 0 AndAlso v <= 4 Then
                         mRunState = v
@@ -202,7 +204,7 @@ Public Class ConsoleModel
     Private Sub Reset()
         ClearRun()
         mPump(0) = 0 : mPump(1) = 0 : mValve(0) = 0 : mValve(1) = 0
-        mManual = False : mCapped = False : mDgmFlowing = False : mAlarm = 0 : mOverride = 0
+        mManual = False : mCapped = False : mDgmFlowing = False : mAlarm = 0 : mOverride = 0 : mFlowType = 0
     End Sub
 
     Private Sub ClearRun()
@@ -294,9 +296,9 @@ Public Class ConsoleModel
         Return CInt(mBaseSum / mBaseTime)
     End Function
 
-    ''' <summary>Once the baseline is set, the target follows the stack velocity, unless overridden (cmd 52).</summary>
+    ''' <summary>Once the baseline is set, the target follows the stack velocity until the test ends, unless overridden (cmd 52).</summary>
     Private Function MovingTarget() As Integer
-        If mRunState < 2 OrElse mBaseTime = 0 OrElse mFlowType = 1 Then Return mTargetFlow
+        If mRunState < 2 OrElse mRunState = 4 OrElse mBaseTime = 0 OrElse mFlowType = 1 Then Return mTargetFlow
         Return CInt(mTargetFlow * StackVelocity() / Baseline())
     End Function
 
@@ -323,10 +325,11 @@ Public Class ConsoleModel
     End Function
 
     ''' <summary>
-    ''' The baseline of the profile in the current slot (Gs_Profile(1 to 99) tab-separated from
-    ''' sector 1, ended by a CR): record 92 minutes, unless record 71 (flow control) is "Constant".
+    ''' The run's settings from the profile in the current slot (Gs_Profile(1 to 99) tab-separated from
+    ''' sector 1, ended by a CR): record 79 target flow, records 66-68 duration (days, hours, minutes),
+    ''' record 92 baseline minutes unless record 71 (flow control) is "Constant". Empty values keep the defaults.
     ''' </summary>
-    Private Function BaselineSeconds() As Double
+    Private Sub ReadProfile()
         Dim sb As New StringBuilder
         Dim b As Byte() = Nothing
         Dim n As Integer = 1
@@ -335,14 +338,17 @@ Public Class ConsoleModel
             n += 1
         Loop
         Dim f As String() = sb.ToString().Split(CChar(vbCr))(0).Split(CChar(vbTab))
-        If f.Length < 92 OrElse f(70) = "Constant" Then Return 0
-        Return Val(f(91)) * 60
-    End Function
+        mTargetFlow = DEFAULT_FLOW : mDurationMin = DEFAULT_MINUTES : mBaselineLeft = 0
+        If f.Length < 92 Then Return
+        If f(78) <> "" Then mTargetFlow = CInt(Val(f(78)))
+        If f(65) <> "" AndAlso f(66) <> "" AndAlso f(67) <> "" Then mDurationMin = CInt((Val(f(65)) * 24 + Val(f(66))) * 60 + Val(f(67)))
+        If f(70) <> "Constant" Then mBaselineLeft = Val(f(91)) * 60
+    End Sub
 
     Private Sub StartTest()
         mRunSeconds = 0 : mRecordClock = 0 : mRecordCount = 0
         Array.Clear(mRunSum, 0, 16) : Array.Clear(mSampleSum, 0, 16) : mRunTime = 0 : mSampleTime = 0
-        mBaseSum = 0 : mBaseTime = 0
+        mBaseSum = 0 : mBaseTime = 0 : mFlowType = 0
         mTestStart = ConsoleNow()
         mRunSlot = mSlot
         mLogs(30) += 1
@@ -404,6 +410,7 @@ Public Class ConsoleModel
             Dim q As Long = CLng(mDgm(s))
             Put16(rec, 27 + 4 * s, CInt((q >> 16) And &HFFFF)) : Put16(rec, 29 + 4 * s, CInt(q And &HFFFF))
         Next
+        Put16(rec, 39, w(37)) : Put16(rec, 41, w(34))              ' external flow and MAC inputs
         Put16(rec, 43, w(40))
         rec(45) = CByte(mValve(0) \ 4) : rec(46) = CByte(mValve(1) \ 4)
         Put16(rec, 47, mAlarm And &HFFFF)
