@@ -186,6 +186,23 @@ Public Class MonitorTests
                 Dim m2 As Monitor = OpenMonitor(Of Monitor)(s)
                 Assert.NotSame(m, m2)
                 Assert.True(Gb_Monitor_Active)
+                ' Post-Leak Test, OK to its caps message, then Cancel once the dialog is shown (its
+                ' Load is over) and the timer that showed the message runs again: the screen closes
+                ' and opens again.
+                a.OnDialog(Of Leak_Test)(Sub(f)
+                                             Dim bShown As Boolean
+                                             AddHandler f.Shown, Sub() bShown = True
+                                             Dim t As New Timer With {.Interval = 100, .Enabled = True}
+                                             AddHandler t.Tick, Sub()
+                                                                    If Not bShown OrElse Not f.Timer1.Enabled OrElse Not a.Texts.Exists(Function(x) x.StartsWith("POST-LEAK TEST")) Then Return
+                                                                    t.Dispose()
+                                                                    f.Button_End.PerformClick()
+                                                                End Sub
+                                         End Sub)
+                Assert.True(XC6000Session.Wait(Function() m2.Button_Run.Text = "Post-Leak Test", 5))
+                Click(m2.Button_Run)
+                Assert.True(m2.IsDisposed)
+                Assert.Equal("Post-Leak Test", OpenMonitor(Of Monitor)(s).Button_Run.Text)
             Finally
                 CloseScreens(s)
             End Try

@@ -344,6 +344,7 @@ Partial Public Class Monitor
             With Me
                 .Enabled = False
                 oLT1.ShowDialog()
+                Gb_Monitor_Active = False
                 Dispose(True)
                 Exit Sub
             End With

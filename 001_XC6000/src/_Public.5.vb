@@ -654,6 +654,7 @@ Partial Module _Public
         Queue_Wait2Send()
         Gi_Out_Command = 21
         Gs_OutData = FiveCharStr(CStr(iSlotNum))
+        Gi_Memory_Slot = iSlotNum
         Gs_Error_LastSender = "Public/Set_Mem_Slot_and_Read_Profile"
         SendBlock(Gi_Out_Command, Gs_OutData, True, "Public/Set_Mem_Slot_and_Read_Profile")
 

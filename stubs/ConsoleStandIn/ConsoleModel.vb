@@ -42,7 +42,7 @@ Public Class ConsoleModel
     Private mRunState As Integer            ' 0 idle, 1 baseline, 2 paused, 3 running, 4 completed
     Private mBaselineLeft As Double         ' seconds of baseline before running
     Private mPauseBits As Integer
-    Private mDurationMin As Integer = DEFAULT_MINUTES
+    Private mDurationMin As Double = DEFAULT_MINUTES
     Private mRunSeconds As Double
     Private mTestStart As DateTime
     Private mRecordClock As Double
@@ -177,7 +177,7 @@ Public Class ConsoleModel
                     Dim start As Integer = (id - 49) * 2
                     mDgmStart(start) = v \ 10000
                     mDgmStart(start + 1) = v Mod 10000
-                Case 51 : mDurationMin = v
+                Case 51 : mDurationMin = mRunSeconds / 60 + v          ' v minutes left from now
                 Case 52 : mFlowType = 1 - mFlowType                ' proportional override on/off
                 Case 53                                             ' "1"/"0" per alarm, flow tolerance first
                     mOverride = 0
