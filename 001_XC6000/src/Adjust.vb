@@ -56,7 +56,11 @@ Public Class Adjust
         ElseIf Gi_Heat_Bias_Temp_ < 100 And Gi_Heat_Bias_Temp_ > 0 Then
             RadioButton_Temp_Relative.Checked = True
             TextBox_Temp_Relative.Enabled = True
-            TextBox_Temp_Relative.Text = Gi_Heat_Bias_Temp_
+            If Gb_English_Unit = True Then
+                TextBox_Temp_Relative.Text = Gi_Heat_Bias_Temp_
+            Else
+                TextBox_Temp_Relative.Text = Int(Gi_Heat_Bias_Temp_ / 1.8 + 0.5)
+            End If
         Else
             RadioButton_Temp_Absolute.Checked = True
             TextBox_Temper_Absolute.Enabled = True
@@ -66,9 +70,10 @@ Public Class Adjust
                 TextBox_Temper_Absolute.Text = Int(Conv_F2C(Gi_Heat_Set_Temp_) + 0.5)
             End If
         End If
-        ' The length caps are 2 characters for the relative offset, 3 for the absolute setpoint
-        ' and 4 for the flow adjustment, which leaves room for a minus sign and three digits.
-        TextBox_Temp_Relative.MaxLength = 2
+        ' The length caps are 3 characters for the relative offset, which leaves room for a minus
+        ' sign and two digits, 3 for the absolute setpoint and 4 for the flow adjustment, which
+        ' leaves room for a minus sign and three digits.
+        TextBox_Temp_Relative.MaxLength = 3
         TextBox_Temper_Absolute.MaxLength = 3
         TextBox_Flow_Adj.MaxLength = 4
 
@@ -198,7 +203,7 @@ Public Class Adjust
                     ' This converts a temperature difference, so it scales by 1.8 with no 32
                     ' offset. The result is rounded on assignment to Integer, so a 10 °C offset
                     ' becomes 18 °F.
-                    i_utem = i_utem * 1.8 + 0.5
+                    i_utem = i_utem * 1.8
                 End If
                 If i_utem < 0 Then
                     ' Negative values are sent as 9999 plus the value. An offset of -18 °F goes
@@ -841,6 +846,7 @@ Public Class Adjust
     ''' </summary>
     Private Sub CheckBox_AL_OR_Flow_Tol_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AL_OR_Flow_Tol.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_AL_OR_Flow_Tol_click"
             Gb_Screen_Help = True
             Exit Sub
@@ -858,6 +864,7 @@ Public Class Adjust
 
     Private Sub CheckBox_AL_OR_Vac_Hi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AL_OR_Vac_Hi.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_AL_OR_Vac_Hi_click"
             Gb_Screen_Help = True
             Exit Sub
@@ -875,6 +882,7 @@ Public Class Adjust
 
     Private Sub CheckBox_AL_OR_Modbus_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AL_OR_Modbus.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_AL_OR_Modbus_click"
             Gb_Screen_Help = True
             Exit Sub
@@ -892,6 +900,7 @@ Public Class Adjust
 
     Private Sub CheckBox_Gb_AL_OR_Cur_Loop_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Gb_AL_OR_Cur_Loop.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_Gb_AL_OR_Cur_Loop_click"
             Gb_Screen_Help = True
             Exit Sub
@@ -909,6 +918,7 @@ Public Class Adjust
 
     Private Sub CheckBox_AL_OR_Trap_Probe_Temp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AL_OR_Trap_Probe_Temp.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_AL_OR_Trap_Probe_Temp_click"
             Gb_Screen_Help = True
             Exit Sub
@@ -926,6 +936,7 @@ Public Class Adjust
 
     Private Sub CheckBox_AL_OR_Chiller_Temp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AL_OR_Chiller_Temp.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_AL_OR_Chiller_Temp_click"
             Gb_Screen_Help = True
             Exit Sub
@@ -942,6 +953,7 @@ Public Class Adjust
     End Sub
     Private Sub CheckBox_AL_OR_Aux_Temp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_AL_OR_Aux_Temp.CheckedChanged
         If bHelp_Flag Then
+            b_Changed_Alarm_Flag = True
             Gs_Help = sScreenName & "CheckBox_AL_OR_Aux_Temp_click"
             Gb_Screen_Help = True
             Exit Sub
