@@ -22,8 +22,7 @@ Partial Public Class Audit
         Dim sTC1_Fail As String = ""
         Dim sTC2_Fail As String = ""
 
-        ' Cleared before the reference is parsed, so it stays cleared even when the entry is
-        ' rejected below.
+        ' Cleared before the reference is parsed; a rejected entry turns both back on below.
         b_TC_Active_Ice = False
         TextBox_Ice_A.Enabled = False
         TextBox_Ice_A.BackColor = White
@@ -36,6 +35,8 @@ Partial Public Class Audit
             End If
         Catch excep As Exception
             MsgBox("Reference 'Ice Bath (temperature)' is not a number!")
+            TextBox_Ice_A.Enabled = True
+            b_TC_Active_Ice = True
             Exit Sub
         End Try
 
@@ -115,14 +116,14 @@ Partial Public Class Audit
             End If
             If Not TC1_Pass Then
                 If Gb_English_Unit Then
-                    sTC1_Fail = "DGM_A: " & Label_Ice_A.Text & "°F (" & Format4One(TC1) & "°K) but the Min-Max allowed are: " & Format4One(Conv_K2C(TC1_L_Pass)) & "-" & Format4One(Conv_K2C(TC1_H_Pass)) & "°F (" & Format4One(TC1_L_Pass) & "-" & Format4One(TC1_H_Pass) & "°K)" & vbCrLf
+                    sTC1_Fail = "DGM_A: " & Label_Ice_A.Text & "°F (" & Format4One(TC1) & "°K) but the Min-Max allowed are: " & Format4One(Conv_K2C(TC1_L_Pass) * 9.0 / 5.0 + 32.0) & "-" & Format4One(Conv_K2C(TC1_H_Pass) * 9.0 / 5.0 + 32.0) & "°F (" & Format4One(TC1_L_Pass) & "-" & Format4One(TC1_H_Pass) & "°K)" & vbCrLf
                 Else
                     sTC1_Fail = "DGM_A: " & Label_Ice_A.Text & "°C (" & Format4One(TC1) & "°K) but the Min-Max allowed are: " & Format4One(Conv_K2C(TC1_L_Pass)) & "-" & Format4One(Conv_K2C(TC1_H_Pass)) & "°C (" & Format4One(TC1_L_Pass) & "-" & Format4One(TC1_H_Pass) & "°K)" & vbCrLf
                 End If
             End If
             If Not TC2_Pass Then
                 If Gb_English_Unit Then
-                    sTC2_Fail = "DGM_B: " & Label_Ice_B.Text & "°F (" & Format4One(TC2) & "°K) but the Min-Max allowed are: " & Format4One(Conv_K2C(TC2_L_Pass)) & "-" & Format4One(Conv_K2C(TC2_H_Pass)) & "°F (" & Format4One(TC2_L_Pass) & "-" & Format4One(TC2_H_Pass) & "°K)" & vbCrLf
+                    sTC2_Fail = "DGM_B: " & Label_Ice_B.Text & "°F (" & Format4One(TC2) & "°K) but the Min-Max allowed are: " & Format4One(Conv_K2C(TC2_L_Pass) * 9.0 / 5.0 + 32.0) & "-" & Format4One(Conv_K2C(TC2_H_Pass) * 9.0 / 5.0 + 32.0) & "°F (" & Format4One(TC2_L_Pass) & "-" & Format4One(TC2_H_Pass) & "°K)" & vbCrLf
                 Else
                     sTC2_Fail = "DGM_B: " & Label_Ice_B.Text & "°C (" & Format4One(TC2) & "°K) but the Min-Max allowed are: " & Format4One(Conv_K2C(TC2_L_Pass)) & "-" & Format4One(Conv_K2C(TC2_H_Pass)) & "°C (" & Format4One(TC2_L_Pass) & "-" & Format4One(TC2_H_Pass) & "°K)" & vbCrLf
                 End If
