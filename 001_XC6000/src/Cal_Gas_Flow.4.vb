@@ -184,9 +184,9 @@ Partial Public Class Cal_Gas_Flow
 				Label_Time_Start_1_.Text = Mid(Gs_Inbound_RTC, 12, 8)
 			Case 2
 				Try
-					' The start temperature is rewritten on every tick of this step.
-					Label_DGM_Temp_Start_1.Text = Get_DGM_Temp_A
-					Label_DGM_Temp_Start_1_.Text = Get_DGM_Temp_B
+					' The start temperature is taken only before the first sample of this step.
+					If iCount_1 = 0 Then Label_DGM_Temp_Start_1.Text = Get_DGM_Temp_A
+					If iCount_1_ = 0 Then Label_DGM_Temp_Start_1_.Text = Get_DGM_Temp_B
 					' TextBox_TV holds minutes and is converted to whole seconds, e.g. 2.5 gives
 					' 150. A blank or non-numeric entry throws, and the Catch skips the rest of
 					' this tick's display.
@@ -332,8 +332,8 @@ Partial Public Class Cal_Gas_Flow
 				Label_Time_Start_2_.Text = Mid(Gs_Inbound_RTC, 12, 8)
 			Case 4
                 Try
-                    Label_DGM_Temp_Start_2.Text = Get_DGM_Temp_A()
-                    Label_DGM_Temp_Start_2_.Text = Get_DGM_Temp_B()
+                    If iCount_2 = 0 Then Label_DGM_Temp_Start_2.Text = Get_DGM_Temp_A()
+                    If iCount_2_ = 0 Then Label_DGM_Temp_Start_2_.Text = Get_DGM_Temp_B()
                     ' All three targets read the same TextBox_TV, so they share one time or
                     ' volume.
                     iTarget_Sec_2 = CDbl(TextBox_TV.Text) * 60
@@ -442,8 +442,8 @@ Partial Public Class Cal_Gas_Flow
                 Label_Time_Start_3_.Text = Mid(Gs_Inbound_RTC, 12, 8)
 			Case 6
                 Try
-                    Label_DGM_Temp_Start_3.Text = Get_DGM_Temp_A
-                    Label_DGM_Temp_Start_3_.Text = Get_DGM_Temp_B
+                    If iCount_3 = 0 Then Label_DGM_Temp_Start_3.Text = Get_DGM_Temp_A
+                    If iCount_3_ = 0 Then Label_DGM_Temp_Start_3_.Text = Get_DGM_Temp_B
                     iTarget_Sec_3 = CDbl(TextBox_TV.Text) * 60
 
                     Label_Encoder_Vol_End_3.Text = Format4Three(Gd_U_Quad_A)
