@@ -301,7 +301,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Allowed_Range_9.Location = New System.Drawing.Point(44, 278)
         Me.TextBox_Allowed_Range_9.Name = "TextBox_Allowed_Range_9"
         Me.TextBox_Allowed_Range_9.Size = New System.Drawing.Size(47, 21)
-        Me.TextBox_Allowed_Range_9.TabIndex = 1500
+        Me.TextBox_Allowed_Range_9.TabIndex = 1117
         Me.TextBox_Allowed_Range_9.Text = "5"
         Me.TextBox_Allowed_Range_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
