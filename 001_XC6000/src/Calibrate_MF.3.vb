@@ -36,7 +36,7 @@ Partial Public Class Calibrate_MF
             Button_Start.Visible = True
             Button_Save_End.Visible = True
         Catch ex As Exception
-
+            MsgBox("Unable to open port [" & TextBox_Comm.Text & "]: " & ex.Message)
         End Try
 
     End Sub
@@ -259,8 +259,10 @@ Partial Public Class Calibrate_MF
         If sRFD_In <> "" Then TextBox_Debug.Text = sRFD_In
         ' InStr returns a position, so any nonzero result is true and means at least one complete
         ' line has arrived.
-        If InStr(sRFD_In, vbLf) Then Process_Inbound(sRFD_In)
-        sRFD_In = ""
+        If InStr(sRFD_In, vbLf) Then
+            Process_Inbound(sRFD_In)
+            sRFD_In = Mid(sRFD_In, InStr(sRFD_In, vbLf) + 1)
+        End If
 
 
         f_Vol_4_Display = Gs_Inbound(0) * d_DGM_Index_Multiplier * d_Gamma / 1000
