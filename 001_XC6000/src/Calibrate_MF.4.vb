@@ -225,6 +225,9 @@ Partial Public Class Calibrate_MF
                     Do While Mid(s_Str, l_Ptr, 1) = " "
                         l_Ptr = l_Ptr + 1
                     Loop
+                    If l_Ptr > Len(s_Str) - 4 Then
+                        Exit Do
+                    End If
                     ' Words fill Gs_Inbound from index 0; entries past the last word of this
                     ' message keep their earlier values.
                     Gs_Inbound(l_IndivCmdCtr) = ""
