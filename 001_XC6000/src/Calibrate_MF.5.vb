@@ -68,8 +68,8 @@ Partial Public Class Calibrate_MF
 
     Private Sub Commit_Changes()
 
-        ' CInt throws on empty or non-numeric text. Slots written before the failing box keep
-        ' their new values, so the table can be left half updated.
+        ' CInt throws on empty or non-numeric text; Button_Save_End_Click then restores the table
+        ' from its copy.
         Gi_Calibrated_Values(97) = CInt(TextBox_Mass_A_ADC_0.Text)
         Gi_Calibrated_Values(98) = CInt(TextBox_Mass_A_ADC_1.Text)
         Gi_Calibrated_Values(99) = CInt(TextBox_Mass_A_ADC_2.Text)
@@ -146,11 +146,19 @@ Partial Public Class Calibrate_MF
         Transfer()
         ' Transfer copies the measured rows into the table before this message is shown.
         MsgBox("The new Mass-Flow calibrated values will be updated in the Calibration Screen.  You STILL have to [save] in the Calibration Screen.")
-        Gb_Exit = True
 
         ' Must follow Transfer, because Commit_Changes reads the text boxes that Transfer has just
         ' filled from the measured rows.
-        Commit_Changes()
+        Dim saved_values As Array = DirectCast(Gi_Calibrated_Values.Clone(), Array)
+        Try
+            Commit_Changes()
+        Catch ex As Exception
+            Array.Copy(saved_values, Gi_Calibrated_Values, saved_values.Length)
+            Panel_Mass_Flow.Enabled = True
+            MsgBox("Every calibration box must hold a whole number. The calibrated values were not changed.")
+            Exit Sub
+        End Try
+        Gb_Exit = True
         Gb_Update_Mass_Flow_Values = True
 
 
