@@ -524,8 +524,8 @@ Partial Public Class Calibrations
         '---------------------
         ' Force the console into a LARGEBLOCK waiting mode. Module_Communication subroutine, "Set_CPU_to_Accept_LargeBlock()"
         sStatus = moComm.Set_CPU_to_Accept_LargeBlock("Calibrations.vb/Button_Save_Click_1")
-        ' A non-OK status is only shown and the sequence carries on. The same holds for the send,
-        ' move and flash calls below.
+        ' A non-OK status is only shown and the sequence carries on. The same holds for the send
+        ' and move calls below. A non-OK flash status ends the save.
         If sStatus = "OK" Then
         Else
             MsgBox(sStatus)
@@ -563,6 +563,10 @@ Partial Public Class Calibrations
         If Gs_Inbound_Reply_Data <> "00000" Then
             Gs_Error_LastSender = "Checksum should be 0, but came back as " & Gs_Inbound_Reply_Data
             ErrorScreen("Unable to send LargeBlock data to CPU: Checksum Failure")
+            b_Saving = False
+            NotSaved()
+            Set_CPU_to_Auto_Mode()
+            Mechanical(True)
             Exit Sub
         End If
         oD.T100ms(3)
@@ -584,6 +588,10 @@ Partial Public Class Calibrations
         If Gs_Inbound_Reply_Data <> "00000" Then
             Gs_Error_LastSender = "Unable to move uploaded data to SDRAM location"
             ErrorScreen("Unable to send LargeBlock data to CPU: (see below)")
+            b_Saving = False
+            NotSaved()
+            Set_CPU_to_Auto_Mode()
+            Mechanical(True)
             Exit Sub
         End If
 
@@ -600,11 +608,16 @@ Partial Public Class Calibrations
         If sStatus = "OK" Then
         Else
             MsgBox(sStatus)
+            b_Saving = False
+            NotSaved()
+            Set_CPU_to_Auto_Mode()
+            Mechanical(True)
+            Exit Sub
         End If
 
         Label_Msg.ForeColor = System.Drawing.Color.LimeGreen
-        ' "Saved" is shown whatever status Save_Calibrated_2_Flash returned, because a non-OK
-        ' status only raised a message box.
+        ' "Saved" is shown only when Save_Calibrated_2_Flash returned "OK", because a non-OK
+        ' status leaves the routine above.
         Label_Msg.Text = "Saved"
 
         ' The changed flag is cleared only after the flash call has returned.
@@ -623,8 +636,8 @@ Partial Public Class Calibrations
 
         b_Saving = False
         oD = Nothing
-        ' This line is reached only when both reply checks passed. The early exits above return
-        ' before b_Saving is cleared, before auto mode is restored and before this call runs.
+        ' This line is reached only when both reply checks and the flash write passed. The early
+        ' exits above clear b_Saving, restore auto mode and make this call themselves.
         Mechanical(True)
     End Sub
 End Class
