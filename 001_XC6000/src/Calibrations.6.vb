@@ -39,9 +39,9 @@ Partial Public Class Calibrations
         ' becomes 20.5.
         If d_Por_A < 20 Then d_Por_A = 20
         d_Por_A = d_Por_A + d_StepSize
-        ' Only the slider is capped. d_Por_A keeps the stepped value, which is what is sent and
-        ' shown, and the next Down press pulls it back to 100 before stepping.
+        ' Values above 100 are held at 100, for the slider and for what is sent and shown.
         If d_Por_A > 100 Then
+            d_Por_A = 100
             TrackBar_Por_A.Value = 100
         Else : TrackBar_Por_A.Value = d_Por_A
         End If
@@ -74,10 +74,11 @@ Partial Public Class Calibrations
 
     Private Sub Button_Por_B_Up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Por_B_Up.Click
 
-        ' Same 20 floor and 100 slider cap as Por_A, sent as command 34.
+        ' Same 20 floor and 100 cap as Por_A, sent as command 34.
         If d_Por_B < 20 Then d_Por_B = 20
         d_Por_B = d_Por_B + d_StepSize
         If d_Por_B > 100 Then
+            d_Por_B = 100
             TrackBar_Por_B.Value = 100
         Else : TrackBar_Por_B.Value = d_Por_B
         End If
@@ -244,9 +245,9 @@ Partial Public Class Calibrations
                 End If
 
             Catch ex As Exception
-                ' After this message, execution still reaches the load step below with whatever
-                ' lines were read before the error.
+                ' After this message, nothing is loaded; the Finally block still closes the reader.
                 MessageBox.Show("Error loading file " + dlgOpenFile.FileName + Chr(13) + Chr(10) + ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             Finally
                 ' Check this again, since we need to make sure we didn't throw an exception on open.
                 If Not (sr Is Nothing) Then
