@@ -16,6 +16,8 @@ Public Class Comm
     Private streamReader As StreamReader
     Private streamWriter As StreamWriter
     Private bytDataRead(65534) As Byte
+    Private Shared ReadOnly oInboundLock As New Object()
+    Private bTryConnectOK As Boolean = False
 
     ''' <summary>
     ''' Over TCP, every tenth call sleeps 1 ms and pumps messages, so a long run of writes does not
@@ -43,10 +45,12 @@ Public Class Comm
         Dim sTemp As String = ""
 
         If _Public.bTCP_Connection = True Then
-            If _Public.Gs_TCP_Inbound <> "" Then
-                sTemp = _Public.Gs_TCP_Inbound
-                _Public.Gs_TCP_Inbound = ""
-            End If
+            SyncLock oInboundLock
+                If _Public.Gs_TCP_Inbound <> "" Then
+                    sTemp = _Public.Gs_TCP_Inbound
+                    _Public.Gs_TCP_Inbound = ""
+                End If
+            End SyncLock
 
             Return sTemp
         Else
@@ -74,7 +78,7 @@ Public Class Comm
     End Sub
     Public Sub Close()
         If _Public.bTCP_Connection Then
-            TCP_Init()
+            SocketDispost()
         Else
             Form1.Close_COMM()
         End If
@@ -92,7 +96,7 @@ Public Class Comm
         i = Gi_Q_DGM_A_START
         dTemp = dSend * 10000
 
-        sTemp = dTemp
+        sTemp = CStr(CLng(dTemp))
         ' Text of 8 characters or more is sent as it is, neither padded nor cut.
         Do While Len(sTemp) < 8
             sTemp = "0" & sTemp
@@ -250,8 +254,8 @@ Public Class Comm
             End If
         Loop
 
-        ' iTick only reaches 0 on the timeout path. A served request leaves it above 0.
-        If iTick = 0 Then Return "Save_Calibrated_2_Flash: Time Out"
+        ' The row still reads pending only on the timeout path. A served request leaves it empty.
+        If Gs_Message_Queue(i, 2) <> "" Then Return "Save_Calibrated_2_Flash: Time Out"
 
         Return "OK"
     End Function
@@ -719,10 +723,9 @@ Public Class Comm
         Log_Events("Comm-TCP_Start")
         ' A first character from 1 to 9 is treated as a numeric address and connected directly.
         ' Anything else goes through a name lookup first.
-        If Asc(Left(Gs_CFG_Target_IP, 1)) > 48 And Asc(Left(Gs_CFG_Target_IP, 1)) <= 57 Then
+        If Len(Gs_CFG_Target_IP) > 0 AndAlso Asc(Left(Gs_CFG_Target_IP, 1)) > 48 AndAlso Asc(Left(Gs_CFG_Target_IP, 1)) <= 57 Then
             Log_Events("Comm-TCP_Start 1")
-            TCP_Connect(Gs_CFG_Target_IP, Gs_CFG_Target_Port)
-            bTCP_Connected = True
+            bTCP_Connected = (TCP_Connect(Gs_CFG_Target_IP, Gs_CFG_Target_Port) <> "Unable to Connect")
             Log_Events("Comm-TCP_Start 2")
             Exit Sub
         End If
@@ -734,7 +737,7 @@ Public Class Comm
             Log_Events("Comm-TCP_Start 1b")
             TCP_Try_2_Connect()
             Log_Events("Comm-TCP_Start 2b")
-            bTCP_Connected = True
+            bTCP_Connected = bTryConnectOK
         Catch ex As Exception
             If Gb_Program_End_Flag = False Then
                 Gb_Program_End_Flag = True
@@ -749,6 +752,7 @@ Public Class Comm
 
         Dim sTemp As System.String
         sTemp = TCP_Connect(Gs_CFG_Target_IP, Gs_CFG_Target_Port)
+        bTryConnectOK = (sTemp <> "Unable to Connect")
         If sTemp = "Unable to Connect" Then
             MsgBox("TCP_Connect: Unable to Connect!")
             Exit Sub
@@ -811,15 +815,17 @@ Public Class Comm
         Gi_Debug_TCP_Thread_Count = Gi_Debug_TCP_Thread_Count + 1
         Try
             Gi_TCP_Inbound_Len = tcpClient.GetStream().EndRead(arMsg)
-            ' The next read is started before this chunk is converted.
-            tcpClient.GetStream().BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), tcpClient.GetStream())
             For iPtr = 0 To Gi_TCP_Inbound_Len - 1
                 ' Each byte becomes one character through Chr, using the current code page for
                 ' bytes 128 to 255.
                 sRet = sRet & Chr(bytDataRead(iPtr))
             Next
-            Gs_TCP_Inbound = Gs_TCP_Inbound & sRet
+            SyncLock oInboundLock
+                Gs_TCP_Inbound = Gs_TCP_Inbound & sRet
+            End SyncLock
             Gi_TCP_In_Process_Delay = 1
+            ' The next read is started after this chunk is converted.
+            tcpClient.GetStream().BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), tcpClient.GetStream())
         Catch e As Exception
             ' Any error disposes the socket. The next read is never started, so reading stops
             ' until a reconnect.
