@@ -433,7 +433,7 @@ Public Class Config
                     b_Console_ID_Acquired = False
                     Button(iCOMM_Port_No).visible = True
                     Button(iCOMM_Port_No).Text = "COM " & Gi_XC6000_Comm_Port
-                    If CInt(Gs_CFG_Target_CommPort) = Gi_XC6000_Comm_Port Then Button(iCOMM_Port_No).checked = True
+                    If Val(Gs_CFG_Target_CommPort) = Gi_XC6000_Comm_Port Then Button(iCOMM_Port_No).checked = True
                     iCOMM_Port_No = iCOMM_Port_No + 1
                     ' Stops once eight consoles are listed, one per radio button.
                     If iCOMM_Port_No > 8 Then Exit Do
@@ -538,9 +538,8 @@ Public Class Config
             ' A write failure only shows a message; the function still goes on and returns True.
             MsgBox("Unable to write to the File: " + Gs_XC6000_CFG_NAME)
         End Try
-        ' Implicit String to Integer conversion. Text that is not a number throws here, outside
-        ' the Try.
-        Gi_XC6000_Comm_Port = Gs_CFG_Target_CommPort
+        ' String to Integer conversion through Val. Text that is not a number gives 0.
+        Gi_XC6000_Comm_Port = CInt(Val(Gs_CFG_Target_CommPort))
         Update_Info = True
     End Function
 
@@ -616,35 +615,38 @@ Public Class Config
         Dim Red_Pen As New System.Drawing.Pen(Color.IndianRed, span)  'Reset the line width and color
         Dim Black_Pen As New System.Drawing.Pen(Color.Black, 1)  'Reset the line width and color
         Dim ypoint1, ypoint2, xpoint1, xpoint2 As Integer
+        Dim g As System.Drawing.Graphics = CreateGraphics()
 
         'Trap
-        CreateGraphics.DrawLine(Pen, xc, ystart, xc, ystart - yscale * ymax)
-        CreateGraphics.DrawLine(Red_Pen, xc, ystart, xc, ystart - yscale * Trap_Scaled)
+        g.DrawLine(Pen, xc, ystart, xc, ystart - yscale * ymax)
+        g.DrawLine(Red_Pen, xc, ystart, xc, ystart - yscale * Trap_Scaled)
 
         xpoint1 = xc - span / 2 : xpoint2 = xc + span / 2
         ypoint1 = ystart - yscale * ymax : ypoint2 = ystart
-        CreateGraphics.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1, ypoint1)
-        CreateGraphics.DrawLine(Black_Pen, xpoint2, ypoint2, xpoint2, ypoint1)
+        g.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1, ypoint1)
+        g.DrawLine(Black_Pen, xpoint2, ypoint2, xpoint2, ypoint1)
         Dim ii As Integer
         For ii = 0 To ymax
             ypoint2 = ystart - ii * yscale
-            CreateGraphics.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1 + span, ypoint2)
+            g.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1 + span, ypoint2)
         Next 'each tick
         'Probe
-        CreateGraphics.DrawLine(Pen, x1, ysw, x1, ysw - yscale * ymax)
-        CreateGraphics.DrawLine(Red_Pen, x1, ysw, x1, ysw - yscale * Probe_Scaled)
+        g.DrawLine(Pen, x1, ysw, x1, ysw - yscale * ymax)
+        g.DrawLine(Red_Pen, x1, ysw, x1, ysw - yscale * Probe_Scaled)
 
 
         xpoint1 = x1 - span / 2 : xpoint2 = x1 + span / 2
         ypoint1 = ysw - yscale * ymax : ypoint2 = ysw
-        CreateGraphics.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1, ypoint1)
-        CreateGraphics.DrawLine(Black_Pen, xpoint2, ypoint2, xpoint2, ypoint1)
+        g.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1, ypoint1)
+        g.DrawLine(Black_Pen, xpoint2, ypoint2, xpoint2, ypoint1)
 
         For ii = 0 To ymax
             ypoint2 = ysw - ii * yscale
-            CreateGraphics.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1 + span, ypoint2)
+            g.DrawLine(Black_Pen, xpoint1, ypoint2, xpoint1 + span, ypoint2)
         Next 'each tick
 
+        g.Dispose()
+        Pen.Dispose() : Red_Pen.Dispose() : Black_Pen.Dispose()
 
     End Sub
 
@@ -730,8 +732,8 @@ Public Class Config
 
         Gb_Msg_OK_Flag = True : Gs_Msg2 = "The program must end now, but you can immediately re-lauch it."
         Gb_Comm_Test = False
-        If Gi_First_Try_Error_Count > Gi_Gi_COMM_TEST_THRESHOLD Then Gs_Msg = "High error rate in the attempt to communicate with the console (" _
-                 + CStr(Gi_First_Try_Error_Count) + ")""" _
+        If count > Gi_Gi_COMM_TEST_THRESHOLD Then Gs_Msg = "High error rate in the attempt to communicate with the console (" _
+                 + CStr(count) + ")""" _
                  Else Gs_Msg = SS
         ' Waits for the message to be closed, then ends the whole program, so a restart follows
         ' every check.
