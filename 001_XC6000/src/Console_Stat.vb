@@ -70,6 +70,7 @@ Public Class Console_Stat
         Dim sContent As String = _Public.moComm.CPU_Read_RAM_Sec("Maintenance/Button_ViewLogs_Click", CInt(FiveCharStr(Gs_GET_LOGFILE_FROM_SD)))
         If sContent <> "OK" Then
             MsgBox("Maintenance/Button_ViewLogs_Click: " & sContent)
+            Call Set_CPU_to_Auto_Mode()
             Exit Sub
         Else
             ' Waits for the device reply to reach TextBox1. Timer1_Tick copies it there only while
@@ -85,9 +86,10 @@ Public Class Console_Stat
             End While
         End If
 
-        ' Zero here means the wait ended on the timeout, not on "<CS_OK>".
-        If loop_timeout = 0 Then
+        ' No "<CS_OK>" here means the wait ended on the timeout.
+        If InStr(TextBox1.Text, "<CS_OK>") = 0 Then
             MsgBox("Critical Error in Maintenance.vb/Button_ViewLogs_Click")
+            Call Set_CPU_to_Auto_Mode()
             Return
         End If
 
@@ -155,6 +157,7 @@ Public Class Console_Stat
             MyFile.Close()
             Label1.Text = "File saved to: " & "c:\Fabrikam\XC6000_Internal_Stat.txt"
         Catch e
+            Label1.Text = "File not saved: " & e.Message
             Try
                 MyFile.Close()
             Catch e
