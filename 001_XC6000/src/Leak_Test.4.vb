@@ -495,7 +495,7 @@ Partial Public Class Leak_Test
         Label_B_PassedFail.BackColor = Drawing.Color.DarkGreen
         Label_B_PassedFail.ForeColor = Drawing.Color.White
         Label_B_PassedFail.Visible = True
-        Label_Time_Remain_B.Visible = False
+        Label_B_Time.Visible = False
         Button_Test_B.Text = "Stop_Test"
         Button_Test_B.Enabled = False 'Don't make it visible until after a "stop Pump Pumps' signal has been sent
         b_Passed_B = True
