@@ -67,28 +67,32 @@ Partial Public Class Leak_Test
         Dim myPen1 As Pen
         myPen1 = New Pen(d_BarColor1, 1)
         g.DrawLine(myPen1, 38, d_Height, 38, 151)
-        myPen1 = New Pen(d_BackColor2, 1)
+        myPen1.Color = d_BackColor2
         ' Each call draws on a new bitmap, so the part above the bar must be painted with the
         ' background every time.
         g.DrawLine(myPen1, 38, 6, 38, d_Height - 1)
-        myPen1 = New Pen(d_BarColor2, 1)
+        myPen1.Color = d_BarColor2
         g.DrawLine(myPen1, 39, d_Height, 39, 151)
-        myPen1 = New Pen(d_BackColor2, 1)
+        myPen1.Color = d_BackColor2
         g.DrawLine(myPen1, 39, 6, 39, d_Height - 1)
-        myPen1 = New Pen(d_BarColor3, 1)
+        myPen1.Color = d_BarColor3
         g.DrawLine(myPen1, 40, d_Height, 40, 151)
-        myPen1 = New Pen(d_BackColor2, 1)
+        myPen1.Color = d_BackColor2
         g.DrawLine(myPen1, 40, 6, 40, d_Height - 1)
-        myPen1 = New Pen(d_BarColor4, 1)
+        myPen1.Color = d_BarColor4
         g.DrawLine(myPen1, 41, d_Height, 41, 151)
-        myPen1 = New Pen(d_SideProfile, 1)
+        myPen1.Color = d_SideProfile
         g.DrawLine(myPen1, 41, 6, 41, d_Height - 1)
-        myPen1 = New Pen(d_BarColor4, 1)
+        myPen1.Color = d_BarColor4
         g.DrawLine(myPen1, 42, d_Height, 42, 151)
-        myPen1 = New Pen(d_InsideProfile, 1)
+        myPen1.Color = d_InsideProfile
         g.DrawLine(myPen1, 42, 6, 42, d_Height - 1)
+        myPen1.Dispose()
+        g.Dispose()
 
+        Dim oldImage As Image = Pic_A.Image
         Pic_A.Image = bmap
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 
@@ -150,25 +154,29 @@ Partial Public Class Leak_Test
         Dim myPen1 As Pen
         myPen1 = New Pen(d_BarColor1, 1)
         g.DrawLine(myPen1, 36, d_Height, 36, 152)
-        myPen1 = New Pen(d_BackColor2, 1)
+        myPen1.Color = d_BackColor2
         g.DrawLine(myPen1, 36, 7, 36, d_Height - 1)
-        myPen1 = New Pen(d_BarColor2, 1)
+        myPen1.Color = d_BarColor2
         g.DrawLine(myPen1, 37, d_Height, 37, 152)
-        myPen1 = New Pen(d_BackColor2, 1)
+        myPen1.Color = d_BackColor2
         g.DrawLine(myPen1, 37, 7, 37, d_Height - 1)
-        myPen1 = New Pen(d_BarColor3, 1)
+        myPen1.Color = d_BarColor3
         g.DrawLine(myPen1, 38, d_Height, 38, 152)
-        myPen1 = New Pen(d_BackColor2, 1)
+        myPen1.Color = d_BackColor2
         g.DrawLine(myPen1, 38, 7, 38, d_Height - 1)
-        myPen1 = New Pen(d_BarColor4, 1)
+        myPen1.Color = d_BarColor4
         g.DrawLine(myPen1, 39, d_Height, 39, 152)
-        myPen1 = New Pen(d_SideProfile, 1)
+        myPen1.Color = d_SideProfile
         g.DrawLine(myPen1, 39, 7, 39, d_Height - 1)
-        myPen1 = New Pen(d_BarColor4, 1)
+        myPen1.Color = d_BarColor4
         g.DrawLine(myPen1, 40, d_Height, 40, 152)
-        myPen1 = New Pen(d_InsideProfile, 1)
+        myPen1.Color = d_InsideProfile
         g.DrawLine(myPen1, 40, 7, 40, d_Height - 1)
+        myPen1.Dispose()
+        g.Dispose()
+        Dim oldImage As Image = Pic_B.Image
         Pic_B.Image = bmap
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
 #Region " Recorded Results for Month Of April 1, 2009"
