@@ -283,9 +283,8 @@ Public Class Maintenance
    
     Private Sub Button_LLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_LLeft.Click
         TextBox_InString.Text = Trim(TextBox_InString.Text)
-        ' Drops the first character after trimming. On empty text the length is -1, which Right
-        ' rejects with an exception.
-        TextBox_InString.Text = Microsoft.VisualBasic.Right(TextBox_InString.Text, Len(TextBox_InString.Text) - 1)
+        ' Drops the first character after trimming. Empty text stays empty.
+        TextBox_InString.Text = Mid(TextBox_InString.Text, 2)
 
 
     End Sub
