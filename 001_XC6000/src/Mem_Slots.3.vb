@@ -119,7 +119,7 @@ Partial Public Class Mem_Slots
                 sOut_Str = sOut_Str & _UniformLen(Int(Conv_F2C(Gd_U_TP_Aux) + 0.5), 8)
                 sOut_CSV = sOut_CSV & _UniformLen(Int(Conv_F2C(Gd_U_TP_Aux) + 0.5), 8) & ","
                 If b_Do_Avg Then
-                    dAux_Sum = dAux_Sum + Int(Conv_F2C(Gd_U_TP_Aux)) : dAux_Count = dAux_Count + 1
+                    dAux_Sum = dAux_Sum + Conv_F2C(Gd_U_TP_Aux) : dAux_Count = dAux_Count + 1
                 End If
             End If
         End If
@@ -272,7 +272,7 @@ Partial Public Class Mem_Slots
                 ' written as "-" followed by its formatted size. The sum uses the signed value.
                 sOut_Str = sOut_Str & _UniformLen(Format4Two(dTemp / 100.0), 8)
                 sOut_CSV = sOut_CSV & _UniformLen(Format4Two(dTemp / 100.0), 8) & ","
-            ElseIf Format4Two(-dTemp / 100) = "-0.00" Then
+            ElseIf Format4Two(Math.Abs(dTemp) / 100) = "0.00" Then
                 sOut_Str = sOut_Str & _UniformLen(" " & Format4Two(0.0), 8)
                 sOut_CSV = sOut_CSV & _UniformLen(" " & Format4Two(0.0), 8) & ","
             Else
