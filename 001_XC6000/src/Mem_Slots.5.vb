@@ -232,9 +232,9 @@ Partial Public Class Mem_Slots
                 End If
             Next y
             Gb_Busy_Exporting = False
+            ' iX starts at 1 to count the first slot exported above.
+            MsgBox(CStr(iX) & " Memory Slots were exported.")
         End If
-        ' iX starts at 1 to count the first slot exported above.
-        MsgBox(CStr(iX) & " Memory Slots were exported.")
     End Sub
 
     Private Sub Button_Help_Me_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help.Click
