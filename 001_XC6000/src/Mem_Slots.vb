@@ -326,8 +326,11 @@ Partial Public Class Mem_Slots
         sFileName = Fix4_Proper_FileName(sFileName)
         dlgSaveFile.FileName = sFileName
         Timer_Progress.Enabled = False
-        ' Cancelling leaves before the busy flag is set, so nothing needs undoing.
-        If dlgSaveFile.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        ' Cancelling leaves before the busy flag is set, so only the progress timer needs turning back on.
+        If dlgSaveFile.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Timer_Progress.Enabled = True
+            Exit Sub
+        End If
         Gb_Busy_Exporting = True
         sFileNameSave = dlgSaveFile.FileName
         sDirectory_Name = Get_Dir_Name(sFileNameSave)
