@@ -502,6 +502,7 @@ Partial Public Class Monitor
                 Me.Enabled = False
                 VERIFY.ShowDialog()
                 VERIFY.Focus()
+                VERIFY.Dispose()
                 Me.Enabled = True
             End If
             ' This also runs on the same tick the dialog closes, because the flag is already 1.
@@ -674,7 +675,7 @@ Partial Public Class Monitor
 
         If Gb_English_Unit = True Then
             If DP > 50 Or DP < 0 Then
-                Label_DeltaP_10.Text = "!" & Format4Two(CStr(-Gd_U_Delta_P / 100)) 'cm
+                Label_DeltaP_10.Text = "!" & Format4Two(CStr(Gd_U_Delta_P / 100)) 'cm
             Else
                 Label_DeltaP_10.Text = Format4Two(Gd_U_Delta_P / 100) 'cm
             End If
@@ -696,7 +697,7 @@ Partial Public Class Monitor
         Else
 
             If DP > 50 Or DP < 0 Then
-                Label_DeltaP_10.Text = "!" & Format4Two(CStr(Conv_in2cm(-Gd_U_Delta_P / 100))) 'cm
+                Label_DeltaP_10.Text = "!" & Format4Two(CStr(Conv_in2cm(Gd_U_Delta_P / 100))) 'cm
             Else
                 Label_DeltaP_10.Text = Format4Two(Conv_in2cm(Gd_U_Delta_P / 100)) 'cm
             End If
