@@ -299,72 +299,78 @@ Partial Public Class Monitor
 		' CreateGraphics paints straight onto the form without keeping the image. Anything Windows
 		' repaints stays blank until the next tick redraws it.
 		myPen = New Pen(o_THer_N1, 1)
-		CreateGraphics.DrawLine(myPen, 677, i_Lenght, 677, 233)
+		Draw_Ther_Line(myPen, 677, i_Lenght, 677, 233)
 
 		myPen = New Pen(o_Over_range_Color, 1)
-		CreateGraphics.DrawLine(myPen, 677, 77, 677, i_Lenght - 1)
+		Draw_Ther_Line(myPen, 677, 77, 677, i_Lenght - 1)
 
 		myPen = New Pen(o_THer_N2, 1)
-		CreateGraphics.DrawLine(myPen, 678, i_Lenght, 678, 233)
+		Draw_Ther_Line(myPen, 678, i_Lenght, 678, 233)
 
 		myPen = New Pen(o_Over_range_Color, 1)
-		CreateGraphics.DrawLine(myPen, 678, 77, 678, i_Lenght - 1)
+		Draw_Ther_Line(myPen, 678, 77, 678, i_Lenght - 1)
 
 		myPen = New Pen(o_THer_N3, 1)
-		CreateGraphics.DrawLine(myPen, 679, i_Lenght, 679, 233)
+		Draw_Ther_Line(myPen, 679, i_Lenght, 679, 233)
 
 		myPen = New Pen(o_Over_range_Color1, 1)
-		CreateGraphics.DrawLine(myPen, 679, 77, 679, i_Lenght - 1)
+		Draw_Ther_Line(myPen, 679, 77, 679, i_Lenght - 1)
 
 		myPen = New Pen(o_THer_N4, 1)
-		CreateGraphics.DrawLine(myPen, 680, i_Lenght, 680, 233)
+		Draw_Ther_Line(myPen, 680, i_Lenght, 680, 233)
 
 		myPen = New Pen(o_Over_range_Color2, 1)
-		CreateGraphics.DrawLine(myPen, 680, 77, 680, i_Lenght - 1)
+		Draw_Ther_Line(myPen, 680, 77, 680, i_Lenght - 1)
 
 		myPen = New Pen(o_THer_N4, 1)
-		CreateGraphics.DrawLine(myPen, 681, i_Lenght, 681, 233)
+		Draw_Ther_Line(myPen, 681, i_Lenght, 681, 233)
 
 		myPen = New Pen(o_Over_range_Color3, 1)
-		CreateGraphics.DrawLine(myPen, 681, 77, 681, i_Lenght - 1)
+		Draw_Ther_Line(myPen, 681, 77, 681, i_Lenght - 1)
 
 		'Tube B
 
 		myPen = New Pen(o_THer_B1, 1)
-		CreateGraphics.DrawLine(myPen, 749, i_Lenght_B, 749, 233)
+		Draw_Ther_Line(myPen, 749, i_Lenght_B, 749, 233)
 
 		myPen = New Pen(o_Over_range_Color, 1)
-		CreateGraphics.DrawLine(myPen, 749, 77, 749, i_Lenght_B - 1)
+		Draw_Ther_Line(myPen, 749, 77, 749, i_Lenght_B - 1)
 
 
 		myPen = New Pen(o_THer_B2, 1)
-		CreateGraphics.DrawLine(myPen, 750, i_Lenght_B, 750, 233)
+		Draw_Ther_Line(myPen, 750, i_Lenght_B, 750, 233)
 
 		myPen = New Pen(o_Over_range_Color, 1)
-		CreateGraphics.DrawLine(myPen, 750, 77, 750, i_Lenght_B - 1)
+		Draw_Ther_Line(myPen, 750, 77, 750, i_Lenght_B - 1)
 
 		myPen = New Pen(o_THer_B3, 1)
-		CreateGraphics.DrawLine(myPen, 751, i_Lenght_B, 751, 233)
+		Draw_Ther_Line(myPen, 751, i_Lenght_B, 751, 233)
 
 		myPen = New Pen(o_Over_range_Color1, 1)
-		CreateGraphics.DrawLine(myPen, 751, 77, 751, i_Lenght_B - 1)
+		Draw_Ther_Line(myPen, 751, 77, 751, i_Lenght_B - 1)
 
 		myPen = New Pen(o_THer_B4, 1)
-		CreateGraphics.DrawLine(myPen, 752, i_Lenght_B, 752, 233)
+		Draw_Ther_Line(myPen, 752, i_Lenght_B, 752, 233)
 
 		myPen = New Pen(o_Over_range_Color2, 1)
-		CreateGraphics.DrawLine(myPen, 752, 77, 752, i_Lenght_B - 1)
+		Draw_Ther_Line(myPen, 752, 77, 752, i_Lenght_B - 1)
 
 		myPen = New Pen(o_THer_B4, 1)
-		CreateGraphics.DrawLine(myPen, 753, i_Lenght_B, 753, 233)
+		Draw_Ther_Line(myPen, 753, i_Lenght_B, 753, 233)
 
 		myPen = New Pen(o_Over_range_Color3, 1)
-		CreateGraphics.DrawLine(myPen, 753, 77, 753, i_Lenght_B - 1)
+		Draw_Ther_Line(myPen, 753, 77, 753, i_Lenght_B - 1)
 
 
 		Exit Sub
 
 
+	End Sub
+	Private Sub Draw_Ther_Line(ByVal o_Pen As Pen, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+		Using o_Graphics As Graphics = CreateGraphics()
+			o_Graphics.DrawLine(o_Pen, x1, y1, x2, y2)
+		End Using
+		o_Pen.Dispose()
 	End Sub
 	Private Sub Label24_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label24.Click
 		If Gs_Profile(71) = "Constant" Then
