@@ -133,6 +133,7 @@ Partial Public Class Monitor_B
                 objForm.ShowDialog()
                 objForm.Focus()
                 Me.Enabled = True
+                objForm.Dispose()
             End If
 
             If Gs_Verify_Cartridges = 1 Then
@@ -421,8 +422,9 @@ Partial Public Class Monitor_B
 
 
         Label_Time_Remain.Text = sa
+        If Gi_Inbound(27) = 0 And Gb_Monitor_View_ONLY Then Label_Time_Remain.Text = "-"
 
-        Label_Average_Period.Text = Gi_Inbound(57)
+        If Gi_Inbound(27) <> 1 Then Label_Average_Period.Text = Gi_Inbound(57)
 
         ' For a Date, comparing with Nothing tests for the default value. The start date/time is
         ' requested on every tick until it has been set.
