@@ -35,8 +35,6 @@ Public Class Sample1
     ''' match Sample1_Load, or saved values will come back in the wrong boxes.
     ''' </summary>
     Public Sub SaveInfo()
-        'if there were tildas (~) entered by the user, remove them and substitute underscores.
-        Call No_Tilda_in_Gs_Profile()
         ' Slots 11-14 hold the client, 15-18 the testing company and 19-22 the staff names.
         Gs_Profile(11) = TextBox_Client_Name.Text
         Gs_Profile(12) = TextBox_Client_Address1.Text
@@ -50,6 +48,8 @@ Public Class Sample1
         Gs_Profile(20) = TextBox_Operator.Text
         Gs_Profile(21) = TextBox_Assistant1.Text
         Gs_Profile(22) = TextBox_Assistant2.Text
+        'if there were tildas (~) entered by the user, replace them with backticks.
+        Call No_Tilda_in_Gs_Profile()
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Client_Name.TextChanged
 
