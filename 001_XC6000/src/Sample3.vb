@@ -48,8 +48,8 @@ Partial Class Sample3
 
         ' Slot 91 holds the checkbox as "1" or "0". On load, any value other than "1" means
         ' unchecked.
-        If CheckBox_Use_DGM_backup.Checked = True Then Gs_Profile(91) = "1" Else Gs_Profile(91) = "0"
         If Gi_Console_Type <> 1 Then CheckBox_Use_DGM_backup.Checked = False
+        If CheckBox_Use_DGM_backup.Checked = True Then Gs_Profile(91) = "1" Else Gs_Profile(91) = "0"
 
     End Sub
 
