@@ -105,7 +105,7 @@ Partial Public Class Set_Probe
                 Label_Probe_Temp.ForeColor = Color.Red
             Else
                 Label_Probe_Temp.ForeColor = Color.Blue
-                If Gd_U_TP_Probe > 100 Then
+                If Conv_F2C(CSng(Gd_U_TP_Probe)) > 100 Then
                     Label_Probe_Temp.Text = CStr(VB.Int(Conv_F2C(CSng(Gd_U_TP_Probe)) + 0.5#)) + " C"
                 Else
                     Label_Probe_Temp.Text = Format4One(Conv_F2C(CSng(Gd_U_TP_Probe))) + " C"
@@ -116,7 +116,7 @@ Partial Public Class Set_Probe
                 Label_Chiller_Temp.ForeColor = Color.Red
             Else
                 Label_Chiller_Temp.ForeColor = Color.Blue
-                If Gd_U_TP_Chiller > 100 Then
+                If Conv_F2C(CSng(Gd_U_TP_Chiller)) > 100 Then
                     Label_Chiller_Temp.Text = CStr(VB.Int(Conv_F2C(CSng(Gd_U_TP_Chiller)) + 0.5#)) + " C"
                 Else
                     Label_Chiller_Temp.Text = Format4One(Conv_F2C(CSng(Gd_U_TP_Chiller))) + " C"
@@ -302,22 +302,31 @@ Partial Public Class Set_Probe
         Gs_Help = sScreenName + "Delta_P_Indicator" : Gb_Screen_Help = True
     End Sub
     Private Sub CheckBox_ByPass_Trap_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_ByPass_Trap.CheckedChanged
-        ' CheckedChanged fires after the box has already toggled, so in help mode the bypass state
-        ' still changes.
+        ' CheckedChanged fires after the box has already toggled, so in help mode the toggle is
+        ' undone here.
         If bHelp_Flag Then
             Gs_Help = sScreenName + "CheckBox_Bypass" : Gb_Screen_Help = True
+            RemoveHandler CheckBox_ByPass_Trap.CheckedChanged, AddressOf CheckBox_ByPass_Trap_CheckedChanged
+            CheckBox_ByPass_Trap.Checked = Not CheckBox_ByPass_Trap.Checked
+            AddHandler CheckBox_ByPass_Trap.CheckedChanged, AddressOf CheckBox_ByPass_Trap_CheckedChanged
             Return
         End If
     End Sub
     Private Sub CheckBox_ByPass_Probe_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_ByPass_Probe.CheckedChanged
         If bHelp_Flag Then
             Gs_Help = sScreenName + "CheckBox_Bypass" : Gb_Screen_Help = True
+            RemoveHandler CheckBox_ByPass_Probe.CheckedChanged, AddressOf CheckBox_ByPass_Probe_CheckedChanged
+            CheckBox_ByPass_Probe.Checked = Not CheckBox_ByPass_Probe.Checked
+            AddHandler CheckBox_ByPass_Probe.CheckedChanged, AddressOf CheckBox_ByPass_Probe_CheckedChanged
             Return
         End If
     End Sub
     Private Sub CheckBox_ByPass_Chiller_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_ByPass_Chiller.CheckedChanged
         If bHelp_Flag Then
             Gs_Help = sScreenName + "CheckBox_Bypass" : Gb_Screen_Help = True
+            RemoveHandler CheckBox_ByPass_Chiller.CheckedChanged, AddressOf CheckBox_ByPass_Chiller_CheckedChanged
+            CheckBox_ByPass_Chiller.Checked = Not CheckBox_ByPass_Chiller.Checked
+            AddHandler CheckBox_ByPass_Chiller.CheckedChanged, AddressOf CheckBox_ByPass_Chiller_CheckedChanged
             Return
         End If
     End Sub
