@@ -864,7 +864,7 @@ Get_Previous_Return_Inbound_Message:
             ' NaN instead of raising an error.
             dSlope = dSlope / (Gi_Calibrated_Values(91) - Gi_Calibrated_Values(89))
             dResult_A = dSlope * (iADC_Value - Gi_Calibrated_Values(89))
-            dResult_A = dResult_A + Gi_Calibrated_Values(90)
+            dResult_A = dResult_A + Gi_Calibrated_Values(90) / 100
             ' Negative readings are clamped to 0.
             If dResult_A < 0 Then
                 dResult_A = 0
@@ -876,7 +876,7 @@ Get_Previous_Return_Inbound_Message:
         dSlope = (Gi_Calibrated_Values(96) - Gi_Calibrated_Values(94)) / 100
         dSlope = dSlope / (Gi_Calibrated_Values(95) - Gi_Calibrated_Values(93))
         dResult_B = dSlope * (iADC_Value - Gi_Calibrated_Values(93))
-        dResult_B = dResult_B + Gi_Calibrated_Values(94)
+        dResult_B = dResult_B + Gi_Calibrated_Values(94) / 100
         If dResult_B < 0 Then
             dResult_B = 0
         End If
