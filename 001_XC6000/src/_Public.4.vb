@@ -153,7 +153,7 @@ Partial Module _Public
                 Gd_U_TP_Internal = dTP_Internal
 
                 ' collect status and additional values
-                iWindow = CInt(Gi_1_Status_ / 1000)
+                iWindow = Int(Gi_1_Status_ / 1000)
 
                 ' A thousands value of 4 to 7 means heater on. After removing 4, 1 is the MAC
                 ' relay, 2 the flow relay and 3 both.
@@ -183,7 +183,7 @@ Partial Module _Public
                 End If
 
                 ' are heaters************************************************
-                iWindow = CInt(Gi_1_Status_ / 1000)
+                iWindow = Int(Gi_1_Status_ / 1000)
                 ' Heater control counts as enabled only when the thousands value is exactly 4,
                 ' that is heater on with neither relay.
                 If iWindow = 4 Then
@@ -537,7 +537,7 @@ Partial Module _Public
         'par and field the the profile info from the drive
         If Len(sProfileName) > 0 Then
             For iLoopCounter = 1 To 99
-                sWork = Left(sInbound, 69 + 22)
+                sWork = Left(sInbound, 69 + 23)
                 ' Each record is taken as 92 characters, so the text must hold 99 full records. A
                 ' shorter string makes Right get a negative length and throw, and this loop is not
                 ' inside the Try.
