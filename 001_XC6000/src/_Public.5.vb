@@ -363,8 +363,8 @@ Partial Module _Public
     End Sub
 
     Public Sub Upload_Leak_Test_Results(ByVal iSectorLocation As Integer, ByVal sTemp As String, ByVal sCaller As String)
-        If Len(sTemp) > 1022 Then
-            sTemp = Left(sTemp, 511)
+        If Len(sTemp) > 1020 Then
+            sTemp = Left(sTemp, 1020)
         End If
         ' Slot 27 is padded with spaces to 2044 characters before upload.
         If iSectorLocation = 27 Then
@@ -518,6 +518,8 @@ Partial Module _Public
             Next
             If bAscending Then
                 Gb_Use_New_TC_Cals = True
+            Else
+                Gb_Use_New_TC_Cals = False
             End If
         End If
 
@@ -675,7 +677,7 @@ Partial Module _Public
         End While
         'End Waiting to get an answer
 
-        If iMax_Wait_Time = 0 Then
+        If Not Gb_Block_Sent_Confirmed Then
             MsgBox("Critical Error in Public/Set_Mem_Slot_and_Read_Profile_1")
             Return "Error"
         End If
@@ -691,7 +693,10 @@ Partial Module _Public
         Dim iMax_Wait_Time As Integer
 
         iMax_Wait_Time = 3
-        If bSet_Mem_lot Then sResults = Set_Memory_Slot(iSlotNum)
+        If bSet_Mem_lot Then
+            sResults = Set_Memory_Slot(iSlotNum)
+            If sResults <> "OK" Then Return sResults
+        End If
 
         Adv_Message_ProgressBar()
         sID_1 = Read_SDRAM_Sectors_Binary_(1, 39, "Set_Mem_Slot_and_Read_Profile_ID1")

@@ -394,7 +394,7 @@ Partial Module _Public
         Load_Profile_From_Console = Set_Mem_Slot_and_Read_Profile(iSlotNum, True)
         Adv_Message_ProgressBar()
 
-        If b_Restore_Profile Then
+        If b_Restore_Profile And Load_Profile_From_Console = "OK" Then
             ' Copies entries 1 to 181 of the saved values over those just read from the slot. This
             ' must come after the read, or the read would overwrite them.
             For i = 0 To Gi_RTC_ROM_0
