@@ -50,7 +50,7 @@ Partial Module _Public
         iTries = 1
         Gi_Upload_string_Tries = 10
         Do While Gi_Upload_string_Tries > 0
-            Log_Events(sCaller & "Upload with try number:" & (CStr(iTries) / CStr(10)))
+            Log_Events(sCaller & "Upload with try number:" & CStr(iTries) & "/" & CStr(10))
             ' End stops the whole application at once, without returning to the caller.
             If Gb_End Then End
             sResult = UploadString_(sUpLoadStr, iSlotNum, sCaller)
@@ -206,8 +206,7 @@ Partial Module _Public
                                              ByVal sErrMessage As String) As String
         Dim sResult As String
         Dim NumberOfTries As Integer
-        ' NumberOfTries only drops when the read itself fails. A checksum failure repeats the read
-        ' without counting.
+        ' NumberOfTries drops when the read itself fails and when a checksum fails.
         NumberOfTries = 3       '33% chance of successful read if the linefeed occurs within the body of the block
         While NumberOfTries > 0
             If Gb_End Then End
@@ -232,6 +231,7 @@ Partial Module _Public
                 Return (Gs_In_Block_1024)
             Else
                 Gs_Inbound = "Error: CS Failure"
+                NumberOfTries -= 1
             End If
         End While
         Return ("Error: Unable to get block number: " & iBlockNumber)
@@ -320,9 +320,9 @@ Partial Module _Public
                 Delay_Rtn -= 1
             End If
         End While
-        ' Delay_Rtn is 0 only when the count ran out, even if CTS arrived in that last second. The
-        ' date command is then not sent.
-        If Delay_Rtn = 0 Then
+        ' Only a missing CTS after the count ran out is reported, and the date command is then
+        ' not sent.
+        If Gb_Message_Queue_CTS = False Then
             MsgBox("Critical Error in Main/Set_CPU_Clock/Gi_CPU_SET_RTC_HHMMSS")
             Exit Sub
         End If
@@ -354,7 +354,7 @@ Partial Module _Public
                 Delay_Rtn -= 1
             End If
         End While
-        If Delay_Rtn = 0 Then
+        If Gb_Message_Queue_CTS = False Then
             MsgBox("Critical Error in Main/Set_CPU_Clock/Gi_CPU_SET_RTC_YYMMDD")
             Exit Sub
         End If
