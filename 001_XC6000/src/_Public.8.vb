@@ -54,9 +54,9 @@ Partial Module _Public
 
         If Gb_Military_Time_Format = False Then
             sTemp1 = Trim(sTemp)
-            sTime = VB.Left(sTemp1, InStr(sTemp1, ":") - 1)
-            sTemp1 = VB.Right(sTemp1, Len(sTemp1) - InStr(sTemp1, ":") + 1)
             Try
+                sTime = VB.Left(sTemp1, InStr(sTemp1, ":") - 1)
+                sTemp1 = VB.Right(sTemp1, Len(sTemp1) - InStr(sTemp1, ":") + 1)
                 i = CInt(sTime)  'AS THE HOUR ONLY CAN BE CONVERTED TO A VALID INTEGER
                 ' Hours above 12 become PM with 12 subtracted, and 12 itself is PM: "14" gives "02
                 ' PM", "12" gives "12 PM", "09" gives "09 AM".
@@ -69,6 +69,9 @@ Partial Module _Public
                 End If
                 If i = 12 Then
                     sPM_AM = "PM"
+                End If
+                If i = 0 Then
+                    i = 12
                 End If
 
                 If i < 10 Then
@@ -150,7 +153,7 @@ Partial Module _Public
         Try
             If CInt(Gs_Profile(94)) > 0 Then
                 ' Gs_Profile(94) is a power-of-ten exponent: 2 turns 1234 into 12.34, and -1 turns
-                ' 5 into 50. A non-numeric entry returns 1, not the input. The space-stripped text
+                ' 5 into 50. A non-numeric entry returns the input unscaled. The space-stripped text
                 ' is written back into the profile.
                 For j = 1 To CInt(Gs_Profile(94))
                     Ext_Flow_Scaling = Ext_Flow_Scaling / 10
@@ -162,7 +165,7 @@ Partial Module _Public
                 Next j
             End If
         Catch ex As Exception
-            Ext_Flow_Scaling = 1
+            Ext_Flow_Scaling = iTemp
             Exit Function
         End Try
     End Function
@@ -507,6 +510,7 @@ Partial Module _Public
         If Gi_Error_SD_Major_Failure > 0 Then
             s = "Problem: SD (Secured Device) memory card FAIL!.  Data from the last run is incomplete." & sNEWLINE
             s = s + "Solution: Obtain an SD memory card of 512K (up to 2G) and then contact Contoso for swapping out procedure."
+            MsgBox(s)
         End If
     End Sub
 
