@@ -116,10 +116,11 @@ Partial Module _Public
             Profile_Name = "(BAD Slot) - " + Profile_Name
         End If
 
-        ' Pads to at least 255 characters; a longer name is not cut.
+        ' Pads to 255 characters; a longer name is cut to 255.
         Do Until Len(Profile_Name) >= 255
             Profile_Name = Profile_Name + " "
         Loop
+        Profile_Name = Left$(Profile_Name, 255)
         ' The first 255 characters of the stored block are kept and the padded name follows,
         ' giving 510 characters before the two checksum bytes.
         Bin_Block = Mid$(Profile_Name_Save, 1, 255)
@@ -415,7 +416,7 @@ Partial Module _Public
         ' Gl_Freq is taken as counter ticks per second, so the target is 1 ms ahead: with
         ' 10,000,000 that is 10,000 ticks.
         lWait_Loc = lStart_Loc + (Gl_Freq * fSEC_TO_WAIT)
-        Do While lWait_Loc < lStart_Loc
+        Do While lStart_Loc < lWait_Loc
             Call QueryPerformanceCounter(lStart_Loc)
         Loop
     End Sub
@@ -550,7 +551,7 @@ Partial Module _Public
             Dim cntrlArray As ArrayList = New ArrayList()
 
             ' If the control array doesn't exist, make it.
-            Dim ctrl_type As Type
+            Dim ctrl_type As Type = GetType(Control)
 
             Dim ctrl As Control
             Dim max_index As Short = -1
@@ -563,7 +564,7 @@ Partial Module _Public
                 ' IndexOf 0 means the name starts with the prefix, compared ignoring case.
                 cx = ctrl.Name.ToLower.IndexOf(controlName.ToLower & separator)
                 If cx = 0 Then
-                    index_string = ctrl.Name.Substring(controlName.Length)
+                    index_string = ctrl.Name.Substring(controlName.Length + Len(separator))
 
 
                     ' Only all-digit suffixes count; the largest one sets the array length.
