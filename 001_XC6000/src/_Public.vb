@@ -635,7 +635,7 @@ Partial Module _Public
         Gs_Profile(47) = "4,20,10,Alert"
         Gs_Profile(48) = "284.5,320.5,20,10,DISABLE,"
 
-        Gi_AP_Sample_Time_4_Each_Point = 0
+        Gi_AP_Sample_Time_4_Each_Point = 1
         Gi_AP_Auto_Restart = 0
 
     End Sub
@@ -650,9 +650,10 @@ Partial Module _Public
         ' Now.Millisecond only runs 0 to 999, so this must be called at least once a second. Whole
         ' seconds between two calls are lost: after 1.5 s only 500 is added, and after exactly 1 s
         ' the values match and nothing is added.
-        If Gi_ms_Free_Running_Old <> Now.Millisecond Then
-            iTemp = Now.Millisecond - Gi_ms_Free_Running_Old            'keep free running
-            Gi_ms_Free_Running_Old = Now.Millisecond
+        Dim iNow_ms As Int32 = Now.Millisecond
+        If Gi_ms_Free_Running_Old <> iNow_ms Then
+            iTemp = iNow_ms - Gi_ms_Free_Running_Old            'keep free running
+            Gi_ms_Free_Running_Old = iNow_ms
             ' A negative difference means the millisecond field wrapped past 999, and adding 1000
             ' gives the real step. For example, old 990 and now 15 gives 15 - 990 = -975, plus
             ' 1000 = 25 ms.
