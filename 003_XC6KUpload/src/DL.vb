@@ -26,7 +26,7 @@ Public Class DL
         ' address, TCP port and USB port. Any exception resets the three text fields, but a radio
         ' choice already made stays.
         If Is_File_Exist(Gs_XC6000_CFG_NAME) = True Then
-            Dim stream_reader As System.IO.StreamReader
+            Dim stream_reader As System.IO.StreamReader = Nothing
             Try
                 stream_reader = New System.IO.StreamReader(Gs_XC6000_CFG_NAME)
                 sTemp = Extract_CFG_Value_From_Line(stream_reader.ReadLine())
@@ -40,6 +40,8 @@ Public Class DL
                 TextBox_USB_Port.Text = Extract_CFG_Value_From_Line(stream_reader.ReadLine())
             Catch ex As Exception
                 Default_Values()
+            Finally
+                If stream_reader IsNot Nothing Then stream_reader.Dispose()
             End Try
         Else
         End If
@@ -168,6 +170,11 @@ Public Class DL
             If sResults = "" Then
                 MsgBox("ERROR: Unable to connect (1)")
                 Gb_Uploading = False
+                Button_Select_File.Enabled = True
+                Button_Firmware_Upload.Enabled = True
+                TextBox_File_Name.Enabled = True
+                CheckBox_Override_Defaults.Enabled = True
+                b_Uploading_Flag = False
                 Exit Sub
             End If
         Else
@@ -263,6 +270,11 @@ Public Class DL
             If sResults = "" Then
                 MsgBox("ERROR: Unable to connect (1)")
                 Gb_Uploading = False
+                Button_Select_File.Enabled = True
+                Button_Firmware_Upload.Enabled = True
+                TextBox_File_Name.Enabled = True
+                CheckBox_Override_Defaults.Enabled = True
+                b_Uploading_Flag = False
                 Exit Sub
             End If
         Else
