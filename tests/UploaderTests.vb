@@ -37,10 +37,10 @@ Public Class UploaderTests
         Assert.Equal(&H55, ab(&H10040))
         Assert.Equal(&HFF, ab(&H80))        ' records under the 0x300000 (configuration) address are skipped
         Assert.Equal(&HFF, ab(&H104))       ' bytes no record writes stay 0xFF
-        ' the block of each record's first byte: 0x100 and 0x13E are block 4, 0x10040 is block 1025;
-        ' the block that 0x13E runs into is not flagged
+        ' each block a record touches: 0x100 and 0x13E are block 4, 0x13E runs into block 5,
+        ' 0x10040 is block 1025
         Dim lFlagged = Enumerable.Range(0, ix.Length).Where(Function(i) ix(i) = 1).ToList()
-        Assert.Equal(New List(Of Integer) From {4, 1025}, lFlagged)
+        Assert.Equal(New List(Of Integer) From {4, 5, 1025}, lFlagged)
         File.Delete(sFile)
     End Sub
 

@@ -123,6 +123,7 @@ Public Class Firmware_Upload
         Dim sendOK As Boolean = True              'start with the prog mode send OK
         Dim counter As Integer = 0
         Dim result As Integer
+        Dim finalResult As Integer = 1
         Dim chksum As Integer
         Dim retStr, tFunc As String
         Dim hdAddress As Integer
@@ -219,12 +220,13 @@ Public Class Firmware_Upload
                     End If
                 Loop
                 ' After 10 failed tries the block is reported and the next block is still sent.
-                If counter = Gi_PROG_TRIES Then
+                If sendOK Then
                     Update_Upload("Fail Trying to upload!")
+                    finalResult = result
                 End If
             End If
         Next
-        result = 1
+        result = finalResult
         Return result
     End Function
 
@@ -242,7 +244,7 @@ Public Class Firmware_Upload
         Dim b2, b1, b0 As Byte
         Dim s As String
         Dim readString As String
-        Dim infile As New IO.StreamReader(InFilename)
+        Using infile As New IO.StreamReader(InFilename)
 
         Dim new_tAddr As Integer
 
@@ -302,18 +304,19 @@ Public Class Firmware_Upload
 
                 'HexLine Data Record
                 Case 0
-                    ' Data records are skipped while the last extended linear address was
-                    ' 0x300000.
+                    ' Data records are skipped while the last extended linear address lies
+                    ' beyond the blocks indexBlock covers (0x20000 up), e.g. 0x300000.
                     If mCount = 0 Then
                         HiAddr = bytesArray(1) * 256 + bytesArray(2) + HLaddr
                         ' Counts from 0 to 1024 (1024*64 = 65536 which is the 64K MM320xx address range)
                         For indx = 0 To targAddr - 1
                             abArray(HiAddr + indx) = bytesArray(indx + 4)
                         Next
-                        ' Flags the block holding the record's first byte, e.g. HiAddr 0x100 flags
+                        ' Flags each block the record touches, e.g. HiAddr 0x100 flags
                         ' block 4.
-                        Tmp3Addr = HiAddr \ 64
-                        indexBlock(Tmp3Addr) = 1
+                        For Tmp3Addr = HiAddr \ 64 To (HiAddr + targAddr - 1) \ 64
+                            indexBlock(Tmp3Addr) = 1
+                        Next
                     End If
 
                     'HexLine End Of File Record
@@ -323,13 +326,13 @@ Public Class Firmware_Upload
                     'HexLine Extended Segment Address Record
                 Case 2
                     Update_Upload("hex seg reecord")
-                    HLaddr = bytesArray(4) * 256 + (bytesArray(5) * 16)
+                    HLaddr = (bytesArray(4) * 256 + bytesArray(5)) * 16
 
                     'HexLine Extended Linear Address Record
                 Case 4
                     ' Upper address from the record data, e.g. bytes 00 30 give 0x300000.
                     HLaddr = bytesArray(4) * 256 + (bytesArray(5) * 256 * 256)
-                    If HLaddr = &H300000 Then
+                    If HLaddr >= UBound(indexBlock) * 64 Then
                         mCount = 1
                     Else
                         mCount = 0
@@ -370,6 +373,7 @@ Public Class Firmware_Upload
         End If
 
         infile.Close()                                          'close input file
+        End Using
         Return 1
 
     End Function
