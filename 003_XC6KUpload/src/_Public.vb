@@ -129,7 +129,7 @@ Module _Public
             l_sum = l_sum + Asc(Mid(sTemp, j, 1))
 
             If (l_sum > 9999) Then
-                l_sum = 10000 - l_sum
+                l_sum = l_sum - 10000
             End If
         Next
 
