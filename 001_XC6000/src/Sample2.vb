@@ -29,8 +29,6 @@ Public Class Sample2
     ''' or values land in the wrong fields when the page is shown again.
     ''' </summary>
     Sub SaveInfo()
-        No_Tilda_in_Gs_Profile()                                       'check Profile strings for ~ chars
-
         Gs_Profile(23) = TextBox_Sample_Location.Text
         If RadioButton_Stack_Geometry_Circular.Checked Then
             Gs_Profile(24) = "Circular"
@@ -53,6 +51,7 @@ Public Class Sample2
             Gs_Profile(33) = "Velocity"
         End If
 
+        No_Tilda_in_Gs_Profile()                                       'check Profile strings for ~ chars
     End Sub
 
     Private Sub BtnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrev.Click

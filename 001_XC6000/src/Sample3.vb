@@ -34,8 +34,6 @@ Partial Class Sample3
     End Sub
     Public Sub SaveInfo()
 
-        No_Tilda_in_Gs_Profile()
-
         ' Slots 34 to 41 must stay in step with the indexes read in Sample3_Load.
         Gs_Profile(34) = Label_Console_ID.Text
         Gs_Profile(35) = Label_Console_Model.Text
@@ -51,6 +49,7 @@ Partial Class Sample3
         If Gi_Console_Type <> 1 Then CheckBox_Use_DGM_backup.Checked = False
         If CheckBox_Use_DGM_backup.Checked = True Then Gs_Profile(91) = "1" Else Gs_Profile(91) = "0"
 
+        No_Tilda_in_Gs_Profile()
     End Sub
 
     Private Sub BtnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrev.Click

@@ -247,8 +247,6 @@ Partial Public Class Sample5
     ''' </summary>
     Public Sub SaveInfo()
 
-        No_Tilda_in_Gs_Profile()
-
         Gs_Profile(70) = TextBox_Zero_Inter_Pitot.Text
         If RadioButton_Flow_Internal.Checked Then
             Gs_Profile(71) = "Internal"
@@ -292,6 +290,7 @@ Partial Public Class Sample5
             Gs_Profile(93) = "0"
         End If
 
+        No_Tilda_in_Gs_Profile()
     End Sub
     '==============================================================================================================================
     ''' <summary>
