@@ -124,7 +124,7 @@ Public Class Comm
         i = Gi_Q_DGM_B_START
         dTemp = dSend * 10000
 
-        sTemp = dTemp
+        sTemp = CStr(CLng(dTemp))
         Do While Len(sTemp) < 8
             sTemp = "0" & sTemp
         Loop
@@ -293,7 +293,7 @@ Public Class Comm
                 End If
             Loop
 
-            If iTick = 0 Then
+            If Gs_Message_Queue(i, 2) <> "" Then
                 sRet = "Set_CPU_to_Accept_LargeBlock: Time Out"
                 j -= 1
             Else
@@ -328,7 +328,7 @@ Public Class Comm
                 iTick -= 1
             End If
         Loop
-        If iTick = 0 Then Return "Move_Large_Block_2_Calib: Time Out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then Return "Move_Large_Block_2_Calib: Time Out"
         Return "OK"
     End Function
     Public Function Verify_LBlock_OK(ByVal sCaller As String) As String
@@ -354,7 +354,7 @@ Public Class Comm
             End If
         Loop
         ' A reply of "00000" means success. Anything else is returned with the reply text added.
-        If iTick = 0 Then
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then
             Return "Verify_LBlock_OK Time out"
         ElseIf Gs_Inbound_Reply_Data <> "00000" Then
             Return "Verify_LBlock_OK CS Fail: " & Gs_Inbound_Reply_Data
@@ -384,7 +384,7 @@ Public Class Comm
             End If
         Loop
 
-        If iTick = 0 Then Return "Move_Lblock_2_Specific_Sector Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then Return "Move_Lblock_2_Specific_Sector Time out"
         If Gs_Inbound_Reply_Data <> "00000" Then
             Return "Move_Lblock_2_Specific_Sector Fail!"
         End If
@@ -413,7 +413,7 @@ Public Class Comm
                 iTick -= 1
             End If
         Loop
-        If iTick = 0 Then Return "Move_Lblock_2_Operation_Sector Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then Return "Move_Lblock_2_Operation_Sector Time out"
         If Gs_Inbound_Reply_Data <> "00000" Then
             Return "Move_Lblock_2_Operation_Sector CS Fail"
         End If
@@ -430,7 +430,9 @@ Public Class Comm
 
         i = Gi_Q_CPU_READ_RAM_SEC
         Gs_Inbound_Reply_Data = ""
-        Gs_TCP_Inbound = ""
+        SyncLock oInboundLock
+            Gs_TCP_Inbound = ""
+        End SyncLock
 
         Gs_Message_Queue(i, 0) = 1
         Gs_Message_Queue(i, 1) = 14
@@ -454,7 +456,7 @@ Public Class Comm
             End If
         Loop
 
-        If iTick = 0 Then Return "Error: CPU_Read_RAM_Sec_ Time out"
+        If Gs_Block_Type_1020_Status = "" Then Return "Error: CPU_Read_RAM_Sec_ Time out"
         Return Gs_Block_Type_1020_Status
     End Function
     ''' <summary>
@@ -484,7 +486,7 @@ Public Class Comm
             Application.DoEvents()
             If Gb_End Then End
         Loop
-        If iTick = 0 Then Return "Get_Firmware_Ver: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then Return "Get_Firmware_Ver: Time out"
 
         Return Gs_Inbound_Reply_Data
     End Function
@@ -512,7 +514,7 @@ Public Class Comm
             Application.DoEvents()
             If Gb_End Then End
         Loop
-        If iTick = 0 Then Return "Delta_P Zero: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then Return "Delta_P Zero: Time out"
 
         Return "OK"
     End Function
@@ -559,7 +561,7 @@ Public Class Comm
             End If
         Loop
 
-        If iTick = 0 Then Return "Set_Mode: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gb_Block_Sent_Confirmed = False Then Return "Set_Mode: Time out"
         Return "OK"
     End Function
     ''' <summary>
@@ -594,7 +596,7 @@ Public Class Comm
             End If
         Loop
 
-        If iTick = 0 Then Return "Gi_MODBUS_CTS: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gb_Block_Sent_Confirmed = False Then Return "Gi_MODBUS_CTS: Time out"
 
         Return "OK"
     End Function
@@ -622,7 +624,7 @@ Public Class Comm
 
         Loop
 
-        If iTick = 0 Then Return "Clear_Mem_Slot: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gb_Block_Sent_Confirmed = False Then Return "Clear_Mem_Slot: Time out"
 
         Return "OK"
     End Function
@@ -648,7 +650,7 @@ Public Class Comm
                 iTick -= 1
             End If
         Loop
-        If iTick = 0 Then Return "End_Early: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Then Return "End_Early: Time out"
         Return "OK"
     End Function
     Public Function Clear_Alarms() As String
@@ -674,7 +676,7 @@ Public Class Comm
                 iTick -= 1
             End If
         Loop
-        If iTick = 0 Then Return "Clear_Alarm: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Then Return "Clear_Alarm: Time out"
         Return "OK"
     End Function
 
@@ -703,7 +705,7 @@ Public Class Comm
             End If
         Loop
 
-        If iTick = 0 Then Return "DGM_Calibration_cmd: Time out"
+        If Gs_Message_Queue(i, 2) <> "" Or Gs_Inbound_Reply_Data = "" Then Return "DGM_Calibration_cmd: Time out"
         Return "OK"
 
     End Function

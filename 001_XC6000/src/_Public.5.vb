@@ -284,8 +284,8 @@ Partial Module _Public
                 Max_Wait_Time -= 1
             End If
         End While
-        ' Only an exhausted count is an error; a cleared entry with time left returns "OK".
-        If Max_Wait_Time = 0 Then Return "Error in Public/Set_CPU_to_Manual_Mode"
+        ' Only an entry still pending is an error; a cleared entry returns "OK".
+        If Gs_Message_Queue(iMessagesQPointer, 2) <> "" Then Return "Error in Public/Set_CPU_to_Manual_Mode"
         Return "OK"
     End Function
 
@@ -327,7 +327,7 @@ Partial Module _Public
         End While
         'End Waiting to get an answer
 
-        If Max_Wait_Time = 0 Then
+        If Gs_Message_Queue(iMessagesQPointer, 2) <> "" Then
             MsgBox("Critical Error in Public/Set_CPU_to_Auto_Mode")
             Exit Sub
         End If
