@@ -16,6 +16,7 @@ Public Class Comm
     Dim streamReader As StreamReader
     Dim streamWriter As StreamWriter
     Dim bytDataRead(65534) As Byte
+    Private Shared ReadOnly oInboundLock As New Object()
 
     Public Sub Write(ByVal sTemp As String)
         Dim i As Integer
@@ -45,10 +46,12 @@ Public Class Comm
     Public Function GetInbound() As String
         Dim sTemp As String = ""
         If bTCP_Connection = True Then
-            If Gs_TCP_Inbound <> "" Then
-                sTemp = Gs_TCP_Inbound
-                Gs_TCP_Inbound = ""
-            End If
+            SyncLock oInboundLock
+                If Gs_TCP_Inbound <> "" Then
+                    sTemp = Gs_TCP_Inbound
+                    Gs_TCP_Inbound = ""
+                End If
+            End SyncLock
         Else
             If moRS232.InBufferCount > 0 Then
                 Call moRS232.Read(moRS232.InBufferCount)
@@ -132,7 +135,7 @@ Public Class Comm
         Log_Events("Comm-TCP_Start")
         ' A first character of 1 to 9 is treated as a numeric address and connected directly.
         ' Anything else goes through a DNS lookup first.
-        If Asc(Left(Gs_CFG_Target_IP, 1)) > Asc("0") And Asc(Left(Gs_CFG_Target_IP, 1)) <= Asc("9") Then
+        If Len(Gs_CFG_Target_IP) > 0 AndAlso Asc(Left(Gs_CFG_Target_IP, 1)) > Asc("0") AndAlso Asc(Left(Gs_CFG_Target_IP, 1)) <= Asc("9") Then
             '' numeric
             Log_Events("Comm-TCP_Start 1")
             TCP_Connect(Gs_CFG_Target_IP, Gs_CFG_Target_Port)
@@ -229,13 +232,16 @@ Public Class Comm
             ' The read is ended and restarted on the stream it was started on, which after a
             ' reconnect is no longer tcpClient's.
             Gi_TCP_Inbound_Len = arMsg.AsyncState.EndRead(arMsg)
-            arMsg.AsyncState.BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), arMsg.AsyncState)
             For i = 0 To Gi_TCP_Inbound_Len - 1
                 strIncoming &= Chr(bytDataRead(i))
             Next
-            Gs_TCP_Inbound &= strIncoming
+            SyncLock oInboundLock
+                Gs_TCP_Inbound &= strIncoming
+            End SyncLock
+            ' The next read is started after this chunk is converted.
+            arMsg.AsyncState.BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), arMsg.AsyncState)
         Catch ex As Exception
-            ' A read error skips the BeginRead above, so no further reads are started. Only the
+            ' A read error skips the BeginRead, so no further reads are started. Only the
             ' current connection is closed; a closed earlier one leaves the new one alone.
             If arMsg.AsyncState Is networkStream Then SocketDispost()
         End Try
