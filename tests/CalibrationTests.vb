@@ -213,6 +213,8 @@ Public Class CalibrationTests
 
             For i As Integer = 1 To 88 : Assert.Equal(1000 + 7 * i, Gi_Calibrated_Values(i)) : Next
             Assert.Equal({111, 125, 3333, 1950, 222, 250, 4444, 1875}, Enumerable.Range(89, 8).Select(Function(i) Gi_Calibrated_Values(i)).ToArray())
+            Assert.Equal(1.25, Convert_Vac_ADC_to_Realworld(111, "A"), 2)   ' a calibration point reads as its inHg
+            Assert.Equal(18.75, Convert_Vac_ADC_to_Realworld(4444, "B"), 2)
             For i As Integer = 0 To 5
                 Assert.Equal(600 + 700 * i, Gi_Calibrated_Values(97 + i)) : Assert.Equal(190 * i, Gi_Calibrated_Values(103 + i))
                 Assert.Equal(650 + 710 * i, Gi_Calibrated_Values(109 + i)) : Assert.Equal(195 * i, Gi_Calibrated_Values(115 + i))
@@ -582,6 +584,9 @@ Public Class CalibrationTests
             Assert.Equal("1234", oWords(0))
             f.Process_Inbound(Line(">WTM_001 5678 900 900 900 900 80 ", 0))
             Assert.Equal({"5678", "900"}, oWords.Take(2).ToArray())
+            ' a body padded with spaces before the checksum, as Send_Str pads its own, ends after the last word
+            Assert.True(Task.Run(Sub() f.Process_Inbound(Line(">WTM_001 4321 800 801 802 803 81" & Space(30), 0))).Wait(5000))
+            Assert.Equal({"4321", "800", "801", "802", "803", "81"}, oWords.Take(6).ToArray())
         End Using
     End Sub
 End Class

@@ -380,6 +380,10 @@ Public Class MonitorTests
                 f.RadioButton_Temp_Relative.Checked = True
                 f.TextBox_Temp_Relative.Text = "-5"
                 Click(f.Button_Apply_Temp)
+                Gb_English_Unit = False                              ' 3 °C apart is 5.4 °F apart, sent as 5
+                f.TextBox_Temp_Relative.Text = "3"
+                Click(f.Button_Apply_Temp)
+                Gb_English_Unit = True
                 f.RadioButton_Temp_Default.Checked = True
                 Click(f.Button_Apply_Temp)
 
@@ -399,6 +403,7 @@ Public Class MonitorTests
                 Logged(s, "cmd 53 ""0100000 """, 1)
                 Logged(s, "cmd 15 ""00300""", 1)
                 Logged(s, "cmd 20 ""09994""", 1)
+                Logged(s, "cmd 20 ""00005""", 1)
                 Logged(s, "cmd 15 """ & FiveCharStr(Gs_Profile(80)) & """", 1)
                 Logged(s, "cmd 45 ""09949""", 1)
                 Logged(s, "cmd 45 ", 1)

@@ -108,6 +108,10 @@ Public Class SetupAndSlotsTests
             Assert.True(Gb_Profile_Available)
             Assert.Equal("XC6000_Default_Profile.pro", Gs_Profile_Name)
             Assert.Equal("Constant", Gs_Profile(71))
+            Gs_Profile(11) = New String("x"c, 39) & "z"                ' a value that fills its 40 characters
+            SaveProfile("Full.pro") : Gs_Profile(11) = ""
+            LoadData("Full.pro")
+            Assert.Equal(New String("x"c, 39) & "z", Gs_Profile(11))
         End Using
     End Sub
 
@@ -118,6 +122,7 @@ Public Class SetupAndSlotsTests
             Dim lErrors As New List(Of String)
             Dim sHeater As String = ""
             Dim sAfter_Finish() As String = Nothing
+            Dim sLocation As String = ""
             Dim d As New Driver
             d.On(Of Form1)(Sub(f) f.Button_Test_Setup.PerformClick())
             d.On(Of Sample1)(Sub(f)
@@ -181,10 +186,13 @@ Public Class SetupAndSlotsTests
                            End Sub, Function(f) f.Enabled)
             d.On(Of Sample1)(Sub(f) f.BtnNext.PerformClick())
             d.On(Of Sample2)(Sub(f)
-                                 f.TextBox_Sample_Location.Text = "Unit 3"
+                                 f.TextBox_Sample_Location.Text = "Unit~3"
                                  f.Button_MainMenu.PerformClick()
                              End Sub)
-            d.On(Of Form1)(Sub(f) f.Button_Test_Setup.PerformClick(), Function(f) f.Enabled)
+            d.On(Of Form1)(Sub(f)
+                               sLocation = Gs_Profile(23)
+                               f.Button_Test_Setup.PerformClick()
+                           End Sub, Function(f) f.Enabled)
             d.On(Of Sample1)(Sub(f) f.BtnNext.PerformClick())
             d.On(Of Sample2)(Sub(f)
                                  f.TextBox_Sample_Location.Text = "Unit 4"
@@ -205,8 +213,9 @@ Public Class SetupAndSlotsTests
             Assert.Equal("Internal", sAfter_Finish(71))
             Assert.Equal("260", sAfter_Finish(80))
             Assert.Equal("2", sAfter_Finish(67))
-            ' Main Menu saved the page, Cancel did not.
-            Assert.Equal("Unit 3", Gs_Profile(23))
+            ' Main Menu saved the page, its tilde replaced; Cancel did not.
+            Assert.Equal("Unit`3", sLocation)
+            Assert.Equal("Unit`3", Gs_Profile(23))
             Assert.True(s.Main.Enabled)
             Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible AndAlso Not TypeOf f Is Form1))
         End Using

@@ -25,6 +25,8 @@ Public Class UploaderTests
             Rec(&H13E, 0, &HA1, &HA2, &HA3, &HA4),
             Rec(0, 4, 0, 1),
             Rec(&H40, 0, &H55),
+            Rec(0, 4, 0, &H20),
+            Rec(&H90, 0, &H77),
             Rec(0, 4, 0, &H30),
             Rec(&H80, 0, &H66),
             Rec(0, 1)})
@@ -35,7 +37,8 @@ Public Class UploaderTests
         Assert.Equal(New Byte() {&H11, &H22, &H33, &H44}, ab.Skip(&H100).Take(4).ToArray())
         Assert.Equal(New Byte() {&HA1, &HA2, &HA3, &HA4}, ab.Skip(&H13E).Take(4).ToArray())
         Assert.Equal(&H55, ab(&H10040))
-        Assert.Equal(&HFF, ab(&H80))        ' records under the 0x300000 (configuration) address are skipped
+        Assert.Equal(&HFF, ab(&H80))        ' records under the 0x200000 (ID) and 0x300000 (configuration) addresses are skipped
+        Assert.Equal(&HFF, ab(&H90))
         Assert.Equal(&HFF, ab(&H104))       ' bytes no record writes stay 0xFF
         ' each block a record touches: 0x100 and 0x13E are block 4, 0x13E runs into block 5,
         ' 0x10040 is block 1025
