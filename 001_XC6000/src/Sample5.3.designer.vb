@@ -1,4 +1,0 @@
-Partial Class Sample5
-    Inherits System.Windows.Forms.Form
-
-End Class
