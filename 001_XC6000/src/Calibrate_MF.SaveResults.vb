@@ -508,7 +508,7 @@ Partial Public Class Calibrate_MF
         Dim b_Found_Comm As Boolean = False
 
         Dim i_dont_exceed As Integer
-        Dim saint As String = ""
+        Dim sReceived As String = ""
         Dim i_dont_check As Integer = 0
         ' Over serial, the port already in use is skipped. Over TCP, i_dont_check stays 0, which
         ' matches no port, so every port is probed.
@@ -523,7 +523,7 @@ Partial Public Class Calibrate_MF
 
                     mRS232.Open(i_comport_found, 115200, 8, Rs232.DataParity.Parity_None, Rs232.DataStopBit.StopBit_1, 1024)
                     iSer_Timeout = 10
-                    saint = saint & mRS232.InputStreamString
+                    sReceived = sReceived & mRS232.InputStreamString
                     ' This loop changes neither iSer_Timeout nor the port, so it ends only when
                     ' the marker arrives or something else run during Application.DoEvents clears
                     ' iSer_Timeout or sets Gb_End.
@@ -533,9 +533,9 @@ Partial Public Class Calibrate_MF
                         End If
                         If (mRS232.InBufferCount > 0) Then
                             mRS232.Read(mRS232.InBufferCount)
-                            saint = saint & mRS232.InputStreamString
+                            sReceived = sReceived & mRS232.InputStreamString
 
-                            If (InStr(saint, ">WTM_001") <> 0) Then
+                            If (InStr(sReceived, ">WTM_001") <> 0) Then
                                 b_Found_Comm = True
                                 Exit Do
 

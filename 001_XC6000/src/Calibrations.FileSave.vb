@@ -610,8 +610,8 @@ Partial Public Class Calibrations
         TextBox_Vac_B_Hi_ADC.Enabled = False : TextBox_Vac_B_Hi_inHg.Enabled = False
         ' Indices 0 to 10 must exist in all four arrays, or this loop throws.
         For i = 0 To 10
-            mMF_A_ADC(i).Enabled = False : mMF_A_Temp(i).Enabled = False
-            mMF_B_ADC(i).Enabled = False : mMF_B_Temp(i).Enabled = False
+            mMF_A_ADC(i).Enabled = False : mMF_A_Sccm(i).Enabled = False
+            mMF_B_ADC(i).Enabled = False : mMF_B_Sccm(i).Enabled = False
         Next i
         CheckBox_Val_A.Visible = False : CheckBox_Val_B.Visible = False
         TextBox_User_Assigned_Name.Enabled = False

@@ -19,9 +19,9 @@ Partial Public Class Calibrations
     Private mButtons() As Windows.Forms.Button                    ' TC point buttons (Button1-88).
     Private mMF_Label() As Windows.Forms.Label                     ' Mass-flow row labels 0-10.
     Private mMF_A_ADC() As Windows.Forms.TextBox
-    Private mMF_A_Temp() As Windows.Forms.TextBox
+    Private mMF_A_Sccm() As Windows.Forms.TextBox
     Private mMF_B_ADC() As Windows.Forms.TextBox
-    Private mMF_B_Temp() As Windows.Forms.TextBox
+    Private mMF_B_Sccm() As Windows.Forms.TextBox
 
     Private b_Saving As Boolean = False
     Private b_OneTime As Boolean = True

@@ -168,15 +168,15 @@ Partial Public Class Calibrations
         If Gb_Update_Mass_Flow_Values Then
             For i As Integer = 0 To 5
                 mMF_A_ADC(i).Text = CStr(Gi_Calibrated_Values(97 + i))
-                mMF_A_Temp(i).Text = CStr(Gi_Calibrated_Values(103 + i))
+                mMF_A_Sccm(i).Text = CStr(Gi_Calibrated_Values(103 + i))
                 mMF_B_ADC(i).Text = CStr(Gi_Calibrated_Values(109 + i))
-                mMF_B_Temp(i).Text = CStr(Gi_Calibrated_Values(115 + i))
+                mMF_B_Sccm(i).Text = CStr(Gi_Calibrated_Values(115 + i))
             Next i
             For i As Integer = 6 To 10
                 mMF_A_ADC(i).Text = CStr(Gi_Calibrated_Values(134 + i))
-                mMF_A_Temp(i).Text = CStr(Gi_Calibrated_Values(139 + i))
+                mMF_A_Sccm(i).Text = CStr(Gi_Calibrated_Values(139 + i))
                 mMF_B_ADC(i).Text = CStr(Gi_Calibrated_Values(144 + i))
-                mMF_B_Temp(i).Text = CStr(Gi_Calibrated_Values(149 + i))
+                mMF_B_Sccm(i).Text = CStr(Gi_Calibrated_Values(149 + i))
             Next i
             NotSaved()
             Me.Refresh()

@@ -74,11 +74,11 @@ Partial Public Class Calibrations
         ' channels, so they must stay aligned.
         mMF_Label = ControlArrayUtils.getControlArray(Me, "Label_MF_", "")
         mMF_A_ADC = ControlArrayUtils.getControlArray(Me, "TextBox_Mass_A_ADC_", "")
-        ' The array named mMF_A_Temp holds the "TextBox_Mass_A_sccm_" boxes. mMF_B_Temp works the
+        ' The array named mMF_A_Sccm holds the "TextBox_Mass_A_sccm_" boxes. mMF_B_Sccm works the
         ' same way for channel B.
-        mMF_A_Temp = ControlArrayUtils.getControlArray(Me, "TextBox_Mass_A_sccm_", "")
+        mMF_A_Sccm = ControlArrayUtils.getControlArray(Me, "TextBox_Mass_A_sccm_", "")
         mMF_B_ADC = ControlArrayUtils.getControlArray(Me, "TextBox_Mass_B_ADC_", "")
-        mMF_B_Temp = ControlArrayUtils.getControlArray(Me, "TextBox_Mass_B_sccm_", "")
+        mMF_B_Sccm = ControlArrayUtils.getControlArray(Me, "TextBox_Mass_B_sccm_", "")
 
         ' Under Option Strict Off any nonzero value counts as True. In this file only this branch
         ' sets b_Enable, which the point buttons and Save both require.
@@ -397,7 +397,7 @@ Partial Public Class Calibrations
         For iLoop As Integer = 0 To 10
             ' All 22 boxes are checked for blanks first, so a blank box is reported before any
             ' number-format error.
-            If (Trim(mMF_A_ADC(iLoop).Text) = "") Or (Trim(mMF_A_Temp(iLoop).Text) = "") Then
+            If (Trim(mMF_A_ADC(iLoop).Text) = "") Or (Trim(mMF_A_Sccm(iLoop).Text) = "") Then
                 MsgBox("Mass Flow value at '" & mMF_Label(iLoop).Text & "' [CH A] can't be blank.")
                 Return False
             End If
@@ -405,7 +405,7 @@ Partial Public Class Calibrations
 
         ' Text Box is BLANK --ZZZ
         For iLoop As Integer = 0 To 10
-            If (Trim(mMF_B_ADC(iLoop).Text) = "") Or (Trim(mMF_B_Temp(iLoop).Text) = "") Then
+            If (Trim(mMF_B_ADC(iLoop).Text) = "") Or (Trim(mMF_B_Sccm(iLoop).Text) = "") Then
                 MsgBox("Mass Flow value at '" & mMF_Label(iLoop).Text & "' [CH B] can't be blank.")
                 Return False
             End If
@@ -427,7 +427,7 @@ Partial Public Class Calibrations
             End Try
 
             Try                                                                                         '  Is the next value > than this value?
-                If CInt(mMF_A_Temp(iLoop).Text) >= CInt(mMF_A_Temp(iLoop + 1).Text) Then
+                If CInt(mMF_A_Sccm(iLoop).Text) >= CInt(mMF_A_Sccm(iLoop + 1).Text) Then
                     MsgBox("Mass Flow ADC value at '" & mMF_Label(iLoop).Text & "' [CH A]  must be less than the next value.")
                     Return False
                 End If
@@ -452,7 +452,7 @@ Partial Public Class Calibrations
             End Try
 
             Try                                                                                         '  Is the next value > than this value?
-                If CInt(mMF_B_Temp(iLoop).Text) >= CInt(mMF_B_Temp(iLoop + 1).Text) Then
+                If CInt(mMF_B_Sccm(iLoop).Text) >= CInt(mMF_B_Sccm(iLoop + 1).Text) Then
                     MsgBox("Mass Flow ADC value at '" & mMF_Label(iLoop).Text & "' [CH B]  must be less than the next value.")
                     Return False
                 End If

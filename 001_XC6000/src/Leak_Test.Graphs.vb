@@ -21,12 +21,12 @@ Partial Public Class Leak_Test
 
         Dim d_Height As Integer
 
-        ' du flips on every call, so the over-range color is applied only on every other call.
+        ' b_Flash_A flips on every call, so the over-range color is applied only on every other call.
         ' This is what makes the bar flash.
-        If du Then
-            du = False
+        If b_Flash_A Then
+            b_Flash_A = False
         Else
-            du = True
+            b_Flash_A = True
         End If
 
         ' Readings of 50 or less are shown as 0. The label gets the raw value, not the halved one.
@@ -50,7 +50,7 @@ Partial Public Class Leak_Test
         i_Value = i_Value / 2
         If i_Value > 1000 Then
             i_Value = 1000
-            If du Then
+            If b_Flash_A Then
                 d_BarColor1 = Go_Over_Range_Color
                 d_BarColor2 = Go_Over_Range_Color
                 d_BarColor3 = Go_Over_Range_Color
@@ -111,11 +111,11 @@ Partial Public Class Leak_Test
         Dim d_Height As Integer
 
 
-        ' dv flips on every call to drive the flashing for train B, separately from du.
-        If dv Then
-            dv = False
+        ' b_Flash_B flips on every call to drive the flashing for train B, separately from b_Flash_A.
+        If b_Flash_B Then
+            b_Flash_B = False
         Else
-            dv = True
+            b_Flash_B = True
         End If
 
         If i_Value > 50 Then
@@ -137,7 +137,7 @@ Partial Public Class Leak_Test
         If i_Value < 0 Then i_Value = 0
         If i_Value > 1000 Then
             i_Value = 1000
-            If dv Then
+            If b_Flash_B Then
                 d_BarColor1 = Go_Over_Range_Color
                 d_BarColor2 = Go_Over_Range_Color
                 d_BarColor3 = Go_Over_Range_Color

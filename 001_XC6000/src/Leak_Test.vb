@@ -123,7 +123,7 @@ Partial Public Class Leak_Test
     Private sScreenName As String = "Leak_Test\"
     Private bHelp_Flag As Boolean = False
     Private b_OK_to_Send As Boolean = True
-    Private du As Boolean
-    Private dv As Boolean
+    Private b_Flash_A As Boolean
+    Private b_Flash_B As Boolean
 
 End Class

@@ -501,16 +501,16 @@ Public Class Maintenance
 
     'P O L L   the   C P U   N O W 
     Sub Get_Firmware_version()
-        Dim ks As String
+        Dim sVersion As String
         Gs_Debug_Last_Processed = ""
         ' "?" is painted before the blocking request, so the box does not keep showing the
         ' previous version while waiting.
         TextBox3.Text = "?"
         Me.Refresh()
         '**************************************************************
-        ks = moComm.Get_Firmware_Ver()
-        TextBox3.Text = ks
-        Log_Events("PARSER: " + ks)
+        sVersion = moComm.Get_Firmware_Ver()
+        TextBox3.Text = sVersion
+        Log_Events("PARSER: " + sVersion)
         Log_Events("END OF REQUEST ============================================================================")
     End Sub
 

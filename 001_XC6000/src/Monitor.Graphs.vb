@@ -18,7 +18,7 @@ Partial Public Class Monitor
 		Dim l_Pause_Time As Long = Gl_Auto_UN_Pause_Count_Down - 1
 		' Auto resume is shown only while the resume countdown minus one is still positive. A
 		' countdown of 1 or less falls through to the auto pause text.
-		If (Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstHoldOrAuto_Pause) And (Gb_Auto_Pause_ONLY_Flag) And (l_Pause_Time > 0) Then
+		If (Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstPaused) And (Gb_Auto_Pause_ONLY_Flag) And (l_Pause_Time > 0) Then
 			Label_Auto_Pause.Text = "Auto RESUME: " & Format_DHMS(l_Pause_Time)
 		ElseIf Gl_Auto_Pause_Count_Down > 0 Then
 			Label_Auto_Pause.Text = "Auto Pause: " & Format_DHMS(Gl_Auto_Pause_Count_Down)
@@ -70,13 +70,13 @@ Partial Public Class Monitor
 			Label_CF_Val.Text = Gs_Profile(79) & " CCM"
 		End If
 
-		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstManual_Ads Then
+		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstRunning Then
 			Button_Adjust.Enabled = True
 		Else
 			Button_Adjust.Enabled = False
 		End If
 
-		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstManual_PAC_Valves Then
+		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstBaseline Then
 			' The new interval applies from the next tick onward.
 			Timer_Graph_Update.Interval = 1000
 		Else
@@ -100,7 +100,7 @@ Partial Public Class Monitor
 		' Raw values are passed in, and Draw_Ther does the halving and clamping itself.
 		Draw_Ther((Gi_U_Mass_A), CInt(Gi_U_Mass_B))
 
-		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstAmient Then 'ambient
+		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstIdle Then 'ambient
 			Label_Max_Obsed_1.Visible = False
 			Label_Max_Obsed_2.Visible = False
 			Label_Vac_MAX_A.Visible = False

@@ -11,15 +11,15 @@ Partial Public Class Monitor_B
         ' Any conversion failure leaves the remaining labels with their previous text.
         Try
             Dim iChill As Integer
-            Dim iProbe As Integer
+            Dim iChiller_Target As Integer
             Dim iTarget_Trap As Integer
 
             If Gb_English_Unit Then
                 iChill = Int(Gs_Profile(80) + 0.5) 'Variation %
-                iProbe = Int(Gs_Profile(81) + 0.5) 'Chiller Target
+                iChiller_Target = Int(Gs_Profile(81) + 0.5) 'Chiller Target
             Else
                 iChill = Int(Conv_F2C(CDbl(Gs_Profile(80))) + 0.5) 'Variation %
-                iProbe = Int(Conv_F2C(CDbl(Gs_Profile(81))) + 0.5) 'Chiller Target
+                iChiller_Target = Int(Conv_F2C(CDbl(Gs_Profile(81))) + 0.5) 'Chiller Target
             End If
 
             If Gb_English_Unit Then
@@ -30,11 +30,11 @@ Partial Public Class Monitor_B
                 iTarget_Trap = Int((Get_Member(Gs_Profile(47), 1) * 5 / 9) + 0.5) 'Target as + degC
             End If
 
-            Label_Chiller_Target.Text = CStr(iProbe)
+            Label_Chiller_Target.Text = CStr(iChiller_Target)
             ' The chiller band is the target plus or minus the trap tolerance. Example: target 40,
             ' tolerance 5 shows a max of 45 and a min of 35.
-            Label_Chiller_Max.Text = CStr(iProbe + iTarget_Trap)
-            Label_Chiller_Min.Text = CStr(iProbe - iTarget_Trap)
+            Label_Chiller_Max.Text = CStr(iChiller_Target + iTarget_Trap)
+            Label_Chiller_Min.Text = CStr(iChiller_Target - iTarget_Trap)
 
             Dim iVar_Percent As Integer 'TrapProbe % Variation
 

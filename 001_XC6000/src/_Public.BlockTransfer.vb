@@ -580,7 +580,7 @@ Partial Module _Public
         Dim s_RecvBlockNum As String
         Dim iOriginalCRC As Integer
         Dim iSubBCRC As Integer
-        Dim s_Ticj2 As Integer
+        Dim iReceived_CRC As Integer
         Dim sOriginalCRC As String
         Dim sSubBCRC As String
         Dim sFailureCount As Integer
@@ -627,11 +627,11 @@ Partial Module _Public
                     sOriginalCRC = Mid(Gs_LB_Inbound, iCount, 4)
                     sSubBCRC = Mid(Gs_LB_Inbound, iCount + 4, 4)
                     Try
-                        s_Ticj2 = CInt(sOriginalCRC)
+                        iReceived_CRC = CInt(sOriginalCRC)
                     Catch myException As Exception
-                        s_Ticj2 = (iOriginalCRC + 1)
+                        iReceived_CRC = (iOriginalCRC + 1)
                     End Try
-                    If s_Ticj2 = iOriginalCRC Then
+                    If iReceived_CRC = iOriginalCRC Then
                         Try
                             If CInt(sSubBCRC) = iSubBCRC Then
                                 ' A block number above 99 ends the whole scan. A number CInt

@@ -13,8 +13,8 @@ Partial Module _Public
 
     Public Gs_Memory_Slots_Cache As String
 
-    Private kr As Integer
-    Private kt As Integer
+    Private iHigh_Byte As Integer
+    Private iLow_Byte As Integer
 
     ''' <summary>
     ''' Rounds half-up on the magnitude by adding half of the last digit before truncating, then
@@ -807,28 +807,28 @@ Get_Previous_Return_Inbound_Message:
     ''' and 232, adding 235 to the checksum.
     ''' </summary>
     Public Function SendInt(ByVal iTemp As Integer, ByVal iChecksum As Integer) As Integer
-        kr = CInt(Int(iTemp / 256))
+        iHigh_Byte = CInt(Int(iTemp / 256))
 
-        Do While kr > 255
-            kr = kr - 256
+        Do While iHigh_Byte > 255
+            iHigh_Byte = iHigh_Byte - 256
 
         Loop
 
-        kt = iTemp Mod 256
+        iLow_Byte = iTemp Mod 256
 
         Delay_Between_Char()
 
-        moComm.Write(Chr(kr))
+        moComm.Write(Chr(iHigh_Byte))
 
-        iChecksum = iChecksum + kr
+        iChecksum = iChecksum + iHigh_Byte
         Delay_Between_Char()
 
-        moComm.Write(Chr(kt))
+        moComm.Write(Chr(iLow_Byte))
 
 
         Delay_Between_Char()
 
-        iChecksum = iChecksum + kt
+        iChecksum = iChecksum + iLow_Byte
 
         ' Only one 65536 is subtracted. The incoming checksum must be below 65536 for the result
         ' to stay in 0..65535.

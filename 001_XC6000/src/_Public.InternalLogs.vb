@@ -28,7 +28,7 @@ Partial Module _Public
     '  **************** RTC-related ***********
     Public Gdt_Start_DT As Date
 
-    Private jv As String
+    Private sDGM_Cal_Reply As String
 
     Public Function RTC_Format4Export(ByVal sRTC As String) As String
         Dim i As Integer
@@ -483,8 +483,8 @@ Partial Module _Public
         delay = Nothing
         ' There is no retry limit; this returns only once the console answers "OK".
         Do
-            jv = moComm.DGM_Calibration_cmd("80000")
-        Loop Until jv = "OK"
+            sDGM_Cal_Reply = moComm.DGM_Calibration_cmd("80000")
+        Loop Until sDGM_Cal_Reply = "OK"
     End Sub
 
     Public Sub Check4Console_Err()

@@ -240,10 +240,10 @@ Partial Module _Public
 
     ' Run states of streaming word 27.
     Public Enum TS_ServerToClientTsIndex
-        mcstAmient = 0
-        mcstManual_PAC_Valves = 1
-        mcstHoldOrAuto_Pause = 2
-        mcstManual_Ads = 3
+        mcstIdle = 0
+        mcstBaseline = 1
+        mcstPaused = 2
+        mcstRunning = 3
     End Enum
 
     Public Gi_TCP_Inbound_Len, Gi_Debug_Last_Inbound_Len, Gi_Elapse_Start, Gi_Inbound_Block_Type, Gi_Pause_Flags_, Gi_Reply_Time As Int32

@@ -120,7 +120,7 @@ Public Class Firmware_Upload
         Dim cmdbuffer() As Byte = {193}
         Dim buffer(69) As Byte
         Dim txBuff(10) As Byte
-        Dim sendOK As Boolean = True              'start with the prog mode send OK
+        Dim bNot_Acked As Boolean = True              'start with the prog mode send OK
         Dim counter As Integer = 0
         Dim result As Integer
         Dim finalResult As Integer = 1
@@ -174,7 +174,7 @@ Public Class Firmware_Upload
                 For j = 0 To 68
                     retStr = retStr & Chr(buffer(j))
                 Next
-                sendOK = True                                 'start with the prog mode send OK
+                bNot_Acked = True                                 'start with the prog mode send OK
                 counter = 0
                 ' Each block is sent up to 10 times. A "K" reply ends the retries.
                 Do While counter < Gi_PROG_TRIES
@@ -211,7 +211,7 @@ Public Class Firmware_Upload
                         result = -10
                     ElseIf tFunc = Chr(&H4B) Then
                         Update_Upload(" ")
-                        sendOK = False
+                        bNot_Acked = False
                         Exit Do
                     Else
                         Update_Upload("  Error!!! no 'k' response from pic->" & response1(0) & "   sRead=" & tFunc)
@@ -220,7 +220,7 @@ Public Class Firmware_Upload
                     End If
                 Loop
                 ' After 10 failed tries the block is reported and the next block is still sent.
-                If sendOK Then
+                If bNot_Acked Then
                     Update_Upload("Fail Trying to upload!")
                     finalResult = result
                 End If
