@@ -889,7 +889,7 @@ Partial Class Audit
         Me.Label_CF_1_A.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_CF_1_A.Location = New System.Drawing.Point(173, 23)
         Me.Label_CF_1_A.Name = "Label_CF_1_A"
-        Me.Label_CF_1_A.Size = New System.Drawing.Size(VAC_MINIMUM_cm, 13)
+        Me.Label_CF_1_A.Size = New System.Drawing.Size(41, 13)
         Me.Label_CF_1_A.TabIndex = 59
         Me.Label_CF_1_A.Text = "Current"
         Me.Label_CF_1_A.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1582,7 +1582,7 @@ Partial Class Audit
         Me.Label_CF_1_B.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_CF_1_B.Location = New System.Drawing.Point(173, 23)
         Me.Label_CF_1_B.Name = "Label_CF_1_B"
-        Me.Label_CF_1_B.Size = New System.Drawing.Size(VAC_MINIMUM_cm, 13)
+        Me.Label_CF_1_B.Size = New System.Drawing.Size(41, 13)
         Me.Label_CF_1_B.TabIndex = 59
         Me.Label_CF_1_B.Text = "Current"
         Me.Label_CF_1_B.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

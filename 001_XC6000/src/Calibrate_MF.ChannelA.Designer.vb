@@ -450,7 +450,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_11.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_11.Location = New System.Drawing.Point(308, 330)
         Me.Label_Vol_11.Name = "Label_Vol_11"
-        Me.Label_Vol_11.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_11.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_11.TabIndex = 1808
         Me.Label_Vol_11.Text = "."
         Me.Label_Vol_11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -462,7 +462,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_10.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_10.Location = New System.Drawing.Point(308, 304)
         Me.Label_Vol_10.Name = "Label_Vol_10"
-        Me.Label_Vol_10.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_10.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_10.TabIndex = 1807
         Me.Label_Vol_10.Text = "."
         Me.Label_Vol_10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -474,7 +474,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_9.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_9.Location = New System.Drawing.Point(308, 278)
         Me.Label_Vol_9.Name = "Label_Vol_9"
-        Me.Label_Vol_9.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_9.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_9.TabIndex = 1806
         Me.Label_Vol_9.Text = "."
         Me.Label_Vol_9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -486,7 +486,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_8.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_8.Location = New System.Drawing.Point(308, 252)
         Me.Label_Vol_8.Name = "Label_Vol_8"
-        Me.Label_Vol_8.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_8.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_8.TabIndex = 1805
         Me.Label_Vol_8.Text = "."
         Me.Label_Vol_8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -498,7 +498,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_7.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_7.Location = New System.Drawing.Point(308, 226)
         Me.Label_Vol_7.Name = "Label_Vol_7"
-        Me.Label_Vol_7.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_7.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_7.TabIndex = 1804
         Me.Label_Vol_7.Text = "."
         Me.Label_Vol_7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -510,7 +510,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_6.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_6.Location = New System.Drawing.Point(308, 200)
         Me.Label_Vol_6.Name = "Label_Vol_6"
-        Me.Label_Vol_6.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_6.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_6.TabIndex = 1802
         Me.Label_Vol_6.Text = "."
         Me.Label_Vol_6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -522,7 +522,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_5.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_5.Location = New System.Drawing.Point(308, 174)
         Me.Label_Vol_5.Name = "Label_Vol_5"
-        Me.Label_Vol_5.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_5.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_5.TabIndex = 1801
         Me.Label_Vol_5.Text = "."
         Me.Label_Vol_5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -534,7 +534,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_4.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_4.Location = New System.Drawing.Point(308, 148)
         Me.Label_Vol_4.Name = "Label_Vol_4"
-        Me.Label_Vol_4.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_4.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_4.TabIndex = 1800
         Me.Label_Vol_4.Text = "."
         Me.Label_Vol_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -546,7 +546,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_3.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_3.Location = New System.Drawing.Point(308, 122)
         Me.Label_Vol_3.Name = "Label_Vol_3"
-        Me.Label_Vol_3.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_3.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_3.TabIndex = 1799
         Me.Label_Vol_3.Text = "."
         Me.Label_Vol_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -558,7 +558,7 @@ Partial Class Calibrate_MF
         Me.Label_Vol_2.ForeColor = System.Drawing.Color.Indigo
         Me.Label_Vol_2.Location = New System.Drawing.Point(308, 96)
         Me.Label_Vol_2.Name = "Label_Vol_2"
-        Me.Label_Vol_2.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Me.Label_Vol_2.Size = New System.Drawing.Size(60, 23)
         Me.Label_Vol_2.TabIndex = 1798
         Me.Label_Vol_2.Text = "."
         Me.Label_Vol_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -699,7 +699,7 @@ Partial Class Calibrate_MF
         'Button_Clr_Checkboxes_B
         '
         Me.Button_Clr_Checkboxes_B.AutoSize = True
-        Me.Button_Clr_Checkboxes_B.Location = New System.Drawing.Point(477, M_START_PUMP)
+        Me.Button_Clr_Checkboxes_B.Location = New System.Drawing.Point(477, 20)
         Me.Button_Clr_Checkboxes_B.Name = "Button_Clr_Checkboxes_B"
         Me.Button_Clr_Checkboxes_B.Size = New System.Drawing.Size(29, 23)
         Me.Button_Clr_Checkboxes_B.TabIndex = 1854
@@ -709,7 +709,7 @@ Partial Class Calibrate_MF
         'Button_Clr_Checkboxes_A
         '
         Me.Button_Clr_Checkboxes_A.AutoSize = True
-        Me.Button_Clr_Checkboxes_A.Location = New System.Drawing.Point(195, M_START_PUMP)
+        Me.Button_Clr_Checkboxes_A.Location = New System.Drawing.Point(195, 20)
         Me.Button_Clr_Checkboxes_A.Name = "Button_Clr_Checkboxes_A"
         Me.Button_Clr_Checkboxes_A.Size = New System.Drawing.Size(29, 23)
         Me.Button_Clr_Checkboxes_A.TabIndex = 1822
@@ -733,7 +733,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_9.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_9.Location = New System.Drawing.Point(144, 278)
         Me.TextBox_Target_ADC_9.Name = "TextBox_Target_ADC_9"
-        Me.TextBox_Target_ADC_9.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_9.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_9.TabIndex = 1648
         Me.TextBox_Target_ADC_9.Text = "5665"
         Me.TextBox_Target_ADC_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -755,7 +755,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_8.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_8.Location = New System.Drawing.Point(144, 252)
         Me.TextBox_Target_ADC_8.Name = "TextBox_Target_ADC_8"
-        Me.TextBox_Target_ADC_8.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_8.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_8.TabIndex = 1647
         Me.TextBox_Target_ADC_8.Text = "5260"
         Me.TextBox_Target_ADC_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -777,7 +777,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_10.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_10.Location = New System.Drawing.Point(144, 304)
         Me.TextBox_Target_ADC_10.Name = "TextBox_Target_ADC_10"
-        Me.TextBox_Target_ADC_10.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_10.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_10.TabIndex = 1649
         Me.TextBox_Target_ADC_10.Text = "5952"
         Me.TextBox_Target_ADC_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -799,7 +799,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_7.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_7.Location = New System.Drawing.Point(144, 226)
         Me.TextBox_Target_ADC_7.Name = "TextBox_Target_ADC_7"
-        Me.TextBox_Target_ADC_7.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_7.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_7.TabIndex = 1646
         Me.TextBox_Target_ADC_7.Text = "5036"
         Me.TextBox_Target_ADC_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -821,7 +821,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_11.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_11.Location = New System.Drawing.Point(144, 330)
         Me.TextBox_Target_ADC_11.Name = "TextBox_Target_ADC_11"
-        Me.TextBox_Target_ADC_11.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_11.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_11.TabIndex = 1650
         Me.TextBox_Target_ADC_11.Text = "6185"
         Me.TextBox_Target_ADC_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -843,7 +843,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_5.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_5.Location = New System.Drawing.Point(144, 174)
         Me.TextBox_Target_ADC_5.Name = "TextBox_Target_ADC_5"
-        Me.TextBox_Target_ADC_5.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_5.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_5.TabIndex = 1645
         Me.TextBox_Target_ADC_5.Text = "4265"
         Me.TextBox_Target_ADC_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -899,7 +899,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_4.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_4.Location = New System.Drawing.Point(144, 148)
         Me.TextBox_Target_ADC_4.Name = "TextBox_Target_ADC_4"
-        Me.TextBox_Target_ADC_4.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_4.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_4.TabIndex = 1643
         Me.TextBox_Target_ADC_4.Text = "3998"
         Me.TextBox_Target_ADC_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -933,7 +933,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Target_ADC_3.ForeColor = System.Drawing.Color.SaddleBrown
         Me.TextBox_Target_ADC_3.Location = New System.Drawing.Point(144, 122)
         Me.TextBox_Target_ADC_3.Name = "TextBox_Target_ADC_3"
-        Me.TextBox_Target_ADC_3.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Target_ADC_3.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Target_ADC_3.TabIndex = 1642
         Me.TextBox_Target_ADC_3.Text = "3540"
     End Sub

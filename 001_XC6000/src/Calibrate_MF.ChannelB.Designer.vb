@@ -34,7 +34,7 @@ Partial Class Calibrate_MF
         TextBox_Target_ADC_6.ForeColor = System.Drawing.Color.SaddleBrown
         TextBox_Target_ADC_6.Location = New System.Drawing.Point(144, 200)
         TextBox_Target_ADC_6.Name = "TextBox_Target_ADC_6"
-        TextBox_Target_ADC_6.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        TextBox_Target_ADC_6.Size = New System.Drawing.Size(40, 21)
         TextBox_Target_ADC_6.TabIndex = 1641
         TextBox_Target_ADC_6.Text = "4715"
         TextBox_Target_ADC_6.TextAlign = HorizontalAlignment.Right
@@ -70,7 +70,7 @@ Partial Class Calibrate_MF
         TextBox_Target_ADC_2.ForeColor = System.Drawing.Color.SaddleBrown
         TextBox_Target_ADC_2.Location = New System.Drawing.Point(144, 96)
         TextBox_Target_ADC_2.Name = "TextBox_Target_ADC_2"
-        TextBox_Target_ADC_2.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        TextBox_Target_ADC_2.Size = New System.Drawing.Size(40, 21)
         TextBox_Target_ADC_2.TabIndex = 1640
         TextBox_Target_ADC_2.Text = "2975"
         TextBox_Target_ADC_2.TextAlign = HorizontalAlignment.Right
@@ -470,7 +470,7 @@ Partial Class Calibrate_MF
         Label_Vol_13.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_13.Location = New System.Drawing.Point(589, 96)
         Label_Vol_13.Name = "Label_Vol_13"
-        Label_Vol_13.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_13.Size = New System.Drawing.Size(60, 23)
         Label_Vol_13.TabIndex = 1797
         Label_Vol_13.Text = "."
         Label_Vol_13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -482,7 +482,7 @@ Partial Class Calibrate_MF
         Label_Vol_14.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_14.Location = New System.Drawing.Point(589, 122)
         Label_Vol_14.Name = "Label_Vol_14"
-        Label_Vol_14.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_14.Size = New System.Drawing.Size(60, 23)
         Label_Vol_14.TabIndex = 1798
         Label_Vol_14.Text = "."
         Label_Vol_14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -494,7 +494,7 @@ Partial Class Calibrate_MF
         Label_Vol_15.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_15.Location = New System.Drawing.Point(589, 148)
         Label_Vol_15.Name = "Label_Vol_15"
-        Label_Vol_15.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_15.Size = New System.Drawing.Size(60, 23)
         Label_Vol_15.TabIndex = 1799
         Label_Vol_15.Text = "."
         Label_Vol_15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -518,7 +518,7 @@ Partial Class Calibrate_MF
         Label_Vol_16.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_16.Location = New System.Drawing.Point(589, 174)
         Label_Vol_16.Name = "Label_Vol_16"
-        Label_Vol_16.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_16.Size = New System.Drawing.Size(60, 23)
         Label_Vol_16.TabIndex = 1800
         Label_Vol_16.Text = "."
         Label_Vol_16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -542,7 +542,7 @@ Partial Class Calibrate_MF
         Label_Vol_17.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_17.Location = New System.Drawing.Point(589, 200)
         Label_Vol_17.Name = "Label_Vol_17"
-        Label_Vol_17.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_17.Size = New System.Drawing.Size(60, 23)
         Label_Vol_17.TabIndex = 1801
         Label_Vol_17.Text = "."
         Label_Vol_17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -578,7 +578,7 @@ Partial Class Calibrate_MF
         Label_Vol_18.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_18.Location = New System.Drawing.Point(589, 226)
         Label_Vol_18.Name = "Label_Vol_18"
-        Label_Vol_18.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_18.Size = New System.Drawing.Size(60, 23)
         Label_Vol_18.TabIndex = 1803
         Label_Vol_18.Text = "."
         Label_Vol_18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -602,7 +602,7 @@ Partial Class Calibrate_MF
         Label_Vol_19.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_19.Location = New System.Drawing.Point(589, 252)
         Label_Vol_19.Name = "Label_Vol_19"
-        Label_Vol_19.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_19.Size = New System.Drawing.Size(60, 23)
         Label_Vol_19.TabIndex = 1804
         Label_Vol_19.Text = "."
         Label_Vol_19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -614,7 +614,7 @@ Partial Class Calibrate_MF
         Label_Vol_20.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_20.Location = New System.Drawing.Point(589, 278)
         Label_Vol_20.Name = "Label_Vol_20"
-        Label_Vol_20.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_20.Size = New System.Drawing.Size(60, 23)
         Label_Vol_20.TabIndex = 1805
         Label_Vol_20.Text = "."
         Label_Vol_20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -638,7 +638,7 @@ Partial Class Calibrate_MF
         Label_Vol_21.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_21.Location = New System.Drawing.Point(589, 304)
         Label_Vol_21.Name = "Label_Vol_21"
-        Label_Vol_21.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_21.Size = New System.Drawing.Size(60, 23)
         Label_Vol_21.TabIndex = 1806
         Label_Vol_21.Text = "."
         Label_Vol_21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -662,7 +662,7 @@ Partial Class Calibrate_MF
         Label_Vol_22.ForeColor = System.Drawing.Color.MediumBlue
         Label_Vol_22.Location = New System.Drawing.Point(589, 330)
         Label_Vol_22.Name = "Label_Vol_22"
-        Label_Vol_22.Size = New System.Drawing.Size(M_MF_SAMPLING, 23)
+        Label_Vol_22.Size = New System.Drawing.Size(60, 23)
         Label_Vol_22.TabIndex = 1807
         Label_Vol_22.Text = "."
         Label_Vol_22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -810,7 +810,7 @@ Partial Class Calibrate_MF
         Label38.BackColor = System.Drawing.Color.Transparent
         Label38.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label38.ForeColor = System.Drawing.Color.SaddleBrown
-        Label38.Location = New System.Drawing.Point(140, M_MF_STABL_1ST)
+        Label38.Location = New System.Drawing.Point(140, 35)
         Label38.Name = "Label38"
         Label38.Size = New System.Drawing.Size(43, 16)
         Label38.TabIndex = 1651
@@ -874,7 +874,7 @@ Partial Class Calibrate_MF
         TextBox_Target_ADC_1.ForeColor = System.Drawing.Color.SaddleBrown
         TextBox_Target_ADC_1.Location = New System.Drawing.Point(144, 70)
         TextBox_Target_ADC_1.Name = "TextBox_Target_ADC_1"
-        TextBox_Target_ADC_1.Size = New System.Drawing.Size(M_GET_TO_FLOW_TARGET_2ND, 21)
+        TextBox_Target_ADC_1.Size = New System.Drawing.Size(40, 21)
         TextBox_Target_ADC_1.TabIndex = 1644
         TextBox_Target_ADC_1.Text = "."
         TextBox_Target_ADC_1.TextAlign = HorizontalAlignment.Right

@@ -120,7 +120,7 @@ Partial Class Calibrate_MF
         Me.Button_Connect_RFD.Enabled = False
         Me.Button_Connect_RFD.Location = New System.Drawing.Point(270, 2)
         Me.Button_Connect_RFD.Name = "Button_Connect_RFD"
-        Me.Button_Connect_RFD.Size = New System.Drawing.Size(106, M_START_PUMP_WAIT)
+        Me.Button_Connect_RFD.Size = New System.Drawing.Size(106, 25)
         Me.Button_Connect_RFD.TabIndex = 1139
         Me.Button_Connect_RFD.Text = "Connect to RFD"
         Me.Button_Connect_RFD.UseVisualStyleBackColor = True
@@ -602,7 +602,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Gd_DGM_Index_Multiplier.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox_Gd_DGM_Index_Multiplier.Location = New System.Drawing.Point(89, 21)
         Me.TextBox_Gd_DGM_Index_Multiplier.Name = "TextBox_Gd_DGM_Index_Multiplier"
-        Me.TextBox_Gd_DGM_Index_Multiplier.Size = New System.Drawing.Size(82, M_START_PUMP)
+        Me.TextBox_Gd_DGM_Index_Multiplier.Size = New System.Drawing.Size(82, 20)
         Me.TextBox_Gd_DGM_Index_Multiplier.TabIndex = 1558
         Me.TextBox_Gd_DGM_Index_Multiplier.Text = ".5"
         '
@@ -613,7 +613,7 @@ Partial Class Calibrate_MF
         Me.Label39.ForeColor = System.Drawing.Color.Black
         Me.Label39.Location = New System.Drawing.Point(6, 21)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(83, M_START_PUMP)
+        Me.Label39.Size = New System.Drawing.Size(83, 20)
         Me.Label39.TabIndex = 1557
         Me.Label39.Text = "cm3/Pulse:"
         Me.Label39.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -624,7 +624,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Gamma.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox_Gamma.Location = New System.Drawing.Point(89, 43)
         Me.TextBox_Gamma.Name = "TextBox_Gamma"
-        Me.TextBox_Gamma.Size = New System.Drawing.Size(82, M_START_PUMP)
+        Me.TextBox_Gamma.Size = New System.Drawing.Size(82, 20)
         Me.TextBox_Gamma.TabIndex = 1560
         Me.TextBox_Gamma.Text = "0.95073"
         '
@@ -635,7 +635,7 @@ Partial Class Calibrate_MF
         Me.Label13.ForeColor = System.Drawing.Color.Black
         Me.Label13.Location = New System.Drawing.Point(6, 42)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(83, M_START_PUMP)
+        Me.Label13.Size = New System.Drawing.Size(83, 20)
         Me.Label13.TabIndex = 1559
         Me.Label13.Text = "Gamma:"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -18,7 +18,7 @@ Private Sub InitializeComponentPart6()
     Me.Button_Transfer.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Button_Transfer.Location = New System.Drawing.Point(710, 503)
     Me.Button_Transfer.Name = "Button_Transfer"
-    Me.Button_Transfer.Size = New System.Drawing.Size(99, M_START_PUMP)
+    Me.Button_Transfer.Size = New System.Drawing.Size(99, 20)
     Me.Button_Transfer.TabIndex = 1612
     Me.Button_Transfer.Text = ">>>>"
     Me.Button_Transfer.UseVisualStyleBackColor = True
@@ -31,7 +31,7 @@ Private Sub InitializeComponentPart6()
     Me.Label4.ForeColor = System.Drawing.Color.Black
     Me.Label4.Location = New System.Drawing.Point(3, 1)
     Me.Label4.Name = "Label4"
-    Me.Label4.Size = New System.Drawing.Size(155, M_START_PUMP)
+    Me.Label4.Size = New System.Drawing.Size(155, 20)
     Me.Label4.TabIndex = 1664
     Me.Label4.Text = "Calibration Method:"
     Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -90,7 +90,7 @@ Private Sub InitializeComponentPart6()
     Me.Label5.ForeColor = System.Drawing.Color.Black
     Me.Label5.Location = New System.Drawing.Point(26, 59)
     Me.Label5.Name = "Label5"
-    Me.Label5.Size = New System.Drawing.Size(250, M_START_PUMP)
+    Me.Label5.Size = New System.Drawing.Size(250, 20)
     Me.Label5.TabIndex = 1856
     Me.Label5.Text = "Maximum wait time for ADC to stablized:"
     Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -101,7 +101,7 @@ Private Sub InitializeComponentPart6()
     Me.Label6.BackColor = System.Drawing.Color.Transparent
     Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Label6.ForeColor = System.Drawing.Color.Black
-    Me.Label6.Location = New System.Drawing.Point(331, M_MF_SAMPLING)
+    Me.Label6.Location = New System.Drawing.Point(331, 60)
     Me.Label6.Name = "Label6"
     Me.Label6.Size = New System.Drawing.Size(44, 17)
     Me.Label6.TabIndex = 1857
@@ -181,7 +181,7 @@ Private Sub InitializeComponentPart6()
     Me.Label8.ForeColor = System.Drawing.Color.Black
     Me.Label8.Location = New System.Drawing.Point(470, 59)
     Me.Label8.Name = "Label8"
-    Me.Label8.Size = New System.Drawing.Size(143, M_START_PUMP)
+    Me.Label8.Size = New System.Drawing.Size(143, 20)
     Me.Label8.TabIndex = 1866
     Me.Label8.Text = "DGM Capacity (cc):"
     Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleRight

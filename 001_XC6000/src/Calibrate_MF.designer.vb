@@ -367,7 +367,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_10.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_sccm_10.Location = New System.Drawing.Point(56, 333)
         Me.TextBox_Mass_A_sccm_10.Name = "TextBox_Mass_A_sccm_10"
-        Me.TextBox_Mass_A_sccm_10.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_10.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_10.TabIndex = 1132
         Me.TextBox_Mass_A_sccm_10.Text = "0"
         '
@@ -378,7 +378,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_10.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_sccm_10.Location = New System.Drawing.Point(149, 333)
         Me.TextBox_Mass_B_sccm_10.Name = "TextBox_Mass_B_sccm_10"
-        Me.TextBox_Mass_B_sccm_10.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_10.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_10.TabIndex = 1134
         Me.TextBox_Mass_B_sccm_10.Text = "0"
         '
@@ -389,7 +389,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_10.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_ADC_10.Location = New System.Drawing.Point(107, 333)
         Me.TextBox_Mass_B_ADC_10.Name = "TextBox_Mass_B_ADC_10"
-        Me.TextBox_Mass_B_ADC_10.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_10.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_10.TabIndex = 1133
         Me.TextBox_Mass_B_ADC_10.Text = "0"
         '
@@ -400,7 +400,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_10.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_ADC_10.Location = New System.Drawing.Point(8, 333)
         Me.TextBox_Mass_A_ADC_10.Name = "TextBox_Mass_A_ADC_10"
-        Me.TextBox_Mass_A_ADC_10.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_10.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_10.TabIndex = 1131
         Me.TextBox_Mass_A_ADC_10.Text = "0"
         '
@@ -411,7 +411,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_9.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_sccm_9.Location = New System.Drawing.Point(56, 307)
         Me.TextBox_Mass_A_sccm_9.Name = "TextBox_Mass_A_sccm_9"
-        Me.TextBox_Mass_A_sccm_9.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_9.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_9.TabIndex = 1125
         Me.TextBox_Mass_A_sccm_9.Text = "0"
         '
@@ -422,7 +422,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_9.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_sccm_9.Location = New System.Drawing.Point(149, 307)
         Me.TextBox_Mass_B_sccm_9.Name = "TextBox_Mass_B_sccm_9"
-        Me.TextBox_Mass_B_sccm_9.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_9.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_9.TabIndex = 1127
         Me.TextBox_Mass_B_sccm_9.Text = "0"
         '
@@ -433,7 +433,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_9.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_ADC_9.Location = New System.Drawing.Point(107, 307)
         Me.TextBox_Mass_B_ADC_9.Name = "TextBox_Mass_B_ADC_9"
-        Me.TextBox_Mass_B_ADC_9.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_9.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_9.TabIndex = 1126
         Me.TextBox_Mass_B_ADC_9.Text = "0"
         '
@@ -444,7 +444,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_9.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_ADC_9.Location = New System.Drawing.Point(8, 307)
         Me.TextBox_Mass_A_ADC_9.Name = "TextBox_Mass_A_ADC_9"
-        Me.TextBox_Mass_A_ADC_9.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_9.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_9.TabIndex = 1124
         Me.TextBox_Mass_A_ADC_9.Text = "0"
         '
@@ -455,7 +455,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_8.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_sccm_8.Location = New System.Drawing.Point(56, 280)
         Me.TextBox_Mass_A_sccm_8.Name = "TextBox_Mass_A_sccm_8"
-        Me.TextBox_Mass_A_sccm_8.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_8.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_8.TabIndex = 1118
         Me.TextBox_Mass_A_sccm_8.Text = "0"
         '
@@ -466,7 +466,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_8.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_sccm_8.Location = New System.Drawing.Point(149, 280)
         Me.TextBox_Mass_B_sccm_8.Name = "TextBox_Mass_B_sccm_8"
-        Me.TextBox_Mass_B_sccm_8.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_8.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_8.TabIndex = 1120
         Me.TextBox_Mass_B_sccm_8.Text = "0"
         '
@@ -477,7 +477,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_8.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_ADC_8.Location = New System.Drawing.Point(107, 280)
         Me.TextBox_Mass_B_ADC_8.Name = "TextBox_Mass_B_ADC_8"
-        Me.TextBox_Mass_B_ADC_8.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_8.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_8.TabIndex = 1119
         Me.TextBox_Mass_B_ADC_8.Text = "0"
         '
@@ -488,7 +488,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_8.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_ADC_8.Location = New System.Drawing.Point(8, 280)
         Me.TextBox_Mass_A_ADC_8.Name = "TextBox_Mass_A_ADC_8"
-        Me.TextBox_Mass_A_ADC_8.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_8.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_8.TabIndex = 1117
         Me.TextBox_Mass_A_ADC_8.Text = "0"
         '
@@ -499,7 +499,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_7.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_sccm_7.Location = New System.Drawing.Point(56, 254)
         Me.TextBox_Mass_A_sccm_7.Name = "TextBox_Mass_A_sccm_7"
-        Me.TextBox_Mass_A_sccm_7.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_7.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_7.TabIndex = 1111
         Me.TextBox_Mass_A_sccm_7.Text = "0"
         '
@@ -510,7 +510,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_7.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_sccm_7.Location = New System.Drawing.Point(149, 254)
         Me.TextBox_Mass_B_sccm_7.Name = "TextBox_Mass_B_sccm_7"
-        Me.TextBox_Mass_B_sccm_7.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_7.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_7.TabIndex = 1113
         Me.TextBox_Mass_B_sccm_7.Text = "0"
         '
@@ -521,7 +521,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_7.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_ADC_7.Location = New System.Drawing.Point(107, 254)
         Me.TextBox_Mass_B_ADC_7.Name = "TextBox_Mass_B_ADC_7"
-        Me.TextBox_Mass_B_ADC_7.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_7.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_7.TabIndex = 1112
         Me.TextBox_Mass_B_ADC_7.Text = "0"
         '
@@ -532,7 +532,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_7.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_ADC_7.Location = New System.Drawing.Point(8, 254)
         Me.TextBox_Mass_A_ADC_7.Name = "TextBox_Mass_A_ADC_7"
-        Me.TextBox_Mass_A_ADC_7.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_7.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_7.TabIndex = 1110
         Me.TextBox_Mass_A_ADC_7.Text = "0"
         '
@@ -543,7 +543,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_6.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_sccm_6.Location = New System.Drawing.Point(56, 229)
         Me.TextBox_Mass_A_sccm_6.Name = "TextBox_Mass_A_sccm_6"
-        Me.TextBox_Mass_A_sccm_6.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_6.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_6.TabIndex = 1104
         Me.TextBox_Mass_A_sccm_6.Text = "0"
         '
@@ -554,7 +554,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_6.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_sccm_6.Location = New System.Drawing.Point(149, 229)
         Me.TextBox_Mass_B_sccm_6.Name = "TextBox_Mass_B_sccm_6"
-        Me.TextBox_Mass_B_sccm_6.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_6.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_6.TabIndex = 1106
         Me.TextBox_Mass_B_sccm_6.Text = "0"
         '
@@ -565,7 +565,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_6.ForeColor = System.Drawing.Color.CornflowerBlue
         Me.TextBox_Mass_B_ADC_6.Location = New System.Drawing.Point(107, 229)
         Me.TextBox_Mass_B_ADC_6.Name = "TextBox_Mass_B_ADC_6"
-        Me.TextBox_Mass_B_ADC_6.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_6.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_6.TabIndex = 1105
         Me.TextBox_Mass_B_ADC_6.Text = "0"
         '
@@ -576,7 +576,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_6.ForeColor = System.Drawing.Color.MediumOrchid
         Me.TextBox_Mass_A_ADC_6.Location = New System.Drawing.Point(8, 229)
         Me.TextBox_Mass_A_ADC_6.Name = "TextBox_Mass_A_ADC_6"
-        Me.TextBox_Mass_A_ADC_6.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_6.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_6.TabIndex = 1103
         Me.TextBox_Mass_A_ADC_6.Text = "0"
         '
@@ -587,7 +587,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_4.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_sccm_4.Location = New System.Drawing.Point(56, 176)
         Me.TextBox_Mass_A_sccm_4.Name = "TextBox_Mass_A_sccm_4"
-        Me.TextBox_Mass_A_sccm_4.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_4.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_4.TabIndex = 1093
         Me.TextBox_Mass_A_sccm_4.Text = "800"
         '
@@ -598,7 +598,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_4.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_sccm_4.Location = New System.Drawing.Point(149, 176)
         Me.TextBox_Mass_B_sccm_4.Name = "TextBox_Mass_B_sccm_4"
-        Me.TextBox_Mass_B_sccm_4.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_4.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_4.TabIndex = 1095
         Me.TextBox_Mass_B_sccm_4.Text = "800"
         '
@@ -609,7 +609,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_4.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_ADC_4.Location = New System.Drawing.Point(107, 176)
         Me.TextBox_Mass_B_ADC_4.Name = "TextBox_Mass_B_ADC_4"
-        Me.TextBox_Mass_B_ADC_4.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_4.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_4.TabIndex = 1094
         Me.TextBox_Mass_B_ADC_4.Text = "1"
         '
@@ -620,7 +620,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_4.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_ADC_4.Location = New System.Drawing.Point(8, 176)
         Me.TextBox_Mass_A_ADC_4.Name = "TextBox_Mass_A_ADC_4"
-        Me.TextBox_Mass_A_ADC_4.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_4.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_4.TabIndex = 1092
         Me.TextBox_Mass_A_ADC_4.Text = "1"
         '
@@ -632,7 +632,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_0.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_sccm_0.Location = New System.Drawing.Point(56, 72)
         Me.TextBox_Mass_A_sccm_0.Name = "TextBox_Mass_A_sccm_0"
-        Me.TextBox_Mass_A_sccm_0.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_0.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_0.TabIndex = 1082
         Me.TextBox_Mass_A_sccm_0.Text = "0"
         '
@@ -643,7 +643,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_3.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_sccm_3.Location = New System.Drawing.Point(56, 151)
         Me.TextBox_Mass_A_sccm_3.Name = "TextBox_Mass_A_sccm_3"
-        Me.TextBox_Mass_A_sccm_3.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_3.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_3.TabIndex = 1080
         Me.TextBox_Mass_A_sccm_3.Text = "600"
         '
@@ -654,7 +654,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_3.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_sccm_3.Location = New System.Drawing.Point(149, 151)
         Me.TextBox_Mass_B_sccm_3.Name = "TextBox_Mass_B_sccm_3"
-        Me.TextBox_Mass_B_sccm_3.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_3.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_3.TabIndex = 1085
         Me.TextBox_Mass_B_sccm_3.Text = "600"
         '
@@ -666,7 +666,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_0.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_sccm_0.Location = New System.Drawing.Point(149, 72)
         Me.TextBox_Mass_B_sccm_0.Name = "TextBox_Mass_B_sccm_0"
-        Me.TextBox_Mass_B_sccm_0.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_0.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_0.TabIndex = 1087
         Me.TextBox_Mass_B_sccm_0.Text = "0"
         '
@@ -677,7 +677,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_0.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_ADC_0.Location = New System.Drawing.Point(107, 72)
         Me.TextBox_Mass_B_ADC_0.Name = "TextBox_Mass_B_ADC_0"
-        Me.TextBox_Mass_B_ADC_0.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_0.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_0.TabIndex = 1086
         Me.TextBox_Mass_B_ADC_0.Text = "1"
         '
@@ -688,7 +688,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_3.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_ADC_3.Location = New System.Drawing.Point(107, 151)
         Me.TextBox_Mass_B_ADC_3.Name = "TextBox_Mass_B_ADC_3"
-        Me.TextBox_Mass_B_ADC_3.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_3.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_3.TabIndex = 1084
         Me.TextBox_Mass_B_ADC_3.Text = "1"
         '
@@ -699,7 +699,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_0.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_ADC_0.Location = New System.Drawing.Point(8, 72)
         Me.TextBox_Mass_A_ADC_0.Name = "TextBox_Mass_A_ADC_0"
-        Me.TextBox_Mass_A_ADC_0.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_0.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_0.TabIndex = 1081
         Me.TextBox_Mass_A_ADC_0.Text = "1"
         '
@@ -710,7 +710,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_3.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_ADC_3.Location = New System.Drawing.Point(8, 151)
         Me.TextBox_Mass_A_ADC_3.Name = "TextBox_Mass_A_ADC_3"
-        Me.TextBox_Mass_A_ADC_3.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_3.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_3.TabIndex = 1079
         Me.TextBox_Mass_A_ADC_3.Text = "1"
         '
@@ -721,7 +721,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_2.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_sccm_2.Location = New System.Drawing.Point(56, 124)
         Me.TextBox_Mass_A_sccm_2.Name = "TextBox_Mass_A_sccm_2"
-        Me.TextBox_Mass_A_sccm_2.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_2.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_2.TabIndex = 1074
         Me.TextBox_Mass_A_sccm_2.Text = "400"
         '
@@ -732,7 +732,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_2.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_sccm_2.Location = New System.Drawing.Point(149, 124)
         Me.TextBox_Mass_B_sccm_2.Name = "TextBox_Mass_B_sccm_2"
-        Me.TextBox_Mass_B_sccm_2.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_2.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_2.TabIndex = 1076
         Me.TextBox_Mass_B_sccm_2.Text = "400"
         '
@@ -743,7 +743,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_2.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_ADC_2.Location = New System.Drawing.Point(107, 124)
         Me.TextBox_Mass_B_ADC_2.Name = "TextBox_Mass_B_ADC_2"
-        Me.TextBox_Mass_B_ADC_2.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_2.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_2.TabIndex = 1075
         Me.TextBox_Mass_B_ADC_2.Text = "1"
         '
@@ -754,7 +754,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_2.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_ADC_2.Location = New System.Drawing.Point(8, 124)
         Me.TextBox_Mass_A_ADC_2.Name = "TextBox_Mass_A_ADC_2"
-        Me.TextBox_Mass_A_ADC_2.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_2.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_2.TabIndex = 1073
         Me.TextBox_Mass_A_ADC_2.Text = "1"
         '
@@ -767,7 +767,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B.Location = New System.Drawing.Point(123, 53)
         Me.TextBox_Mass_B.Name = "TextBox_Mass_B"
         Me.TextBox_Mass_B.ReadOnly = True
-        Me.TextBox_Mass_B.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 16)
+        Me.TextBox_Mass_B.Size = New System.Drawing.Size(40, 16)
         Me.TextBox_Mass_B.TabIndex = 1051
         Me.TextBox_Mass_B.Text = "1234"
         Me.TextBox_Mass_B.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -781,7 +781,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A.Location = New System.Drawing.Point(53, 53)
         Me.TextBox_Mass_A.Name = "TextBox_Mass_A"
         Me.TextBox_Mass_A.ReadOnly = True
-        Me.TextBox_Mass_A.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 16)
+        Me.TextBox_Mass_A.Size = New System.Drawing.Size(40, 16)
         Me.TextBox_Mass_A.TabIndex = 1047
         Me.TextBox_Mass_A.Text = "1234"
         Me.TextBox_Mass_A.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -793,7 +793,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_5.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_sccm_5.Location = New System.Drawing.Point(56, 203)
         Me.TextBox_Mass_A_sccm_5.Name = "TextBox_Mass_A_sccm_5"
-        Me.TextBox_Mass_A_sccm_5.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_5.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_5.TabIndex = 1055
         Me.TextBox_Mass_A_sccm_5.Text = "1000"
         '
@@ -804,7 +804,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_sccm_1.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_sccm_1.Location = New System.Drawing.Point(56, 98)
         Me.TextBox_Mass_A_sccm_1.Name = "TextBox_Mass_A_sccm_1"
-        Me.TextBox_Mass_A_sccm_1.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_sccm_1.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_sccm_1.TabIndex = 1053
         Me.TextBox_Mass_A_sccm_1.Text = "200"
         '
@@ -815,7 +815,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_1.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_sccm_1.Location = New System.Drawing.Point(149, 98)
         Me.TextBox_Mass_B_sccm_1.Name = "TextBox_Mass_B_sccm_1"
-        Me.TextBox_Mass_B_sccm_1.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_1.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_1.TabIndex = 1058
         Me.TextBox_Mass_B_sccm_1.Text = "200"
         '
@@ -826,7 +826,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_sccm_5.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_sccm_5.Location = New System.Drawing.Point(149, 203)
         Me.TextBox_Mass_B_sccm_5.Name = "TextBox_Mass_B_sccm_5"
-        Me.TextBox_Mass_B_sccm_5.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_sccm_5.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_sccm_5.TabIndex = 1060
         Me.TextBox_Mass_B_sccm_5.Text = "1000"
         '
@@ -837,7 +837,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_5.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_ADC_5.Location = New System.Drawing.Point(107, 203)
         Me.TextBox_Mass_B_ADC_5.Name = "TextBox_Mass_B_ADC_5"
-        Me.TextBox_Mass_B_ADC_5.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_5.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_5.TabIndex = 1059
         Me.TextBox_Mass_B_ADC_5.Text = "1"
         '
@@ -848,7 +848,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_B_ADC_1.ForeColor = System.Drawing.Color.MediumBlue
         Me.TextBox_Mass_B_ADC_1.Location = New System.Drawing.Point(107, 98)
         Me.TextBox_Mass_B_ADC_1.Name = "TextBox_Mass_B_ADC_1"
-        Me.TextBox_Mass_B_ADC_1.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_B_ADC_1.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_B_ADC_1.TabIndex = 1057
         Me.TextBox_Mass_B_ADC_1.Text = "1"
         '
@@ -859,7 +859,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_5.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_ADC_5.Location = New System.Drawing.Point(8, 203)
         Me.TextBox_Mass_A_ADC_5.Name = "TextBox_Mass_A_ADC_5"
-        Me.TextBox_Mass_A_ADC_5.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_5.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_5.TabIndex = 1054
         Me.TextBox_Mass_A_ADC_5.Text = "1"
         '
@@ -870,7 +870,7 @@ Partial Class Calibrate_MF
         Me.TextBox_Mass_A_ADC_1.ForeColor = System.Drawing.Color.Indigo
         Me.TextBox_Mass_A_ADC_1.Location = New System.Drawing.Point(8, 98)
         Me.TextBox_Mass_A_ADC_1.Name = "TextBox_Mass_A_ADC_1"
-        Me.TextBox_Mass_A_ADC_1.Size = New System.Drawing.Size(Me.M_GET_TO_FLOW_TARGET_2ND, 21)
+        Me.TextBox_Mass_A_ADC_1.Size = New System.Drawing.Size(40, 21)
         Me.TextBox_Mass_A_ADC_1.TabIndex = 1052
         Me.TextBox_Mass_A_ADC_1.Text = "1"
         '

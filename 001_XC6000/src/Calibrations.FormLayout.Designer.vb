@@ -55,7 +55,7 @@ Partial Class Calibrations
         TextBox_Calib_pt_1.Location = New System.Drawing.Point(19, 71)
         TextBox_Calib_pt_1.Name = "TextBox_Calib_pt_1"
         TextBox_Calib_pt_1.Size = New System.Drawing.Size(38, 21)
-        TextBox_Calib_pt_1.TabIndex = MAX_CAL_LINE
+        TextBox_Calib_pt_1.TabIndex = 1000
         TextBox_Calib_pt_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         TextBox_Calib_pt_2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         TextBox_Calib_pt_2.ForeColor = System.Drawing.Color.DimGray

@@ -706,7 +706,7 @@ Partial Public Class Calibrations
         Label_Calib_pt_11.Location = New System.Drawing.Point(52, 314)
         Label_Calib_pt_11.Name = "Label_Calib_pt_11"
         Label_Calib_pt_11.Size = New System.Drawing.Size(21, 16)
-        Label_Calib_pt_11.TabIndex = PW_DELAY
+        Label_Calib_pt_11.TabIndex = 10
         Label_Calib_pt_11.Text = "°F"
         Label_Calib_pt_11.TextAlign = System.Drawing.ContentAlignment.TopRight
         '

@@ -590,7 +590,7 @@ Partial Class Calibrations
         Me.TrackBar_Pump_B.Orientation = System.Windows.Forms.Orientation.Vertical
         Me.TrackBar_Pump_B.Size = New System.Drawing.Size(45, 104)
         Me.TrackBar_Pump_B.TabIndex = 313
-        Me.TrackBar_Pump_B.TickFrequency = PW_DELAY
+        Me.TrackBar_Pump_B.TickFrequency = 10
         '
         'TrackBar_Pump_A
         '
@@ -601,7 +601,7 @@ Partial Class Calibrations
         Me.TrackBar_Pump_A.Orientation = System.Windows.Forms.Orientation.Vertical
         Me.TrackBar_Pump_A.Size = New System.Drawing.Size(45, 104)
         Me.TrackBar_Pump_A.TabIndex = 314
-        Me.TrackBar_Pump_A.TickFrequency = PW_DELAY
+        Me.TrackBar_Pump_A.TickFrequency = 10
         '
         'Label1
         '

@@ -204,7 +204,7 @@ Partial Class Leak_Test
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(105, 197)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(iMINIMUM_DELAY, 23)
+        Me.Label2.Size = New System.Drawing.Size(60, 23)
         Me.Label2.TabIndex = 184
         Me.Label2.Text = "DGM:"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -295,7 +295,7 @@ Partial Class Leak_Test
         '
         Me.Panel4.Controls.Add(Me.Label_Scale_A)
         Me.Panel4.Controls.Add(Me.TrackBar_A)
-        Me.Panel4.Location = New System.Drawing.Point(241, iMINIMUM_DELAY)
+        Me.Panel4.Location = New System.Drawing.Point(241, 60)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(56, 154)
         Me.Panel4.TabIndex = 553
@@ -428,7 +428,7 @@ Partial Class Leak_Test
         Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.Location = New System.Drawing.Point(298, -2)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(iMINIMUM_DELAY, 55)
+        Me.Label13.Size = New System.Drawing.Size(60, 55)
         Me.Label13.TabIndex = 316
         Me.Label13.Text = "Current Flow (ccm)"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -497,7 +497,7 @@ Partial Class Leak_Test
         Me.CheckBox_A_Max.Enabled = False
         Me.CheckBox_A_Max.Location = New System.Drawing.Point(151, 63)
         Me.CheckBox_A_Max.Name = "CheckBox_A_Max"
-        Me.CheckBox_A_Max.Size = New System.Drawing.Size(iMINIMUM_DELAY, 28)
+        Me.CheckBox_A_Max.Size = New System.Drawing.Size(60, 28)
         Me.CheckBox_A_Max.TabIndex = 314
         Me.CheckBox_A_Max.Text = "Max"
         Me.CheckBox_A_Max.UseVisualStyleBackColor = False
@@ -705,7 +705,7 @@ Partial Class Leak_Test
         Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.Location = New System.Drawing.Point(103, 198)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(iMINIMUM_DELAY, 23)
+        Me.Label12.Size = New System.Drawing.Size(60, 23)
         Me.Label12.TabIndex = 336
         Me.Label12.Text = "DGM:"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -736,7 +736,7 @@ Partial Class Leak_Test
         '
         Me.Panel5.Controls.Add(Me.Label_Scale_B)
         Me.Panel5.Controls.Add(Me.TrackBar_B)
-        Me.Panel5.Location = New System.Drawing.Point(241, iMINIMUM_DELAY)
+        Me.Panel5.Location = New System.Drawing.Point(241, 60)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(56, 154)
         Me.Panel5.TabIndex = 554
@@ -878,7 +878,7 @@ Partial Class Leak_Test
         Me.Label24.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label24.Location = New System.Drawing.Point(298, -3)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(iMINIMUM_DELAY, 55)
+        Me.Label24.Size = New System.Drawing.Size(60, 55)
         Me.Label24.TabIndex = 349
         Me.Label24.Text = "Current Flow (ccm)"
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -947,7 +947,7 @@ Partial Class Leak_Test
         Me.CheckBox_B_Max.Enabled = False
         Me.CheckBox_B_Max.Location = New System.Drawing.Point(149, 64)
         Me.CheckBox_B_Max.Name = "CheckBox_B_Max"
-        Me.CheckBox_B_Max.Size = New System.Drawing.Size(iMINIMUM_DELAY, 28)
+        Me.CheckBox_B_Max.Size = New System.Drawing.Size(60, 28)
         Me.CheckBox_B_Max.TabIndex = 347
         Me.CheckBox_B_Max.Text = "Max"
         Me.CheckBox_B_Max.UseVisualStyleBackColor = False

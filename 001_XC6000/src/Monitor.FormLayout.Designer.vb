@@ -715,7 +715,7 @@ Partial Public Class Monitor
         Me.Label9.ForeColor = System.Drawing.Color.Brown
         Me.Label9.Location = New System.Drawing.Point(67, 12)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(43, DISCONNECT_DELAY)
+        Me.Label9.Size = New System.Drawing.Size(43, 30)
         Me.Label9.TabIndex = 624
         Me.Label9.Text = "n/a"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -983,7 +983,7 @@ Partial Public Class Monitor
         Me.Label_Slot.ForeColor = System.Drawing.Color.Maroon
         Me.Label_Slot.Location = New System.Drawing.Point(624, 3)
         Me.Label_Slot.Name = "Label_Slot"
-        Me.Label_Slot.Size = New System.Drawing.Size(DISCONNECT_DELAY, 17)
+        Me.Label_Slot.Size = New System.Drawing.Size(30, 17)
         Me.Label_Slot.TabIndex = 451
         Me.Label_Slot.Text = "."
         Me.Label_Slot.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1100,7 +1100,7 @@ Partial Public Class Monitor
         '
         Me.Label_Scale_A.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
         Me.Label_Scale_A.ForeColor = System.Drawing.Color.Purple
-        Me.Label_Scale_A.Location = New System.Drawing.Point(DISCONNECT_DELAY, 7)
+        Me.Label_Scale_A.Location = New System.Drawing.Point(30, 7)
         Me.Label_Scale_A.Name = "Label_Scale_A"
         Me.Label_Scale_A.Size = New System.Drawing.Size(19, 134)
         Me.Label_Scale_A.TabIndex = 552
@@ -1656,7 +1656,7 @@ Partial Public Class Monitor
         Me.Button_Change_Heater_Stage.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.Button_Change_Heater_Stage.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button_Change_Heater_Stage.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button_Change_Heater_Stage.Location = New System.Drawing.Point(45, DISCONNECT_DELAY)
+        Me.Button_Change_Heater_Stage.Location = New System.Drawing.Point(45, 30)
         Me.Button_Change_Heater_Stage.Name = "Button_Change_Heater_Stage"
         Me.Button_Change_Heater_Stage.Size = New System.Drawing.Size(65, 20)
         Me.Button_Change_Heater_Stage.TabIndex = 622
