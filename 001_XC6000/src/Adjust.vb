@@ -45,7 +45,7 @@ Public Class Adjust
         ' Default mode is chosen only when the current setpoint equals profile entry 80 exactly.
         ' Otherwise a bias of 1 to 99 means relative mode, and anything else falls to absolute
         ' mode.
-        If Gi_Heat_Set_Temp_ = CInt(Gs_Profile(80)) Then
+        If Gi_Heat_Set_Temp_ = CInt(Gs_Profile(PRO_HEATER_TEMPERATURE)) Then
             RadioButton_Temp_Default.Checked = True
             If Gb_English_Unit = True Then
                 Label_Temp_Default.Text = Gi_Heat_Set_Temp_ & "°F"
@@ -179,7 +179,7 @@ Public Class Adjust
                 Gi_Out_Command = 15
                 ' Default mode resends the profile's own setpoint (entry 80) as stored, with no
                 ' unit conversion.
-                Gs_OutData = FiveCharStr(Gs_Profile(80))
+                Gs_OutData = FiveCharStr(Gs_Profile(PRO_HEATER_TEMPERATURE))
                 SendBlock(Gi_Out_Command, Gs_OutData, False, "Adjust/RadioButton_Temp_Default.Checked")
             End If
 

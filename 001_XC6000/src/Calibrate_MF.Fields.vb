@@ -31,7 +31,7 @@ Partial Public Class Calibrate_MF
     ''' <summary>
     ''' VB array sizes are upper bounds, so this holds 51 entries, indices 0 through 50.
     ''' </summary>
-    Private i_Flow_Hist(50) As Integer
+    Private i_Flow_Hist(iFLOW_HIST_COUNT) As Integer
     Private i_Flow_Hist_Index As Integer = 0
 
     Private b_Redo_Flow_Cal As Boolean = False
@@ -42,7 +42,7 @@ Partial Public Class Calibrate_MF
     ''' <summary>
     ''' Eleven slots, indices 0 to 10.
     ''' </summary>
-    Private Gs_Inbound(10) As String
+    Private Gs_Inbound(Gi_INBOUND_MEM_MAX) As String
 
     Private iOffset As Integer = 0
     Private iEnding_Process As Integer = 0
@@ -62,11 +62,11 @@ Partial Public Class Calibrate_MF
     Private li_Flow_Value_Previous As Integer = -1
     Private li_ADC_Value_Previous As Integer = -1
     Private li_Saved_pt_Vol As Integer = 0
-    Private li_Adjust_Sample_Target As Integer = 0
+    Private li_Adjust_Sample_Target As Integer = ADJUST_INT
     Private li_Flow_Num As Integer = 2
-    Private li_Second_Old As Integer = M_MF_SAMPLING
+    Private li_Second_Old As Integer = 60
     Private li_Second_Time As Integer = 0
-    Private li_Stage As Integer = 10
+    Private li_Stage As Integer = M_START
     Private li_Seq_Delay As Integer = 0
     Private li_Loop As Integer = 0
     Private li_Trans_From_Adjust_By_Percent As Integer = 0

@@ -116,7 +116,7 @@ Partial Public Class Calibrate_MF
             li_Calc_Adc = CInt(Label_ADC_(1 + iOffset).Text) + 100
         End If
         TextBox_Target_ADC_(li_Flow_Num).Text = CStr(li_Calc_Adc)
-        li_Stage = 10
+        li_Stage = M_START
 
         Log_Events("------------- % -----------------")
         Log_Events("                   li_ADC_Value_Previous: " & li_ADC_Value_Previous)
@@ -181,6 +181,6 @@ Partial Public Class Calibrate_MF
         ' the label, not from li_Last_Flow_Rate.
         li_Flow_Value_Previous = CInt(Label_FR_(li_Flow_Num + iOffset).Text)
         li_ADC_Value_Previous = li_Last_Tested_ADC_Val
-        li_Stage = 10
+        li_Stage = M_START
     End Sub
 End Class

@@ -20,7 +20,7 @@ Partial Public Class Calibrate_MF
             ' Opens the port at 115200 baud, 8 data bits, no parity, 1 stop bit and a 1024-byte
             ' buffer. If Open throws, the catch leaves b_USB_Connected false and the buttons
             ' hidden, so the tick loop keeps skipping device work.
-            USB.Open(TextBox_Comm.Text, 115200, 8, Rs232.DataParity.Parity_None, Rs232.DataStopBit.StopBit_1, 1024)
+            USB.Open(TextBox_Comm.Text, CInt(Gl_RFD_BAUD), 8, Rs232.DataParity.Parity_None, Rs232.DataStopBit.StopBit_1, 1024)
 
 
             b_USB_Connected = True
@@ -87,7 +87,7 @@ Partial Public Class Calibrate_MF
         End If
 
         ' ********** THIS IS THE MAIN TIMING LOOP *****************
-        Label_Por_A.Text = Format4One(Gi_Inbound(M_START_PUMP_WAIT) / 10) & "%"
+        Label_Por_A.Text = Format4One(Gi_Inbound(25) / 10) & "%"
         ' Valve readings arrive in tenths of a percent, so 625 shows as 62.5%.
         Label_Por_B.Text = Format4One(Gi_Inbound(26) / 10) & "%"
 
@@ -153,14 +153,14 @@ Partial Public Class Calibrate_MF
         Try
             If iPump_Off_Process > 0 Then
                 ' This runs in the same order as the start sequence, but the valves go to
-                ' M_START_PUMP and the pumps go to 0.
+                ' 20 and the pumps go to 0.
                 Select Case iPump_Off_Process
 
                     Case 4
-                        TrackBar_Por_A.Value = M_START_PUMP
+                        TrackBar_Por_A.Value = 20
                         Call Control_Por_A()
                     Case 3
-                        TrackBar_Por_B.Value = M_START_PUMP
+                        TrackBar_Por_B.Value = 20
                         Call Control_Por_B()
 
                     Case 2
@@ -185,11 +185,11 @@ Partial Public Class Calibrate_MF
                 Select Case iEnding_Process
 
                     Case 4
-                        TrackBar_Por_A.Value = M_START_PUMP
+                        TrackBar_Por_A.Value = 20
                         Call Control_Por_A()
 
                     Case 3
-                        TrackBar_Por_B.Value = M_START_PUMP
+                        TrackBar_Por_B.Value = 20
                         Call Control_Por_B()
 
                     Case 2

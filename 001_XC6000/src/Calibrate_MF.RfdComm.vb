@@ -237,7 +237,7 @@ Partial Public Class Calibrate_MF
                     Loop
                     l_IndivCmdCtr = l_IndivCmdCtr + 1
                     ' At most 10 words are stored; the rest of the message is dropped.
-                    If l_IndivCmdCtr = 10 Then
+                    If l_IndivCmdCtr = Gi_INBOUND_MEM_MAX Then
                         Exit Sub
                     End If
                 Loop
@@ -247,7 +247,7 @@ Partial Public Class Calibrate_MF
 
     Private Sub Button_Start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Start.Click
 
-        Dim l_AutoCtr As Integer = M_MF_SAMPLING
+        Dim l_AutoCtr As Integer = 60
         Dim li_ADC_Stat As Integer
         Dim s_RadioBtn_Selected As String
 
@@ -321,7 +321,7 @@ Partial Public Class Calibrate_MF
             If CheckBox_(1 + iOffset).Checked Then
 
                 l_AutoCtr = Now.Second + 5
-                If l_AutoCtr > 59 Then l_AutoCtr = l_AutoCtr - M_MF_SAMPLING
+                If l_AutoCtr > 59 Then l_AutoCtr = l_AutoCtr - 60
                 l_Sum = 0
                 i_Sum_Count = 0
                 ' Waits until the clock second reaches the target, about five seconds; DoEvents
@@ -352,7 +352,7 @@ Partial Public Class Calibrate_MF
                 Label_Compl_(1 + iOffset).Text = 100
                 Label_FR_(1 + iOffset).Text = 0
             End If
-            li_Stage = 10
+            li_Stage = M_START
             b_Measuring = True
 
         End If

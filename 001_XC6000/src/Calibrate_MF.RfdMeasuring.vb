@@ -73,18 +73,18 @@ Partial Public Class Calibrate_MF
 
     Select Case li_Stage
 
-      Case 10
+      Case M_START
 
           ' On the first pass of a point, the user's test volume is saved and replaced by the DGM
           ' capacity, shown in gray. It is put back once the target is reached.
-          If li_Adjust_Sample_Target = 0 Then
+          If li_Adjust_Sample_Target = ADJUST_INT Then
             li_Saved_pt_Vol = CInt(TextBox_Test_Vol_(li_Flow_Num).Text)
 
             TextBox_Test_Vol_(li_Flow_Num).Text = TextBox_DGM_Capacity.Text
             TextBox_Test_Vol_(li_Flow_Num).BackColor = System.Drawing.Color.Gray
             TextBox_Test_Vol_(li_Flow_Num).ForeColor = System.Drawing.Color.White
 
-            li_Adjust_Sample_Target = 1
+            li_Adjust_Sample_Target = ADJUST_BY_PERCENT
             ls_Adj_Msg = ""
 
             Panel_HL.BackColor = System.Drawing.Color.Yellow
@@ -373,21 +373,21 @@ Partial Public Class Calibrate_MF
         End If
 
         i_Flow_Hist_Index = i_Flow_Hist_Index + 1
-        If i_Flow_Hist_Index = 50 Then i_Flow_Hist_Index = 0
+        If i_Flow_Hist_Index = iFLOW_HIST_COUNT Then i_Flow_Hist_Index = 0
 
         ' Calc mean value.
         temp_in_1 = 0
         d_temp = 0
-        Do While temp_in_1 < 50
+        Do While temp_in_1 < iFLOW_HIST_COUNT
           d_temp = d_temp + i_Flow_Hist(temp_in_1)
           temp_in_1 = temp_in_1 + 1
         Loop
-        d_temp = d_temp / 50
+        d_temp = d_temp / iFLOW_HIST_COUNT
 
         ' Calc Jitter.
         bl_Stable = True
         temp_in_1 = 0
-        Do While temp_in_1 < 50
+        Do While temp_in_1 < iFLOW_HIST_COUNT
           temp_d1 = i_Flow_Hist(temp_in_1) - d_temp
 
           If temp_d1 < 0 Then
@@ -402,14 +402,14 @@ Partial Public Class Calibrate_MF
         Loop
 
         If bl_Stable = True Or Max_Pump() Then
-          li_Stage = 50
+          li_Stage = M_MF_INIT
         End If
 
         Try
           ' Past TextBox_Max_Wait seconds the stage moves on even when unstable. If that text is
           ' not numeric there is no timeout.
           If CDbl(TextBox_Max_Wait.Text) < li_Seq_Delay / 10 Then
-            li_Stage = 50
+            li_Stage = M_MF_INIT
           End If
         Catch ex As Exception
         End Try
@@ -417,7 +417,7 @@ Partial Public Class Calibrate_MF
         li_Seq_Delay = li_Seq_Delay + 1
 
 
-      Case 50
+      Case M_MF_INIT
 
         ' The running meter count in Gs_Inbound(0) becomes the zero point for this pass's volume.
         ll_Vol_Start = CLng(Gs_Inbound(0))
@@ -552,7 +552,7 @@ Partial Public Class Calibrate_MF
           ' A non-numeric rate moves on to the next point. Points run from 2 to 11, and reaching
           ' 12 wraps to 2 and ends the run. Execution continues below with the advanced
           ' li_Flow_Num.
-          li_Stage = 10
+          li_Stage = M_START
           li_Flow_Num = li_Flow_Num + 1
           If li_Flow_Num = 12 Then
             li_Flow_Num = 2
@@ -570,19 +570,19 @@ Partial Public Class Calibrate_MF
         ' Adjust flow.
         Select Case li_Adjust_Sample_Target
 
-          Case 1                '  Cal by flow target. If the target is not reached, then adjust the table.
+          Case ADJUST_BY_PERCENT                '  Cal by flow target. If the target is not reached, then adjust the table.
 
             li_ADC_Value_Previous = CInt(TextBox_Target_ADC_(li_Flow_Num).Text)
 
             i_Progress = 1
 
-            li_Adjust_Sample_Target = 2                       ' To be analyzed for proper adjustment on next cycle.
+            li_Adjust_Sample_Target = ADJUST_BY_SLOPE                       ' To be analyzed for proper adjustment on next cycle.
 
             If (li_Last_Flow_Rate > temp_in_4) And (li_Last_Flow_Rate < temp_in_3) Then
 
               ' On a hit, the user's test volume is restored and the point is rerun in phase 3 as
               ' the measured pass.
-              li_Adjust_Sample_Target = 3                     ' lock LOC flow cal, because flow target was reached.
+              li_Adjust_Sample_Target = ADJUST_DO_THE_ACTUAL                     ' lock LOC flow cal, because flow target was reached.
               i_Progress = 3
 
               Panel_HL.BackColor = System.Drawing.Color.OrangeRed
@@ -593,7 +593,7 @@ Partial Public Class Calibrate_MF
               TextBox_Test_Vol_(li_Flow_Num).ForeColor = System.Drawing.Color.SaddleBrown
 
               ls_Adj_Msg = "Actual"
-              li_Stage = 10
+              li_Stage = M_START
               Exit Sub
             End If
 
@@ -604,7 +604,7 @@ Partial Public Class Calibrate_MF
             Exit Sub
 
 
-          Case 2
+          Case ADJUST_BY_SLOPE
             i_Progress = 2
             If li_Trans_From_Adjust_By_Percent > 0 Then
               'Last time we might have the right ADC_A but the flow is not at the right flow
@@ -619,7 +619,7 @@ Partial Public Class Calibrate_MF
 
             If (li_Last_Flow_Rate > temp_in_4) And (li_Last_Flow_Rate < temp_in_3) Then
 
-              li_Adjust_Sample_Target = 3                     ' lock LOC flow cal, because flow target was reached.
+              li_Adjust_Sample_Target = ADJUST_DO_THE_ACTUAL                     ' lock LOC flow cal, because flow target was reached.
               i_Progress = 3
 
               TextBox_Test_Vol_(li_Flow_Num).BackColor = System.Drawing.Color.Bisque
@@ -629,7 +629,7 @@ Partial Public Class Calibrate_MF
               Panel_HL.BackColor = System.Drawing.Color.OrangeRed
 
               ls_Adj_Msg = "Actual"
-              li_Stage = 10
+              li_Stage = M_START
               Exit Sub
             End If
 
@@ -638,14 +638,14 @@ Partial Public Class Calibrate_MF
             Exit Sub
 
 
-          Case 3
+          Case ADJUST_DO_THE_ACTUAL
             If (li_Last_Flow_Rate > temp_in_4) And (li_Last_Flow_Rate < temp_in_3) Then
 
               ' The point is finished, so the loop count and phase are cleared for the next point.
               li_Loop = 0
 
-              li_Adjust_Sample_Target = 0
-              li_Stage = 10
+              li_Adjust_Sample_Target = ADJUST_INT
+              li_Stage = M_START
               li_Flow_Num = li_Flow_Num + 1
 
               If li_Flow_Num = 12 Then

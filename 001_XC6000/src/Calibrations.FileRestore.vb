@@ -6,14 +6,14 @@ Partial Public Class Calibrations
 
     Private Sub Button_Pump_B_Up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pump_B_Up.Click
         ' Keeps the slider within 0..100. The label shows the percent, while the device gets it
-        ' scaled by PW_DELAY.
+        ' scaled by 10.
         If TrackBar_Pump_B.Value + 1 > 100 Then
             TrackBar_Pump_B.Value = 100
         Else : TrackBar_Pump_B.Value = TrackBar_Pump_B.Value + 1
         End If
 
         Gi_Out_Command = 33                                             ' Sub_Range_1. Pump_B Replicate of Pump_A with value of 1.  0 will turn off.
-        Gs_OutData = FiveCharStr(TrackBar_Pump_B.Value * PW_DELAY)
+        Gs_OutData = FiveCharStr(TrackBar_Pump_B.Value * 10)
         Label_Pump_B.Text = CStr(TrackBar_Pump_B.Value) + "%"
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/Button_Pump_B_Up_Click")
 
@@ -27,7 +27,7 @@ Partial Public Class Calibrations
         End If
 
         Gi_Out_Command = 33                                             ' Sub_Range_1. Pump_B Replicate of Pump_A with value of 1.  0 will turn off.
-        Gs_OutData = FiveCharStr(TrackBar_Pump_B.Value * PW_DELAY)
+        Gs_OutData = FiveCharStr(TrackBar_Pump_B.Value * 10)
         Label_Pump_B.Text = CStr(TrackBar_Pump_B.Value) + "%"
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/Button_Pump_B_Down_Click")
 

@@ -416,7 +416,7 @@ Partial Public Class Calibrations
         If Gb_Totalizer_Present Then
             ' Slot 160 is overwritten on every send from Gb_Totalizer_Present, so a value stored
             ' there earlier does not survive.
-            Gi_Calibrated_Values(160) = 21615
+            Gi_Calibrated_Values(160) = Gi_TOTALIZER_PRESENT_VALUE
         Else
             Gi_Calibrated_Values(160) = 0
         End If

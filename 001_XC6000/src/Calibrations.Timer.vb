@@ -102,7 +102,7 @@ Partial Public Class Calibrations
 
         ' Only this exact stored value marks a totalizer as present. Any other value clears the
         ' flag.
-        If Gi_Calibrated_Values(160) = 21615 Then Gb_Totalizer_Present = True Else Gb_Totalizer_Present = False
+        If Gi_Calibrated_Values(160) = Gi_TOTALIZER_PRESENT_VALUE Then Gb_Totalizer_Present = True Else Gb_Totalizer_Present = False
     End Sub
 
     Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -188,7 +188,7 @@ Partial Public Class Calibrations
         If Gi_Inbound_Block_Type = 1 Then
             TextBox_TC1.Text = CStr(Gi_Inbound(8))
             TextBox_TC2.Text = CStr(Gi_Inbound(9))
-            TextBox_TC3.Text = CStr(Gi_Inbound(PW_DELAY))
+            TextBox_TC3.Text = CStr(Gi_Inbound(10))
             TextBox_TC4.Text = CStr(Gi_Inbound(11))
             TextBox_TC5.Text = CStr(Gi_Inbound(12))
             TextBox_TC6.Text = CStr(Gi_Inbound(13))
@@ -331,16 +331,16 @@ Partial Public Class Calibrations
 
     Private Sub TrackBar_Pump_A_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar_Pump_A.Scroll
         Gi_Out_Command = 31
-        ' The slider percent is multiplied by PW_DELAY before FiveCharStr formats it for command
+        ' The slider percent is multiplied by 10 before FiveCharStr formats it for command
         ' 31.
-        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_A.Value * PW_DELAY))
+        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_A.Value * 10))
         Label_Pump_A.Text = CStr(TrackBar_Pump_A.Value) & "%"
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/TrackBar_Pump_A_Scroll")
     End Sub
 
     Private Sub TrackBar_Pump_B_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar_Pump_B.Scroll
         Gi_Out_Command = 33
-        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_B.Value * PW_DELAY))
+        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_B.Value * 10))
 
         Label_Pump_B.Text = CStr(TrackBar_Pump_B.Value) & "%"
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/TrackBar_Pump_B_Scroll")
@@ -348,7 +348,7 @@ Partial Public Class Calibrations
 
     Private Sub TrackBar_Por_A_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar_Por_A.Scroll
         Gi_Out_Command = 32
-        Gs_OutData = FiveCharStr(CStr(TrackBar_Por_A.Value * PW_DELAY))
+        Gs_OutData = FiveCharStr(CStr(TrackBar_Por_A.Value * 10))
         Label_Por_A.Text = CStr(TrackBar_Por_A.Value) & "%"
         ' This keeps the last valve percent for use elsewhere in the form.
         d_Por_A = TrackBar_Por_A.Value
@@ -357,7 +357,7 @@ Partial Public Class Calibrations
 
     Private Sub TrackBar_Por_B_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar_Por_B.Scroll
         Gi_Out_Command = 34
-        Gs_OutData = FiveCharStr(CStr(TrackBar_Por_B.Value * PW_DELAY))
+        Gs_OutData = FiveCharStr(CStr(TrackBar_Por_B.Value * 10))
         Label_Por_B.Text = CStr(TrackBar_Por_B.Value) & "%"
         d_Por_B = TrackBar_Por_B.Value
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/TrackBar_Por_B_Scroll")
@@ -426,7 +426,7 @@ Partial Public Class Calibrations
         ' Value is set outside its range.
         If i > 100 Then TrackBar_Pump_A.Value = 100 Else TrackBar_Pump_A.Value = i
         Gi_Out_Command = 31
-        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_A.Value * PW_DELAY))
+        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_A.Value * 10))
         Label_Pump_A.Text = CStr(TrackBar_Pump_A.Value) & "%"
         ' Setting Value in code does not raise Scroll, so the pump command has to be sent here.
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/Button_Pump_A_Up_Click")
@@ -437,7 +437,7 @@ Partial Public Class Calibrations
         i = TrackBar_Pump_A.Value - 1
         If i < 0 Then TrackBar_Pump_A.Value = 0 Else TrackBar_Pump_A.Value = i
         Gi_Out_Command = 31
-        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_A.Value * PW_DELAY))
+        Gs_OutData = FiveCharStr(CStr(TrackBar_Pump_A.Value * 10))
         Label_Pump_A.Text = CStr(TrackBar_Pump_A.Value) & "%"
         SendBlock(Gi_Out_Command, Gs_OutData, False, "Calibration/Button_Pump_A_Down_Click")
     End Sub

@@ -326,7 +326,7 @@ Public Class Config
 
         ' A zero delay is replaced by 0.0015 before display, so the designer text ".00015" is
         ' never shown.
-        If Gd_USB_Delay = 0 Then Gd_USB_Delay = 0.0015
+        If Gd_USB_Delay = 0 Then Gd_USB_Delay = Gd_DEFAULT_USB_DELAY
         TextBox_USB_Delay.Text = Gd_USB_Delay
     End Sub
 

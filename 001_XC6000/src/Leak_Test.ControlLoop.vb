@@ -21,7 +21,7 @@ Partial Public Class Leak_Test
         Static i_Last_Value As Integer = 0
         Static i_Flash_Count_A As Integer = 12
         Static i_Flash_Count_B As Integer = 12
-        Static i_Last_Second As Integer = iMINIMUM_DELAY
+        Static i_Last_Second As Integer = 60
         Static b_New_Second As Boolean = False
         Static i_Last_Count As Integer = 36
         Static d_Vac_A As Double
@@ -192,7 +192,7 @@ Partial Public Class Leak_Test
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         If InStr(Button_Test_A.Text, "Stop") <> 0 Then
             bA = False
-            If Testing_Stage_A = 1 Then
+            If Testing_Stage_A = iTESTING_5_INCHES Then
                 If CheckBox_A_5.Checked Then
                     Just_Tested_Stage_A = Testing_Stage_A
                     ' CDbl of the checkbox text sets the vacuum level, so the text must remain a
@@ -238,11 +238,11 @@ Partial Public Class Leak_Test
                         Else
                             Record_Post_End_Result_A()
                         End If
-                        Testing_Stage_A = 2
+                        Testing_Stage_A = iTESTING_MAX_INCHES
                     End If
                 Else
                     ' An unchecked stage 1 is skipped straight to stage 2.
-                    Testing_Stage_A = 2
+                    Testing_Stage_A = iTESTING_MAX_INCHES
                 End If
             End If
 
@@ -250,7 +250,7 @@ Partial Public Class Leak_Test
             ' then overwrites the purple set above, and Control_Vac_A is called a second time in
             ' the same tick.
             bA = False
-            If Testing_Stage_A = 1 Then
+            If Testing_Stage_A = iTESTING_5_INCHES Then
                 If CheckBox_A_5.Checked Then
                     Just_Tested_Stage_A = Testing_Stage_A
                     Control_Vac_A(CDbl(CheckBox_A_5.Text))
@@ -289,14 +289,14 @@ Partial Public Class Leak_Test
                         Else
                             Record_Post_End_Result_A()
                         End If
-                        Testing_Stage_A = 2
+                        Testing_Stage_A = iTESTING_MAX_INCHES
                     End If
                 Else
-                    Testing_Stage_A = 2
+                    Testing_Stage_A = iTESTING_MAX_INCHES
                 End If
             End If
 
-            If Testing_Stage_A = 2 Then
+            If Testing_Stage_A = iTESTING_MAX_INCHES Then
                 If CheckBox_A_Max.Checked Then
                     Just_Tested_Stage_A = Testing_Stage_A
                     Control_Vac_A(40)
@@ -309,7 +309,7 @@ Partial Public Class Leak_Test
                         Label_A_Max.ForeColor = Color.Green
                         Label_A_Max.Text = "Passed"
                         Record_Pre_End_Result_A()
-                        Testing_Stage_A = 3
+                        Testing_Stage_A = iTESTING_DONE
                     Else
                         Label_A_Max.ForeColor = Color.OrangeRed
                         Label_A_Max.Text = "Testing"
@@ -318,12 +318,12 @@ Partial Public Class Leak_Test
                     ' An unchecked maximum stage is marked n/a and the train goes straight to
                     ' stage 3.
                     Label_A_Max.Text = "n/a"
-                    Testing_Stage_A = 3
+                    Testing_Stage_A = iTESTING_DONE
                 End If
             End If
 
             'Making sure that dont see the pump run at little duty cycle after startup
-            If Testing_Stage_A <> 3 Then
+            If Testing_Stage_A <> iTESTING_DONE Then
                 ' Both stage checks above need the pump delay at 0. Until then only the minimum
                 ' remaining time is shown.
                 If i_Pump_Delay_A > 0 Then
@@ -387,7 +387,7 @@ Partial Public Class Leak_Test
             ' Sample B runs the same stages as sample A, but stage 1 is evaluated only once per
             ' tick here.
             bB = False
-            If Testing_Stage_B = 1 Then
+            If Testing_Stage_B = iTESTING_5_INCHES Then
                 If CheckBox_B_5.Checked Then
                     Just_Tested_Stage_B = Testing_Stage_B
                     Control_Vac_B(CDbl(CheckBox_B_5.Text))
@@ -426,14 +426,14 @@ Partial Public Class Leak_Test
                         Else
                             Record_Post_End_Result_B()
                         End If
-                        Testing_Stage_B = 2
+                        Testing_Stage_B = iTESTING_MAX_INCHES
                     End If
                 Else
-                    Testing_Stage_B = 2
+                    Testing_Stage_B = iTESTING_MAX_INCHES
                 End If
             End If
 
-            If Testing_Stage_B = 2 Then
+            If Testing_Stage_B = iTESTING_MAX_INCHES Then
                 If CheckBox_B_Max.Checked Then
                     Just_Tested_Stage_B = Testing_Stage_B
                     Control_Vac_B(40)
@@ -444,18 +444,18 @@ Partial Public Class Leak_Test
                         Label_B_Max.ForeColor = Color.Green
                         Label_B_Max.Text = "Passed"
                         Record_Pre_End_Result_B()
-                        Testing_Stage_B = 3
+                        Testing_Stage_B = iTESTING_DONE
                     Else
                         Label_B_Max.ForeColor = Color.OrangeRed
                         Label_B_Max.Text = "Testing"
                     End If
                 Else
                     Label_B_Max.Text = "n/a"
-                    Testing_Stage_B = 3
+                    Testing_Stage_B = iTESTING_DONE
                 End If
             End If
 
-            If Testing_Stage_B <> 3 Then
+            If Testing_Stage_B <> iTESTING_DONE Then
                 If i_Pump_Delay_B > 0 Then
                     Label_Time_Remain_B.Visible = True
                     Label_B_Time.Visible = True
@@ -530,7 +530,7 @@ Partial Public Class Leak_Test
                 Label_A_PassedFail.Text = ""
                 Label_A_PassedFail.Visible = False
                 b_Passed_A = False
-                Testing_Stage_A = 2
+                Testing_Stage_A = iTESTING_MAX_INCHES
             End If
             If Label_B_PassedFail.Text = "PASSED" And i_DGM_Flow_B <= i_Maximum_Leak_Rate_B Then
                 Do_B_Passed()
@@ -540,7 +540,7 @@ Partial Public Class Leak_Test
                 Label_B_PassedFail.Text = ""
                 Label_B_PassedFail.Visible = False
                 b_Passed_B = False
-                Testing_Stage_B = 2
+                Testing_Stage_B = iTESTING_MAX_INCHES
             End If
         End If
 
@@ -570,7 +570,7 @@ Partial Public Class Leak_Test
         ' A PASSED train whose flow rises above the target is restarted at stage 1, unless
         ' b_Passed_A2 is set.
         If Label_A_PassedFail.Text = "PASSED" And i_DGM_Flow_A > i And Not (Button_Test_A.Text = "Stop Test") And Not b_Passed_A2 Then
-            Testing_Stage_A = 1
+            Testing_Stage_A = iTESTING_5_INCHES
             Label_A_PassedFail.Text = ""
             Label_A_PassedFail.Visible = False
             Button_Test_A.Text = "Stop Test"
@@ -590,9 +590,9 @@ Partial Public Class Leak_Test
 
         ' Sample B follows the same restart rule as sample A.
         If Label_B_PassedFail.Text = "PASSED" And i_DGM_Flow_B > i And Not (Button_Test_B.Text = "Stop Test") And Not b_Passed_B2 Then
-            Testing_Stage_B = 1
+            Testing_Stage_B = iTESTING_5_INCHES
             Label_B_PassedFail.Text = ""
-            If Testing_Stage_B <> 3 Then
+            If Testing_Stage_B <> iTESTING_DONE Then
                 sResult_Stage_B(Testing_Stage_B) = ""
             End If
             Label_B_PassedFail.Visible = False

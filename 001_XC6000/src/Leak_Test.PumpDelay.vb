@@ -38,8 +38,8 @@ Partial Public Class Leak_Test
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' Each pump keeps its own last-seen second. A delay drops by one only when the clock
         ' second has changed, so fast ticks still count about once per second.
-        Static iSec_A As Integer = iMINIMUM_DELAY
-        Static iSec_B As Integer = iMINIMUM_DELAY
+        Static iSec_A As Integer = 60
+        Static iSec_B As Integer = 60
 
         ' Counting stops at zero and never goes negative.
         If i_Pump_Delay_A > 0 Then

@@ -104,7 +104,7 @@ Partial Public Class Leak_Test
                 If Testing_Stage_A = 0 Then
                     ' Stage labels are set up only on the first start; a resumed test keeps
                     ' "Pending" or "n/a" and the checkboxes stay locked.
-                    Testing_Stage_A = 1
+                    Testing_Stage_A = iTESTING_5_INCHES
                     If CheckBox_A_5.Checked Then
                         Label_A_5.Text = "Pending"
                     Else
@@ -197,7 +197,7 @@ Partial Public Class Leak_Test
 
                 'Start the testing!
                 If Testing_Stage_B = 0 Then
-                    Testing_Stage_B = 1
+                    Testing_Stage_B = iTESTING_5_INCHES
                     If CheckBox_B_5.Checked Then
                         Label_B_5.Text = "Pending"
                     Else

@@ -342,7 +342,7 @@ Partial Public Class Mem_Slots
             If bUse_Previous_Values Then Gi_Ext_Flow_Input = iPrev_Ext_Flow
             ' A profile value under 1000 means the input is in tenths. Example: 1234 is logged as
             ' 123.4.
-            If CDbl(Gs_Profile(77)) < 1000.0 Then
+            If CDbl(Gs_Profile(PRO_FLOW_INPUT_HI_TRANSL)) < 1000.0 Then
                 dTemp = Gi_Ext_Flow_Input / 10.0
             Else
                 dTemp = Gi_Ext_Flow_Input
@@ -352,7 +352,7 @@ Partial Public Class Mem_Slots
             ' changes only on a valid reading.
             If dTemp > 0 And dTemp < 9999.0 Then
                 iPrev_Ext_Flow = Gi_Ext_Flow_Input
-                If CDbl(Gs_Profile(77)) < 1000.0 Then
+                If CDbl(Gs_Profile(PRO_FLOW_INPUT_HI_TRANSL)) < 1000.0 Then
                     sOut_Str = sOut_Str & _UniformLen(Format4One(CDbl(CStr(dTemp))), 8)
                     sOut_CSV = sOut_CSV & _UniformLen(Format4One(CDbl(CStr(dTemp))), 8) & ","
                 Else
@@ -375,7 +375,7 @@ Partial Public Class Mem_Slots
         ' test below.
         If Trim(Gs_Profile(90)) = "" Then Gs_Profile(90) = "0"                 ' Backward compatible.
         If CDbl(Gs_Profile(90)) = 0 Then
-            If Gs_Profile(82) = "Constant" Then
+            If Gs_Profile(PRO_MAC_FLOW_SELECT) = "Constant" Then
                 sOut_Str = sOut_Str & _UniformLen("-", 8)
                 sOut_CSV = sOut_CSV & _UniformLen("-", 8) & ","
             Else
@@ -388,7 +388,7 @@ Partial Public Class Mem_Slots
                     ' InStr gives a position, and And with the Boolean compares bitwise, so any
                     ' nonzero position counts as a match. Modbus input is written as an integer.
                     ' Other input is in hundredths: 1550 becomes 15.5.
-                    If InStr(Gs_Profile(82), "External") And Gs_Profile(84) = "Modbus" Then
+                    If InStr(Gs_Profile(PRO_MAC_FLOW_SELECT), "External") And Gs_Profile(PRO_MAC_EXT_INPUT_TYPE) = "Modbus" Then
                         sOut_Str = sOut_Str & _UniformLen(Int(dTemp), 8)
                         sOut_CSV = sOut_CSV & _UniformLen(Int(dTemp), 8) & ","
                     Else

@@ -579,7 +579,7 @@ Partial Public Class Mem_Slots
         oWriter.WriteLine("'Average Baro:'," & Average_Of(dBaro_Sum, dBaro_Count))
         oWriter.WriteLine("'Average Ext Flow:'," & Average_Of(dExt_Flow_Sum, dExt_Flow_Count))
         ' Moisture is summed as read: whole numbers from Modbus, hundredths from the analog input.
-        If InStr(Gs_Profile(82), "External") And Gs_Profile(84) = "Modbus" Then
+        If InStr(Gs_Profile(PRO_MAC_FLOW_SELECT), "External") And Gs_Profile(PRO_MAC_EXT_INPUT_TYPE) = "Modbus" Then
             oWriter.WriteLine("'Average Moisture:'," & Average_Of(dExt_Moisture_Sum, dExt_Moisture_Count))
         Else
             oWriter.WriteLine("'Average Moisture:'," & Average_Of(dExt_Moisture_Sum / 100.0, dExt_Moisture_Count))

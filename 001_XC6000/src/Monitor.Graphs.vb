@@ -67,7 +67,7 @@ Partial Public Class Monitor
 			' In view-only mode, the group box is made visible again further down in the same
 			' tick. The later assignment wins.
 			GroupBox_Ext_Stack_Flow.Visible = False
-			Label_CF_Val.Text = Gs_Profile(79) & " CCM"
+			Label_CF_Val.Text = Gs_Profile(PRO_TARGET_FLOW) & " CCM"
 		End If
 
 		If Gi_Inbound(27) = TS_ServerToClientTsIndex.mcstRunning Then

@@ -115,13 +115,13 @@ Partial Public Class Monitor
         ' MAC
         '
         '-------------------------
-        If InStr(Gs_Profile(82), "Constant") Then
+        If InStr(Gs_Profile(PRO_MAC_FLOW_SELECT), "Constant") Then
             Me.RadioButton_MAC_Unit.Checked = True
             Me.RadioButton_MAC_Unit.Enabled = False
             Me.Label_Ext_Modbus_MAC.Visible = True
             Me.Label_Ext_Modbus_MAC.Text = "Constant " & Gs_Profile(83) & "%"
             Me.Label_Ext_Mac.Visible = False
-        ElseIf (InStr(Gs_Profile(82), "External") And Gs_Profile(84) = "Modbus") Then
+        ElseIf (InStr(Gs_Profile(PRO_MAC_FLOW_SELECT), "External") And Gs_Profile(PRO_MAC_EXT_INPUT_TYPE) = "Modbus") Then
             Me.RadioButton_MAC_Unit.Checked = True
             Me.RadioButton_MAC_Unit.Enabled = False
             Me.Label_Ext_Modbus_MAC.Visible = True
@@ -168,7 +168,7 @@ Partial Public Class Monitor
             If Gs_Profile(71) = "External" Then
                 Me.GroupBox_Delta_P.Visible = False
                 Me.Label_Delta_P_Over.Visible = False
-                Me.Label_Flow_Unit.Text = Gs_Profile(78)
+                Me.Label_Flow_Unit.Text = Gs_Profile(PRO_EXT_FLOW_UNIT)
             End If
 
             If Gs_Profile(71) = "Constant" Then
@@ -183,7 +183,7 @@ Partial Public Class Monitor
 
             If Gs_Profile(71) = "Modbus" Then
                 Me.Label_Ext_Modbus.Text = "[Modbus]"
-                Me.Label_Flow_Unit.Text = Gs_Profile(78)
+                Me.Label_Flow_Unit.Text = Gs_Profile(PRO_EXT_FLOW_UNIT)
             End If
 
             If Gs_Profile(71) = "Internal" Then

@@ -545,7 +545,7 @@ Partial Public Class Monitor
                 If Gs_Profile(71) = "Internal" Then
                     Label_Base_Line.Text = CDbl(Gi_Baseline)
                 Else
-                    If Gs_Profile(77) < 1000 Then
+                    If Gs_Profile(PRO_FLOW_INPUT_HI_TRANSL) < 1000 Then
                         Label_Base_Line.Text = Format4One(Gi_Baseline / 10)
                     Else
                         Label_Base_Line.Text = CDbl(Gi_Baseline)
@@ -787,9 +787,9 @@ Partial Public Class Monitor
 
             ' InStr returns a position. And-ing it with True (-1) keeps it nonzero, so the test
             ' holds only when both parts match.
-            If InStr(Gs_Profile(82), "External") And Gs_Profile(84) = "Modbus" Then
+            If InStr(Gs_Profile(PRO_MAC_FLOW_SELECT), "External") And Gs_Profile(PRO_MAC_EXT_INPUT_TYPE) = "Modbus" Then
                 Label_Ext_Mac.Text = Gi_Inbound(55)
-            ElseIf InStr(Gs_Profile(82), "Constant") <> 0 Then
+            ElseIf InStr(Gs_Profile(PRO_MAC_FLOW_SELECT), "Constant") <> 0 Then
                 Label_Ext_Mac.Text = Trim$(Gs_Profile(83)) & "%"
                 RadioButton_MAC_Unit.Visible = False 'Can't convert to "Source" when Modbus is on
             Else 'External Input in VDC

@@ -60,7 +60,7 @@ Public Class Msg
             Else
                 ' Longer blocks show fewer dots, rounded and capped at iNUM_DOTS; e.g. a length of
                 ' 4000 gives 59111 / 4000 = 14.78, so 15 dots.
-                iTemp = 59111 / Gi_Lblock_Len
+                iTemp = iL_BLOCK_SIZE / Gi_Lblock_Len
                 If iTemp > iNUM_DOTS Then iTemp = iNUM_DOTS
             End If
             Gs_Message_Progress = ""

@@ -756,7 +756,7 @@ Public Class Service_XC6000
             ' The expected reply is "R" plus the 12 characters from the third character of the
             ' sent string, 13 characters in all. This is the same length Pars_Reply_Ack stores in
             ' Gs_InboundBlock.
-            sTemp_InboundBlock = "R" & Mid(Gs_OutString, 3, iSEC_ALLOWED) 'Calculate & Load expected reply block
+            sTemp_InboundBlock = "R" & Mid(Gs_OutString, 3, 12) 'Calculate & Load expected reply block
             Gs_Maintenance_ExpectedReplyBlock = sTemp_InboundBlock
             ' 1000 / 75 = 13.3, stored as 13 ticks, about one second at the 75 ms interval. It
             ' follows Timer_System.Interval.

@@ -134,7 +134,7 @@ Partial Public Class Set_Probe
             End If
         End If
         ''''''''''''''''''''''''''''''''''''''''
-        If Gd_U_TP_Trap > CDbl(Gs_Profile(80)) Or CheckBox_ByPass_Trap.Checked Then
+        If Gd_U_TP_Trap > CDbl(Gs_Profile(PRO_HEATER_TEMPERATURE)) Or CheckBox_ByPass_Trap.Checked Then
             Label_Trap_Status.ForeColor = Color.DarkGreen
             Label_Trap_Status.BackColor = Color.Bisque
             Label_Trap_Status.Text = "Ready"
@@ -143,7 +143,7 @@ Partial Public Class Set_Probe
             Label_Trap_Status.ForeColor = Color.Bisque
             Label_Trap_Status.Text = "Waiting"
         End If
-        If Gd_U_TP_Probe > CDbl(Gs_Profile(80)) Or CheckBox_ByPass_Probe.Checked Then
+        If Gd_U_TP_Probe > CDbl(Gs_Profile(PRO_HEATER_TEMPERATURE)) Or CheckBox_ByPass_Probe.Checked Then
             Label_Probe_Status.ForeColor = Color.DarkGreen
             Label_Probe_Status.BackColor = Color.Bisque
             Label_Probe_Status.Text = "Ready"
@@ -207,15 +207,15 @@ Partial Public Class Set_Probe
         Label_Msg2.Text = ""
         If Gb_English_Unit Then   ' English
             '''''''''''''''''''''''''''''''''''
-            Label_Trap_Set.Text = Gs_Profile(80) + " F"
-            Label_Probe_Set.Text = Gs_Profile(80) + " F"
+            Label_Trap_Set.Text = Gs_Profile(PRO_HEATER_TEMPERATURE) + " F"
+            Label_Probe_Set.Text = Gs_Profile(PRO_HEATER_TEMPERATURE) + " F"
             Label_Chiller_Set.Text = Gs_Profile(81) + " F"
             Label_Delta_P.Text = "Delta P (inH2O)"
             TrackBar_Del_P.Maximum = 5
         Else
             ' Metric setpoints are rounded to whole degrees C.
-            Label_Trap_Set.Text = CStr(VB.Int(Conv_F2C(CSng(Gs_Profile(80))) + 0.5#)) + " C"
-            Label_Probe_Set.Text = CStr(VB.Int(Conv_F2C(CSng(Gs_Profile(80))) + 0.5#)) + " C"
+            Label_Trap_Set.Text = CStr(VB.Int(Conv_F2C(CSng(Gs_Profile(PRO_HEATER_TEMPERATURE))) + 0.5#)) + " C"
+            Label_Probe_Set.Text = CStr(VB.Int(Conv_F2C(CSng(Gs_Profile(PRO_HEATER_TEMPERATURE))) + 0.5#)) + " C"
             Label_Chiller_Set.Text = CStr(VB.Int(Conv_F2C(CSng(Gs_Profile(81))) + 0.5#)) + " C"
             Label_Delta_P.Text = "Delta P (cmH2O)"
             TrackBar_Del_P.Maximum = 13

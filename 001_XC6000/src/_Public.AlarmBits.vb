@@ -71,7 +71,7 @@ Partial Module _Public
                 ic = Asc(Mid$(Profile_Name, i, 1))
                 ' One character below 31 or above 126 ("~") rejects the whole name, and an empty
                 ' string is returned.
-                If ic < 31 Or ic > Gi_BARO_INHG_100 Then
+                If ic < 31 Or ic > 126 Then
                     bGood = False
                     Exit Do
                 End If

@@ -446,9 +446,9 @@ Partial Module _Public
         sTemp = Trim(sTemp)
 
         For iCount = 1 To Len(sTemp)
-            ' Keeps codes 32 to 126. Gi_EXT_FLOW_0V (127) is the exclusive upper bound.
+            ' Keeps codes 32 to 126. 127 is the exclusive upper bound.
             If Asc(Mid(sTemp, iCount, 1)) > 31 And _
-                    Asc(Mid(sTemp, iCount, 1)) < Gi_EXT_FLOW_0V Then
+                    Asc(Mid(sTemp, iCount, 1)) < 127 Then
                 sTemp_Out &= Mid(sTemp, iCount, 1)
             End If
         Next iCount

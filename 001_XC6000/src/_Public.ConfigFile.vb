@@ -399,7 +399,7 @@ Partial Module _Public
     End Function 'Get_Program_Config_From_File
     ''' <summary>
     ''' Drops everything up to and including the first ":". A line without ":" is kept whole.
-    ''' Spaces, control characters and codes at or above Gi_EXT_FLOW_0V are removed, so "Target_Port
+    ''' Spaces, control characters and codes at or above 127 are removed, so "Target_Port
     ''' :81" yields "81" and values cannot hold spaces.
     ''' </summary>
     Function Extract_CFG_Value_From_Line(ByVal sTemp As String) As String
@@ -411,7 +411,7 @@ Partial Module _Public
         'now filter out any unwanted characters
         s = ""
         For i = 1 To Len(sTemp)
-            If (Asc(Mid(sTemp, i, 1)) > 32) And (Asc(Mid(sTemp, i, 1)) < Gi_EXT_FLOW_0V) Then
+            If (Asc(Mid(sTemp, i, 1)) > 32) And (Asc(Mid(sTemp, i, 1)) < 127) Then
                 s = s & Mid(sTemp, i, 1)
             End If
         Next i

@@ -486,9 +486,9 @@ Get_Previous_Return_Inbound_Message:
                 b_Char_OK = True
                 For iC = 1 To Len(sName)
                     iR = Asc(Mid(sName, iC, 1))
-                    ' Every name character must be 31..Gi_BARO_INHG_100 (126). One character
+                    ' Every name character must be 31..126. One character
                     ' outside that range blanks the whole slot name.
-                    If iR < 31 Or iR > Gi_BARO_INHG_100 Then
+                    If iR < 31 Or iR > 126 Then
                         b_Char_OK = False
                         Exit For
                     End If
@@ -790,7 +790,7 @@ Get_Previous_Return_Inbound_Message:
 
         ' Celsius to kelvin. The Single result loses precision compared with the Double
         ' arithmetic.
-        dTempC = (fTempC + 273.15)
+        dTempC = (fTempC + dKelvin)
         Conv_2Abs0 = CSng(dTempC)
     End Function
 
@@ -798,7 +798,7 @@ Get_Previous_Return_Inbound_Message:
 
         Dim dTempC As Double
 
-        dTempC = (fTempC - 273.15)
+        dTempC = (fTempC - dKelvin)
         Conv_K2C = CSng(dTempC)
     End Function
 

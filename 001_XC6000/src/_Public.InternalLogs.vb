@@ -20,9 +20,6 @@ Partial Module _Public
 
     Public Const Gi_RTC_ROM_0 As Integer = 180
 
-    ''' <summary>
-    ''' Also serves as the highest flow rate that Set_DGM_Calibration_Flow_Rate accepts.
-    ''' </summary>
     Private Const i_TIMEOUT_2 As Integer = 2000
 
     '  **************** RTC-related ***********
@@ -448,7 +445,7 @@ Partial Module _Public
         Dim s_ret As String
         sTemp = ""
         'Send the sFlow_Rate value to TTS
-        If iFlow_Rate = 0 Or iFlow_Rate > i_TIMEOUT_2 Then Exit Sub
+        If iFlow_Rate = 0 Or iFlow_Rate > 2000 Then Exit Sub
         sTemp = CStr(iFlow_Rate)
         ' Rates are sent as "9" plus four digits, so 150 goes out as "90150".
         While Len(sTemp) < 4
@@ -575,10 +572,10 @@ Partial Module _Public
         For i = 0 To 63
             ' Every label comes out exactly 80 characters. Longer ones are cut to 79 and then
             ' padded with dots to 80, so the counts line up in one column.
-            If Len(ss_Err_Msg(i)) > PRO_TARGET_FLOW Then
-                ss_Err_Msg(i) = VB.Left(ss_Err_Msg(i), PRO_TARGET_FLOW)
+            If Len(ss_Err_Msg(i)) > 79 Then
+                ss_Err_Msg(i) = VB.Left(ss_Err_Msg(i), 79)
             End If
-            Do While Len(ss_Err_Msg(i)) < PRO_HEATER_TEMPERATURE
+            Do While Len(ss_Err_Msg(i)) < 80
                 ss_Err_Msg(i) = ss_Err_Msg(i) + "."
             Loop
         Next i

@@ -192,7 +192,7 @@ Partial Module _Public
                     Gb_Heaters_Control_Enabled = False
                 End If
 
-                iWindow = Gi_1_Status_ - (iWindow * Gi_MF_OVER_VALUE_)
+                iWindow = Gi_1_Status_ - (iWindow * 1000)
                 iWindow = CInt(iWindow / 10)
 
                 Gi_Ext_Digi_Inputs = iWindow

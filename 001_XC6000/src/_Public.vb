@@ -7,10 +7,6 @@ Imports System.Security.Permissions
 Imports System.Net.Sockets
 
 Partial Module _Public
-    ''' <summary>
-    ''' Also the wrap amount in Update_ms_Counter and the 1000 point in Old_TC_Cal, so changing it
-    ''' changes both.
-    ''' </summary>
     Public Const Gi_MF_OVER_VALUE_ As Int32 = 1000
     Public Const Gi_DGM_SR_START_B As Int32 = 300
     Public Const Gi_MAX_BAD_SECTORS As Int32 = 200
@@ -657,7 +653,7 @@ Partial Module _Public
             ' A negative difference means the millisecond field wrapped past 999, and adding 1000
             ' gives the real step. For example, old 990 and now 15 gives 15 - 990 = -975, plus
             ' 1000 = 25 ms.
-            If iTemp < 0 Then iTemp += Gi_MF_OVER_VALUE_
+            If iTemp < 0 Then iTemp += 1000
             Gi64_ms_Free_Running = Gi64_ms_Free_Running + iTemp
         End If
     End Sub
@@ -744,14 +740,12 @@ Partial Module _Public
     Public Sub Old_TC_Cal()
         TC_Cal_Pts(1) = 0
         TC_Cal_Pts(2) = 100
-        ' Gi_MAX_BAD_SECTORS, Gi_DGM_SR_START_B and Gi_MF_OVER_VALUE_ are used here only for their
-        ' numbers 200, 300 and 1000. Editing any of those constants shifts these points.
-        TC_Cal_Pts(3) = Gi_MAX_BAD_SECTORS
-        TC_Cal_Pts(4) = Gi_DGM_SR_START_B
+        TC_Cal_Pts(3) = 200
+        TC_Cal_Pts(4) = 300
         TC_Cal_Pts(5) = 400
         TC_Cal_Pts(6) = 500
         TC_Cal_Pts(7) = 700
-        TC_Cal_Pts(8) = Gi_MF_OVER_VALUE_
+        TC_Cal_Pts(8) = 1000
         TC_Cal_Pts(9) = 1300
         TC_Cal_Pts(10) = 1600
         TC_Cal_Pts(11) = 2000
