@@ -253,7 +253,7 @@ Public Class Maintenance
         For i_BinPtr = 0 To 252
 
             Delay_Between_Char()
-            moComm.Write(Chr(CType(i_BinPtr, Int32)))
+            moComm.Write(Chr(i_BinPtr))
             ' The running sum is kept below 65536. For 0..252 it only reaches 31878, so the wrap
             ' below never fires with this range.
             i_CS_accum = i_CS_accum + i_BinPtr
@@ -268,7 +268,7 @@ Public Class Maintenance
         i_CS_accum = 65536 - i_CS_accum
 
         Delay_Between_Char()
-        hold1 = CInt(Int(CType(i_CS_accum / 256, Double)))
+        hold1 = CInt(Int(i_CS_accum / 256))
         ' If the sum is 0, the complement is 65536 and the high byte would come out as 256.
         ' Sending 0 instead keeps both checksum bytes at 0.
         If hold1 > 255 Then hold1 = 0

@@ -429,7 +429,7 @@ Partial Public Class Monitor
     End Sub
 
     Private Sub Button_End_Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_End_Run.Click
-        Dim o_Msg_Results As String
+        Dim o_Msg_Results As MsgBoxResult
         Dim sResults As String
 
         If bHelp_Flag = True Then
@@ -442,11 +442,11 @@ Partial Public Class Monitor
         End If
 
         If Button_End_Run.Text = "Abort Test" Then
-            o_Msg_Results = CStr(MsgBox("WARNING:" & Chr(13) & Chr(10) _
+            o_Msg_Results = MsgBox("WARNING:" & Chr(13) & Chr(10) _
                                         & "This will Abort the current test run and END PROGRAM." _
                                         & Chr(13) & Chr(10) _
-                                        & "Do you want to END TEST anyway?", MsgBoxStyle.YesNo))
-            If CDbl(o_Msg_Results) = MsgBoxResult.Yes Then
+                                        & "Do you want to END TEST anyway?", MsgBoxStyle.YesNo)
+            If o_Msg_Results = MsgBoxResult.Yes Then
                 B_Delay(DISCONNECT_DELAY)
                 If sResults = "OK" Then
                 Else
@@ -458,11 +458,11 @@ Partial Public Class Monitor
                 End If
             End If
         Else
-            o_Msg_Results = CStr(MsgBox("WARNING:" & Chr(13) & Chr(10) _
+            o_Msg_Results = MsgBox("WARNING:" & Chr(13) & Chr(10) _
                                         & "Selecting [YES] will immediately end this test and collected data will be save." _
                                         & Chr(13) & Chr(10) _
-                                        & "Do you want to END TEST anyway?", MsgBoxStyle.YesNo))
-            If CDbl(o_Msg_Results) = MsgBoxResult.Yes Then
+                                        & "Do you want to END TEST anyway?", MsgBoxStyle.YesNo)
+            If o_Msg_Results = MsgBoxResult.Yes Then
 
                 ' With inbound word 27 at 0, no mode has been set, so the screen simply closes
                 ' without sending anything to the console.
@@ -708,7 +708,6 @@ Partial Public Class Monitor
 
     Private Sub Check_4_Test_Pause()
         Dim b_Allow_Show_Pause As Boolean
-        Dim oLHCondition As String
 
         b_Allow_Show_Pause = False
         If Gb_Pause_Screen_Active = True Then
@@ -736,8 +735,7 @@ Partial Public Class Monitor
         ' The string is compared with an Integer, so under Option Strict Off it is converted back
         ' to a number. For example, a countdown of 30 with a notify limit of 60 shows the pause
         ' form while inbound word 27 is 3.
-        oLHCondition = CStr(Gl_Auto_Pause_Count_Down)
-        If oLHCondition <= Gi_AP_Seconds_2_Notify And Gi_Inbound(27) = 3 _
+        If Gl_Auto_Pause_Count_Down <= Gi_AP_Seconds_2_Notify And Gi_Inbound(27) = 3 _
          And Gb_AP_Auto_Pause_Enabled = True Then
             b_Allow_Show_Pause = True
         End If

@@ -97,7 +97,7 @@ Partial Public Class Monitor_B
         End If
 
         ' *** If Auto Pause is enabled in the PLC then we want to show the Test Paused screen again
-        If (CDbl(CStr(Gl_Auto_Pause_Count_Down)) <= Gi_AP_Seconds_2_Notify) And
+        If (Gl_Auto_Pause_Count_Down <= Gi_AP_Seconds_2_Notify) And
            (Gi_Inbound(27) = 3) And (Gb_AP_Auto_Pause_Enabled = True) Then
             ' This path ignores the flag comparison, so it fires on every call while the countdown
             ' is at or below the threshold with state 3 and auto pause enabled.

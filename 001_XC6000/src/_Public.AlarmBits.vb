@@ -101,7 +101,6 @@ Partial Module _Public
 
         Dim iHsum As Integer
         Dim iLsum As Integer
-        Dim iMsg_Str As Integer
         Dim iMsum As Integer
 
         Profile_Name_Save = Gs_Slot_Name2(iSlotnum)
@@ -136,10 +135,9 @@ Partial Module _Public
 
         Next iMStart
 
-        iMsg_Str = iLsum
         ' The two bytes hold 65536 minus the sum, so block plus checksum totals a multiple of
         ' 65536. Example: sum 4660 gives 60876, sent as 237 then 204.
-        iLsum = 65536 - iMsg_Str
+        iLsum = 65536 - iLsum
         iHsum = Int(iLsum / 256)
         ' A sum of zero gives 65536; the high byte 256 becomes 0 and the low byte is 0, so both
         ' bytes are zero.
