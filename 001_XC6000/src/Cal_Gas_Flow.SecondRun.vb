@@ -178,8 +178,8 @@ Partial Public Class Cal_Gas_Flow
                 TextBox_WTM_Vol_Start_2_.BackColor = BG_Color_A
                 TextBox_WTM_Temp_Start_2_.Enabled = False
                 TextBox_WTM_Temp_Start_2_.BackColor = BG_Color_A
-                ' TextBox_TV and the time-mode checkbox stay locked while gas flows. They are
-                ' enabled again only after a successful finish.
+                ' TextBox_TV and the time-mode checkbox stay locked while gas flows. TextBox_TV is
+                ' enabled again after a successful finish; the time mode stays as chosen at Start.
                 TextBox_TV.Enabled = False
                 TextBox_TV.BackColor = BG_Color_A
                 CheckBox_Time_Mode.Enabled = False

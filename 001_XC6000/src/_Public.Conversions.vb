@@ -746,23 +746,15 @@ Get_Previous_Return_Inbound_Message:
 
 
     Public Function Conv_in2mm(ByVal d_Temp As Double) As Single
-        Conv_in2mm = CSng(CDbl(d_Temp * CDbl(25.4)))
+        Conv_in2mm = CSng(d_Temp * 25.4)
     End Function
 
     Public Function Conv_in2cm(ByVal d_Temp As Double) As Single
-        Dim d_Result As Double
-
-        d_Result = CDbl(CDbl(d_Temp * 2.54))
-
-        Conv_in2cm = CSng(d_Result)
+        Conv_in2cm = CSng(d_Temp * 2.54)
     End Function
 
     Public Function Conv_cm2in(ByVal d_Temp As Double) As Single
-        Dim d_Result As Double
-
-        d_Result = CDbl(CDbl(d_Temp / 2.54))
-
-        Conv_cm2in = CSng(d_Result)
+        Conv_cm2in = CSng(d_Temp / 2.54)
     End Function
 
     Public Function Conv_F2C(ByVal fTempF As Single) As Single
@@ -794,11 +786,11 @@ Get_Previous_Return_Inbound_Message:
         Conv_2Abs0 = CSng(dTempC)
     End Function
 
-    Public Function Conv_K2C(ByVal fTempC As Single) As Single
+    Public Function Conv_K2C(ByVal fTempK As Single) As Single
 
         Dim dTempC As Double
 
-        dTempC = (fTempC - dKelvin)
+        dTempC = (fTempK - dKelvin)
         Conv_K2C = CSng(dTempC)
     End Function
 

@@ -91,7 +91,6 @@ Partial Module _Public
 
     Public Gb_Restart_Run As Boolean = False
 
-    '2001
     Public Gb_Test_Ready_To_Run As Boolean = False
 
     Public Gb_Screen_Monitor As Boolean = False
@@ -181,7 +180,6 @@ Partial Module _Public
     Public Gi_Ext_Digi_Inputs As Int32 = 0
     Public Gi_Flow_Display_Type As Int32 = 0
     '*******************************************************
-    '2002
     Public Gi64_ms_Free_Running As Int64 = 0
     ''' <summary>
     ''' Int16 is enough here since it only ever holds a Now.Millisecond value of 0 to 999.
@@ -272,7 +270,6 @@ Partial Module _Public
     ''' </summary>
     Public Gd_Baro_Inches_Per_Count As Double
     '*******************************************************
-    '2035   moved all 2k chunk files from here to _Nominal.vb
     '*******************************************************
     Public Gi_Baro_Inch_Limit_Hi As Int32 = 0
     Public Gi_Baro_Inch_Limit_Lo As Int32 = 0
@@ -352,7 +349,6 @@ Partial Module _Public
     Public Gb_Current_Mode_is_Auto As Boolean = False
 
     Public Gb_Clear_Test_Run_Buttons As Boolean = False
-    '2011
     Public Gb_Maintain_Heater As Boolean = False
     Public Gi_Maintain_Heater_Sequence As Int32 = 0
     Public Gb_Maintain_Chiller As Boolean = False
@@ -413,9 +409,7 @@ Partial Module _Public
     ''' 0 to 64 and columns 0 to 4.
     ''' </summary>
     Public Gi_MESSAGE_QUEUE_MAX As Int32 = 32
-    '2035
     Public Gi_Inbound(83) As Int32
-    '2035
 
     Public Gi_Inbound_Run_Avg(83) As Int32
 
@@ -426,7 +420,6 @@ Partial Module _Public
     Public Gb_Block_Sent_Confirmed As Boolean = False
     Public Gb_Message_Queue_CTS As Boolean = False
 
-    '2035  TC_Cal Changes *********************************
     Public TC_Cal_Pts(12) As Int32
 
     Public Gd_U_Quad_A As Double = 0.0
@@ -491,7 +484,6 @@ Partial Module _Public
     Public Gl_RTC_Sec As Int64 = 0
     Public Gs_Leak_Test_Result_A As String = ""
     Public Gs_Leak_Test_Result_B As String = ""
-    '2015
     Public Gs_Maintenance_Display As String = ""
     Public Gs_Maintenance_ExpectedReplyBlock As String = ""
     Public Gs_Maintenance_OutString As String = ""
@@ -523,7 +515,6 @@ Partial Module _Public
     Public Gi_TestID_MMSS As Int32 = 0
 
 
-    '2019
     Public Gi_Ext_Flow_Input As Int32 = 0
     Public Gi_Ext_MAC_Input As Int32 = 0
     Public Gi_Mass_Flow_Moving_Target_Avg As Int32 = 0
@@ -725,11 +716,10 @@ Partial Module _Public
     Public Sub Init_Values()
         '=====================================================================
         Gd_Baro_Inches_Per_Count = 0.0022909152525
-        '2035  changes2
         '=====================================================================
 
 
-        Profile_Members_Def()   '2033
+        Profile_Members_Def()
     End Sub
 
 
