@@ -725,7 +725,7 @@ Public Class Service_XC6000
         If Gb_Ready2Send Then
             Gi_Stat_Block_Sent += 1
             ' Time of day in milliseconds, so 01:00:00.250 gives 3600250.
-            Gi_Elapse_Start = 1000 * (Now.Hour * 3600 + Now.Minute * 60 + Now.Second) + Now.Millisecond
+            Gi_Elapse_Start = Int(Now.TimeOfDay.TotalMilliseconds)
             If bTCP_Connection = True Then
                 Gs_OutString &= vbCrLf
                 moComm.Write(Gs_OutString)
@@ -803,7 +803,7 @@ Public Class Service_XC6000
 
             If Gs_InboundBlock = sTemp_InboundBlock Then
                 'Got Good reply 
-                Gi_Reply_Time = 1000 * (Now.Hour * 3600 + Now.Minute * 60 + Now.Second) + Now.Millisecond - Gi_Elapse_Start
+                Gi_Reply_Time = Int(Now.TimeOfDay.TotalMilliseconds) - Gi_Elapse_Start
                 ' Only replies under 4 seconds enter the ten-sample moving average. An empty first
                 ' slot seeds every slot with the first sample, so the average starts at that value
                 ' instead of near zero. A first reply of 200 ms gives an average of 200.
