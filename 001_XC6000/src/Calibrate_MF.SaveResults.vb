@@ -149,7 +149,7 @@ Partial Public Class Calibrate_MF
 
         ' Must follow Transfer, because Commit_Changes reads the text boxes that Transfer has just
         ' filled from the measured rows.
-        Dim saved_values As Array = DirectCast(Gi_Calibrated_Values.Clone(), Array)
+        Dim saved_values As Array = Gi_Calibrated_Values.Clone()
         Try
             Commit_Changes()
         Catch ex As Exception

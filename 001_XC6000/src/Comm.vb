@@ -17,7 +17,6 @@ Public Class Comm
     Private streamWriter As StreamWriter
     Private bytDataRead(65534) As Byte
     Private Shared ReadOnly oInboundLock As New Object()
-    Private bTryConnectOK As Boolean = False
 
     ''' <summary>
     ''' Over TCP, every tenth call sleeps 1 ms and pumps messages, so a long run of writes does not
@@ -739,7 +738,6 @@ Public Class Comm
             Log_Events("Comm-TCP_Start 1b")
             TCP_Try_2_Connect()
             Log_Events("Comm-TCP_Start 2b")
-            bTCP_Connected = bTryConnectOK
         Catch ex As Exception
             If Gb_Program_End_Flag = False Then
                 Gb_Program_End_Flag = True
@@ -754,7 +752,7 @@ Public Class Comm
 
         Dim sTemp As System.String
         sTemp = TCP_Connect(Gs_CFG_Target_IP, Gs_CFG_Target_Port)
-        bTryConnectOK = (sTemp <> "Unable to Connect")
+        bTCP_Connected = (sTemp <> "Unable to Connect")
         If sTemp = "Unable to Connect" Then
             MsgBox("TCP_Connect: Unable to Connect!")
             Exit Sub
