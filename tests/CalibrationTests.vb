@@ -293,6 +293,15 @@ Public Class CalibrationTests
                 Click(f.Button_Restore_From_File)
                 Assert.Contains(d.Shown, Function(m) m.Contains("fail CRC check (it was altered)"))
                 Assert.Equal("1", f.Button1.Text)
+
+                sLines(142) = "bad"                                  ' a line that does not convert
+                File.WriteAllLines(sFile, sLines)
+                d.Button = "Yes"
+                Dim iBefore As Integer() = CType(Gi_Calibrated_Values.Clone(), Integer())
+                Click(f.Button_Restore_From_File)
+                Assert.Contains(d.Shown, Function(m) m.StartsWith("Error loading file"))
+                Assert.Equal(iBefore, Gi_Calibrated_Values)
+                Assert.Equal(CStr(Gi_Calibrated_Values(142)), f.TextBox_Mass_A_ADC_8.Text)
             Finally
                 f.Dispose()
             End Try
@@ -376,7 +385,10 @@ Public Class CalibrationTests
                 g.Show()
                 g.TextBox_Technician.Text = "T1" : g.TextBox_WTM_ID_A.Text = "WA" : g.TextBox_WTM_ID_B.Text = "WB"
                 g.TextBox_WTM_Gamma_A.Text = "1.01" : g.TextBox_WTM_Gamma_B.Text = "0.99"
-                g.TextBox_Target_1.Text = "1" : g.TextBox_Target_2.Text = "1.5" : g.TextBox_Target_3.Text = "2"
+                g.TextBox_Target_1.Text = "" : g.TextBox_Target_2.Text = "1.5" : g.TextBox_Target_3.Text = "2"
+                g.Button_Start.PerformClick()
+                Assert.Equal("Flow Targets must be numbers.", g.Label_Status.Text)
+                g.TextBox_Target_1.Text = "1"
                 g.Button_Start.PerformClick()
                 Assert.Equal("Cal 1", g.Button_1.Text)
                 g.TextBox_TV.Text = "0.1"

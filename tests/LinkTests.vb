@@ -84,6 +84,9 @@ Public Class LinkTests
     <Fact>
     Public Sub UnacknowledgedCommandIsSentAgainThenGivenUp()
         Using s As New XC6000Session()
+            For i As Integer = 1 To 5                               ' good replies use up no retries
+                Assert.Equal("OK", moComm.Clear_Mem_Slot(9))
+            Next
             Dim iRetries As Integer = Gi_Stat_Retries
             Gs_Message_Queue(Gi_Q_SET_MODE, 0) = 1
             Gs_Message_Queue(Gi_Q_SET_MODE, 1) = 45
@@ -92,7 +95,7 @@ Public Class LinkTests
             Assert.True(XC6000Session.Wait(Function() b_Fail_2_Send, 30))
             XC6000Session.Wait(Function() False, 1)
             Dim iSent As Integer = Count(s.Console.Log, "cmd 45 ""01000""")
-            Assert.True(iSent > 1)
+            Assert.Equal(3, iSent)
             Assert.Equal(iRetries + iSent - 1, Gi_Stat_Retries)
             Assert.Equal("", Gs_Message_Queue(Gi_Q_SET_MODE, 2))
         End Using

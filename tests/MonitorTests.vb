@@ -627,8 +627,9 @@ Public Class MonitorTests
                                New With {.Bits = 4, .Checks = "Modbus"},
                                New With {.Bits = 48, .Checks = "External,PowerFail"},
                                New With {.Bits = 0, .Checks = ""}}
-                    oService.Process_Block(Block(New Dictionary(Of Integer, Integer) From {{27, 2}, {73, c.Bits}}))
+                    oService.Process_Block(Block(New Dictionary(Of Integer, Integer) From {{27, 2}, {73, c.Bits}, {71, 1}, {72, 5}}))
                     Assert.Equal(c.Bits, Gi_Pause_Flags_)
+                    Assert.Equal(10005, Gl_Auto_Pause_Count_Down)
                     f.Do_Pause_Flags()
                     Dim l As New List(Of String)
                     If f.CheckBox_Manual_Pause.Checked Then l.Add("Manual")
@@ -641,6 +642,11 @@ Public Class MonitorTests
                     ' Only the external signal resumes an external pause.
                     Assert.Equal((c.Bits And 16) = 0, f.Button_Close_Resume.Enabled)
                 Next
+                ' A pause word that is no byte stops its block; the next block is still taken.
+                Gs_Inbound = Block(New Dictionary(Of Integer, Integer) From {{73, 300}}) & Block(New Dictionary(Of Integer, Integer))
+                oService.Process_Inbounds()
+                oService.Process_Inbounds()
+                Assert.Equal(0, Gi_Pause_Flags_)
             Finally
                 Gi_Inbound(27) = 0
                 Gb_Pause_Screen_Active = False

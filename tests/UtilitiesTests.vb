@@ -125,8 +125,11 @@ Public Class UtilitiesTests
                 Assert.True(XC6000Session.Wait(Function() Gi_Connection_State = 1 AndAlso bCalibrated_Values_Read, 20))
                 Assert.Equal("COM7", Gs_Connection_Type)
                 Assert.False(bTCP_Connection)
+                Assert.True(bUSB_Connected)
                 fRestart.Dispose()
                 XC6000.My.MyProject.Forms.Form1.Close_COMM()
+                moComm.Init(9, Gl_BAUD)                              ' no COM9 here
+                Assert.False(bUSB_Connected)
             Finally
                 pConsole.Kill() : pRfd.Kill()
                 bTCP_Connection = True

@@ -5,6 +5,16 @@ Partial Public Class Cal_Gas_Flow
 
         ' Each check stops at the first failure, leaves a red message in Label_Status and changes
         ' nothing else on the form, so the technician can correct the value and press Start again.
+        ' A target that is not a number gets its own message, as the checks below compare the
+        ' text directly against numbers.
+        If Not IsNumeric(TextBox_Target_1.Text) Or Not IsNumeric(TextBox_Target_2.Text) Or Not IsNumeric(TextBox_Target_3.Text) Then
+
+            Label_Status.Text = "Flow Targets must be numbers."
+            Label_Status.ForeColor = Color.Red
+            Exit Sub
+
+        End If
+
         If TextBox_Target_1.Text < 0.1 Then
 
             Label_Status.Text = "Flow Target_1 must be greater .100L"

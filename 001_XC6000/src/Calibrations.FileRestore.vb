@@ -349,6 +349,7 @@ Partial Public Class Calibrations
 
         Dim i_Cal_Idx As Integer
         Dim sLine As String
+        Dim saved_values As Array = Gi_Calibrated_Values.Clone()
 
         Try
 
@@ -500,11 +501,12 @@ Partial Public Class Calibrations
                 MsgBox("NOTE: This was an old calibration file.  Additional calibration values were created to be compatible with the newer version.")
             End If
 
-            ' Skipped if any line fails to convert, and entries assigned before the failure keep
-            ' their new values.
             Fill_in_Fields()
 
         Catch ex As Exception
+            ' A line that fails to convert leaves the table and the fields as they were.
+            Array.Copy(saved_values, Gi_Calibrated_Values, saved_values.Length)
+            Fill_in_Fields()
             MessageBox.Show("Error loading file " + dlgOpenFile.FileName + Chr(13) + Chr(10) + ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -57,8 +57,8 @@ Public Class Comm
         End If
     End Function
     ''' <summary>
-    ''' Errors from opening the serial port are swallowed. bUSB_Connected is set whether or not the
-    ''' open worked.
+    ''' Errors from opening the serial port are swallowed. bUSB_Connected tells whether the open
+    ''' worked.
     ''' </summary>
     Public Sub Init(ByVal Gi_XC6000_Comm_Port As Integer, ByVal Gl_BAUD As Long)
         If _Public.bTCP_Connection Then
@@ -66,13 +66,14 @@ Public Class Comm
         Else
             Try
                 Form1.Open_COMM(Gi_XC6000_Comm_Port, CInt(Gl_BAUD))
+                _Public.bUSB_Connected = True
             Catch exp As Exception
+                _Public.bUSB_Connected = False
             End Try
             ' Reads and discards whatever is already waiting on the port, so old bytes are not
             ' taken as a reply.
             _Public.Gs_Inbound = Form1.Read_COMM()
             _Public.Gs_Inbound = ""
-            _Public.bUSB_Connected = True
         End If
     End Sub
     Public Sub Close()

@@ -287,6 +287,8 @@ Public Class Service_XC6000
                     End If
 
                 Catch ex As Exception
+                    ' A block that throws is dropped too, so later blocks are still handled.
+                    Gs_Inbound = Right(Gs_Inbound, Len(Gs_Inbound) - iTemp_LastChar_position)
                     Exit Sub
                 End Try
             End If
@@ -616,7 +618,7 @@ Public Class Service_XC6000
         Gb_Pause_Flag_TBD0 = (iDB And 64) <> 0
         Gb_Pause_Flag_TBD1 = (iDB And 128) <> 0
 
-        Gl_Auto_Pause_Count_Down = CInt(Gi_Inbound(71)) * 256 + CInt(Gi_Inbound(72))
+        Gl_Auto_Pause_Count_Down = CInt(Gi_Inbound(71)) * 10000 + CInt(Gi_Inbound(72))
 
         Convert_ADC2_Units((iTemp))
 
@@ -767,6 +769,7 @@ Public Class Service_XC6000
 
         If Gb_Reply_Flag = False Then
             iResend_Delay = 0
+            imax_Resend = 5
             Gb_Clear2Send = True
             Gb_Message_Queue_CTS = True
         Else
@@ -827,6 +830,7 @@ Public Class Service_XC6000
                     Log_Events("Gi_Reply_Avg = " & Gi_Reply_Avg)
                 End If
                 iResend_Delay = 0
+                imax_Resend = 5
                 Gb_Clear2Send = True
                 Gb_Message_Queue_CTS = True
                 Gb_Block_Sent_Confirmed = True
